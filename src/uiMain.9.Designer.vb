@@ -1,0 +1,67 @@
+Partial Class uiMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents m_TreeImages As System.Windows.Forms.ImageList
+    Friend WithEvents lbl_HeaderWelcome3 As System.Windows.Forms.Label
+    Friend WithEvents pic_User As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_ShowOutputDirectory As System.Windows.Forms.Label
+    Friend WithEvents lbl_Click As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_ClickInstall As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_ShowInstall As System.Windows.Forms.Label
+    Friend WithEvents chk_UseProxy As System.Windows.Forms.CheckBox
+    Friend WithEvents mnu_Update As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_UpdateManual As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmd_MakeReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_ShortReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chk_FormClosing As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_UpdateCheckEveryStart As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_Home As System.Windows.Forms.ToolStripButton
+
+    Friend WithEvents pan_WatcherList As System.Windows.Forms.Panel
+    Friend WithEvents LogTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents head_WatcherList As GoGetHardware.cHeaderStrip
+    Friend WithEvents pan_Watcher As System.Windows.Forms.Panel
+    Friend WithEvents chk_WriteWatchToFile As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_EndWatch As System.Windows.Forms.Button
+    Friend WithEvents cmd_StartWatch As System.Windows.Forms.Button
+    Friend WithEvents txt_WatchPath As System.Windows.Forms.TextBox
+    Friend WithEvents cmd_BrowseWatchFolder As System.Windows.Forms.Button
+    Friend WithEvents head_Watcher As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_HeadWatcher As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents mnu_AutostartsChoice As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_AutostartsRegistry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsAutostart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsServices As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsSystemFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_AutostartsGoto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_TaskManagerRefreshTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_IncomingPacketsWithErrorsHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsWithErrors As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsDiscardedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_OutgoingPacketsWithErrorsHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsDiscarded As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsReceived As System.Windows.Forms.Label
+    Friend WithEvents lbl_OutgoingPacketsWithErrors As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsReceived As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesReceived As System.Windows.Forms.Label
+    Friend WithEvents head_NetworkBottom As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_Received As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Send As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents m_NetMatrix2 As GoGetHardware.cMatrix
+    Friend WithEvents m_NetMatrix3 As GoGetHardware.cMatrix
+    Friend WithEvents head_Admin As GoGetHardware.cHeaderStrip
+End Class
