@@ -582,4 +582,291 @@ Partial Public Class uiMain
 
 #End Region
 
+#Region "Fields"
+
+    Private components As System.ComponentModel.IContainer
+    Private m_Translate As cGetControls
+    Private m_AvailableLanguages As ArrayList
+    Private m_Language As String
+    Private m_Main As cMain
+    Private m_Counters As cCounters
+    Private m_ErrorProvider As cErrorProviderExtended
+    Private m_Desk As uiDesk
+    Private m_NetThread As Thread
+    Private m_WorkingSizeThread As Thread
+
+#End Region
+
+#Region "Tabs"
+
+    Public Enum EnabledType
+        StartingUp
+        ReportRunning
+        ReportReady
+    End Enum
+
+    ''' <summary>
+    ''' StartingUp: the welcome page and the start state of the controls. ReportRunning disables
+    ''' what must not be used while a report is made, ReportReady enables it again.
+    ''' </summary>
+    Private Sub EnableControls(ByVal State As EnabledType)
+        Select Case State
+            Case EnabledType.StartingUp
+                SetTabVisible(cmd_Home, EventArgs.Empty)
+                cmd_EndWatch.Enabled = False
+                cmb_Hours1.Enabled = False
+                cmb_Min1.Enabled = False
+                cmb_Hours2.Enabled = False
+                cmb_Min2.Enabled = False
+            Case EnabledType.ReportRunning, EnabledType.ReportReady
+                Dim Ready As Boolean = (State = EnabledType.ReportReady)
+                cmd_MakeReport.Enabled = Ready
+                cmd_ShortReport.Enabled = Ready
+                tsd_ReportMore.Enabled = Ready
+                mnu_Choose.Enabled = Ready
+                Trv_Main.Enabled = Ready
+        End Select
+    End Sub
+
+    ''' <summary>Shows the panel of the clicked button and hides the others.</summary>
+    Private Sub SetTabVisible(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Tab As Panel = pan_WelcomeMain
+        Select Case sender.Name
+            Case "cmd_Report" : Tab = pan_ReportMain
+            Case "cmd_Process" : Tab = pan_ProcessesMain
+            Case "cmd_NetProcess" : Tab = pan_NetworkMain
+            Case "cmd_Autostart" : Tab = pan_AutoMain
+            Case "cmd_Task" : Tab = pan_TaskMain
+            Case "cmd_Drivers" : Tab = pan_DriversMain
+            Case "cmd_Files" : Tab = pan_InternetMain
+            Case "cmd_DiskChart" : Tab = pan_ChartingMain
+            Case "cmd_Log" : Tab = pan_LogMain
+            Case "cmd_Options" : Tab = pan_OptionsMain
+        End Select
+        For Each Item As Control In spl_MainContainer.Panel2.Controls
+            Item.Visible = Item Is Tab
+        Next
+    End Sub
+
+    ''' <summary>Fills the values of the welcome page.</summary>
+    Private Sub pan_WelcomeMain_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles pan_WelcomeMain.VisibleChanged
+        If Not pan_WelcomeMain.Visible Then Exit Sub
+        lbl_ApplicationCounterValue.Text = My.Settings.ApplicationStartCounter.ToString
+        lbl_FirstApplicationStartDate.Text = My.Settings.ApplicationFirstRunDate
+        lbl_LastApplicationHungDate.Text = My.Settings.ApplicationLastHung
+        lbl_LastShortReportCreationTimeDate.Text = My.Settings.ApplicationLastShortReport
+        lbl_UnexpectedErrorValue.Text = GetFileSize(cMain.GetLocalApplicationFolder() & "UnexpectedError.txt")
+        lbl_WatcherValue.Text = GetFileSize(cMain.GetLocalApplicationFolder() & "Watcher.txt")
+        lbl_Version.Text = "V " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Function GetFileSize(ByVal FileName As String) As String
+        If File.Exists(FileName) Then Return New FileInfo(FileName).Length.ToString
+        Return "0"
+    End Function
+
+#End Region
+
+#Region "Report"
+
+    Private Sub MakeReport(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Bgw_Report_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_Report.DoWork
+    End Sub
+
+    Private Sub Bgw_Report_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_Report.RunWorkerCompleted
+    End Sub
+
+    Private Sub MenuCheckRegions(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub mnu_Checkall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Checkall.Click
+    End Sub
+
+    Private Sub mnu_Uncheckall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Uncheckall.Click
+    End Sub
+
+    Private Sub mnu_Clear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Clear.Click
+    End Sub
+
+    Private Sub Trv_Main_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles Trv_Main.AfterSelect
+    End Sub
+
+#End Region
+
+#Region "Short report, save and print"
+
+    Private Sub MakeShortReport(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Bgw_ShortReport_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_ShortReport.DoWork
+    End Sub
+
+    Private Sub Bgw_ShortReport_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_ShortReport.RunWorkerCompleted
+    End Sub
+
+    Private Sub Save(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub mnu_ShowReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_ShowReport.Click
+    End Sub
+
+    Private Sub mnu_Print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Print.Click
+    End Sub
+
+    Private Sub mnu_StartupCopyClipboard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_StartupCopyClipboard.Click
+    End Sub
+
+#End Region
+
+#Region "Autostarts, tasks and drivers"
+
+    Private Sub mnu_AutostartsGoto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_AutostartsGoto.Click
+    End Sub
+
+    Private Sub mnu_StartupStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_StartupStart.Click
+    End Sub
+
+    Private Sub mnu_RefreshTask_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_RefreshTask.Click
+    End Sub
+
+    Private Sub mnu_TaskManagerRefreshTasks_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_TaskManagerRefreshTasks.Click
+    End Sub
+
+#End Region
+
+#Region "CPU and network load, working set"
+
+    Private Sub AddMatrix(ByVal CPUCount As Integer)
+    End Sub
+
+    Private Sub UpdateProgress()
+    End Sub
+
+    Private Sub UpdateNetworkInformation()
+    End Sub
+
+    Private Sub networkChange_NetworkAddressChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub pan_Network_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles pan_Network.Paint
+    End Sub
+
+    Private Sub SetProcessWorkingSetSize()
+    End Sub
+
+    Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox1.Leave
+    End Sub
+
+#End Region
+
+#Region "Files, watcher, logs and disk chart"
+
+    Private Sub AddFilesTo(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Bgw_AddFiles_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_AddFiles.DoWork
+    End Sub
+
+    Private Sub Bgw_AddFiles_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_AddFiles.RunWorkerCompleted
+    End Sub
+
+    Private Sub mnu_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Delete.Click
+    End Sub
+
+    Private Sub cmd_BrowseWatchFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_BrowseWatchFolder.Click
+    End Sub
+
+    Private Sub cmd_StartWatch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_StartWatch.Click
+    End Sub
+
+    Private Sub cmd_EndWatch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_EndWatch.Click
+    End Sub
+
+    Private Sub m_FileSystemWatcher_Created(ByVal sender As Object, ByVal e As FileSystemEventArgs) Handles m_FileSystemWatcher.Created
+    End Sub
+
+    Private Sub m_FileSystemWatcher_Deleted(ByVal sender As Object, ByVal e As FileSystemEventArgs) Handles m_FileSystemWatcher.Deleted
+    End Sub
+
+    Private Sub DeleteLogFile(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub chk_DiskChart_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DiskChart.CheckedChanged
+    End Sub
+
+#End Region
+
+#Region "Options, help and admin menu"
+
+    Private Sub OpenWindowsDialog(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub chk_UseProxy_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_UseProxy.CheckedChanged
+    End Sub
+
+    Private Sub chk_Categories_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_Categories.CheckedChanged
+    End Sub
+
+    Private Sub MaskedTextBox1_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles MaskedTextBox1.LostFocus
+    End Sub
+
+    Private Sub lbl_MainProxy_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_MainProxy.LinkClicked
+    End Sub
+
+    Private Sub lbl_MainInternetConnection_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_MainInternetConnection.LinkClicked
+    End Sub
+
+    Private Sub lbl_SendReport_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_SendReport.LinkClicked
+    End Sub
+
+    Private Sub lbl_Click_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_Click.LinkClicked
+    End Sub
+
+    Private Sub lbl_ClickInstall_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_ClickInstall.LinkClicked
+    End Sub
+
+    Private Sub mnu_About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_About.Click
+    End Sub
+
+    Private Sub mnu_Help_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Help.Click
+    End Sub
+
+    Private Sub mnu_Close_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Close.Click
+    End Sub
+
+    Private Sub mnu_UpdateManual_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_UpdateManual.Click
+    End Sub
+
+    Private Sub mnu_CreateNewRessourceFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_CreateNewRessourceFile.Click
+    End Sub
+
+    Private Sub cmd_ExportTreeXML_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_ExportTreeXML.Click
+    End Sub
+
+    Private Sub cmd_ImportXMLTree_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_ImportXMLTree.Click
+    End Sub
+
+    Private Sub mnu_Serial_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Serial.Click
+    End Sub
+
+#End Region
+
+#Region "Shutdown"
+
+    Private Sub chk_Countdown_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_Countdown.CheckedChanged
+    End Sub
+
+    Private Sub chk_DoActionAt_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DoActionAt.CheckedChanged
+    End Sub
+
+    Private Sub chk_DoActionIn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DoActionIn.CheckedChanged
+    End Sub
+
+    Private Sub m_TimerShutdown_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_TimerShutdown.Tick
+    End Sub
+
+#End Region
+
 End Class

@@ -1,0 +1,159 @@
+Imports System.IO
+
+''' <summary>
+''' The core of GoGetHardware: log files, the program's folders and files, the languages, and the
+''' system information that the tabs of uiMain and the desktop overlay show.
+''' </summary>
+Public Class cMain
+
+    Private Shared m_Translate As cGetControls
+    Private Shared m_ApplicationAvailable As Boolean = False
+
+    Public Enum LogFileType
+        AddError
+        AddWatch
+    End Enum
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>Keeps the translator and fills the WMI code tables from ggh-wmi-codes.xml.</summary>
+    Public Sub New(ByVal Translate As cGetControls)
+        m_Translate = Translate
+        Dim HashTables As New cHashTables(Translate)
+    End Sub
+
+#Region "Application files"
+
+    ''' <summary>LocalAppData\GoGetHardware\, ending in "\".</summary>
+    Public Shared Function GetLocalApplicationFolder() As String
+        Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware\")
+    End Function
+
+    ''' <summary>
+    ''' AddError appends the exception and the text to UnexpectedError.txt, AddWatch the text to
+    ''' Watcher.txt.
+    ''' </summary>
+    Public Shared Sub WriteLogFile(ByVal ex As Exception, ByVal LogType As LogFileType, ByVal Message As String)
+        Try
+            Directory.CreateDirectory(GetLocalApplicationFolder())
+            Select Case LogType
+                Case LogFileType.AddError
+                    File.AppendAllText(GetLocalApplicationFolder() & "UnexpectedError.txt", _
+                                       DateTime.Now.ToString() & vbNewLine & If(ex Is Nothing, "", ex.ToString() & vbNewLine) & _
+                                       If(Message = "", "", Message & vbNewLine) & vbNewLine)
+                Case LogFileType.AddWatch
+                    File.AppendAllText(GetLocalApplicationFolder() & "Watcher.txt", Message & vbNewLine)
+            End Select
+        Catch LogEx As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Checks that the language files and ggh-wmi-codes.xml lie beside the program.</summary>
+    Public Shared Sub CheckManifest()
+        Dim LanguageFolder As String = Path.Combine(Application.StartupPath, "ressourcen")
+        m_ApplicationAvailable = File.Exists(Path.Combine(Application.StartupPath, "ggh-wmi-codes.xml")) _
+            AndAlso Directory.Exists(LanguageFolder) _
+            AndAlso Directory.GetFiles(LanguageFolder, "language.*.resx").Length > 0
+    End Sub
+
+    Public Shared Function GetApplicationAvailablity() As Boolean
+        Return m_ApplicationAvailable
+    End Function
+
+    ''' <summary>
+    ''' One entry per language file ressourcen\language.xx-XX.resx:
+    ''' "menu text|menu item name|setting value|file name".
+    ''' </summary>
+    Public Shared Function ReadLanguages() As ArrayList
+        Dim Languages As New ArrayList
+        For Each LanguageFile As String In Directory.GetFiles(Path.Combine(Application.StartupPath, "ressourcen"), "language.*.resx")
+            Dim FileName As String = Path.GetFileName(LanguageFile)
+            Dim Culture As New Globalization.CultureInfo(FileName.Split("."c)(1))
+            Languages.Add(Culture.NativeName & "|mnu_Language" & Culture.Name.Replace("-", "") & "|" & Culture.Name & "|" & FileName)
+        Next
+        Return Languages
+    End Function
+
+    ''' <summary>The rows lvw_Report shows at start.</summary>
+    Public Shared Function GetWelcomeText() As ListViewItem()
+        Return New ListViewItem() { _
+            New ListViewItem(New String() {"GoGetHardware", "V " & My.Application.Info.Version.ToString}), _
+            New ListViewItem(New String() {Environment.MachineName, Environment.UserName})}
+    End Function
+
+#End Region
+
+#Region "Task manager"
+
+    Public Shared Sub FillTasks(ByVal List As ListView)
+    End Sub
+
+    Public Shared Sub FillTaskDetails(ByVal List As ListView, ByVal ProcessName As String)
+    End Sub
+
+#End Region
+
+#Region "Autostarts and drivers"
+
+    Public Shared Sub GetRegistryItems(ByVal List As ListView)
+    End Sub
+
+    Public Shared Sub GetStartup(ByVal List As ListView)
+    End Sub
+
+    Public Shared Sub GetSysFile(ByVal List As ListView)
+    End Sub
+
+    Public Shared Sub GetServices(ByVal List As ListView)
+    End Sub
+
+    Public Shared Sub GetLoadedDrivers(ByVal LoadedList As ListView, ByVal NotLoadedList As ListView)
+    End Sub
+
+#End Region
+
+#Region "Update"
+
+    Public Shared Sub CheckForUpdate()
+    End Sub
+
+#End Region
+
+#Region "Desktop overlay"
+
+    Public Shared Function GetFreeDriveSpace() As String()
+        Return New String() {}
+    End Function
+
+    Public Shared Function GetWinVerString() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetUserName() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetComputerName() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetLogicalDrives() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetProcessCount() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetWindowsUpTime() As String
+        Return ""
+    End Function
+
+    Public Shared Function GetIP() As ArrayList
+        Return New ArrayList
+    End Function
+
+#End Region
+
+End Class
