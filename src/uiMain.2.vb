@@ -669,6 +669,17 @@ Partial Public Class uiMain
 
 #Region "Report"
 
+    ''' <summary>A header row of lvw_Report (a category or an instance): bold, Tag "Header".</summary>
+    Private Sub AddReportHeader(ByVal Text As String)
+        Dim Item As ListViewItem = lvw_Report.Items.Add(Text)
+        Item.Font = New Font(lvw_Report.Font, FontStyle.Bold)
+        Item.Tag = "Header"
+    End Sub
+
+    Private Sub AddReportRow(ByVal PropertyName As String, ByVal Value As String)
+        lvw_Report.Items.Add(New ListViewItem(New String() {PropertyName, Value}))
+    End Sub
+
     Private Sub MakeReport(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
