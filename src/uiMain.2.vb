@@ -614,6 +614,8 @@ Partial Public Class uiMain
             Case EnabledType.StartingUp
                 SetTabVisible(cmd_Home, EventArgs.Empty)
                 cmd_EndWatch.Enabled = False
+                cmd_ExportTreeXML.Visible = False
+                cmd_ImportXMLTree.Visible = False
                 cmb_Hours1.Enabled = False
                 cmb_Min1.Enabled = False
                 cmb_Hours2.Enabled = False
