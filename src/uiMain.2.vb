@@ -366,6 +366,7 @@ Partial Public Class uiMain
 
         'Check "Report Regions"
         AddHandler mnu_Windows.Click, AddressOf MenuCheckRegions
+        AddHandler mnu_Mainboard.Click, AddressOf MenuCheckRegions
         AddHandler mnu_Others.Click, AddressOf MenuCheckRegions
         AddHandler mnu_Network.Click, AddressOf MenuCheckRegions
         AddHandler mnu_Display.Click, AddressOf MenuCheckRegions
@@ -682,28 +683,141 @@ Partial Public Class uiMain
         lvw_Report.Items.Add(New ListViewItem(New String() {PropertyName, Value}))
     End Sub
 
+    ''' <summary>Reports the checked leaves of Trv_Main, in tree order.</summary>
     Private Sub MakeReport(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Leaves As New List(Of String())
+        For Each Region As TreeNode In Trv_Main.Nodes
+            For Each Leaf As TreeNode In Region.Nodes
+                If Leaf.Checked Then Leaves.Add(New String() {CStr(Leaf.Tag), Leaf.Text})
+            Next
+        Next
+        StartReport(Leaves)
     End Sub
 
+    ''' <summary>Starts Bgw_Report on the leaves (Tag, Text) unless it is busy.</summary>
+    Private Sub StartReport(ByVal Leaves As List(Of String()))
+        If Bgw_Report.IsBusy Then Exit Sub
+        EnableControls(EnabledType.ReportRunning)
+        ts_ReportProgress.Value = ts_ReportProgress.Minimum
+        ts_ReportProgress.Visible = True
+        Bgw_Report.RunWorkerAsync(Leaves)
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a worker thread: queries each leaf's class and returns the rows, {"Category", text},
+    ''' {"Instance", class, number} or {"Property", name, value}, translated on the UI thread.
+    ''' </summary>
     Private Sub Bgw_Report_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_Report.DoWork
+        Dim Rows As New List(Of String())
+        For Each Leaf As String() In CType(e.Argument, List(Of String()))
+            Rows.Add(New String() {"Category", Leaf(1)})
+            Dim ClassName As String = Leaf(0)
+            Dim Query As String = "SELECT * FROM " & ClassName
+            Select Case ClassName
+                Case "nd_DXVersion"
+                    Dim Version As String = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DirectX", "Version", ""))
+                    If cHashTables.DirectX.ContainsKey(Version) Then Version = CStr(cHashTables.DirectX(Version))
+                    If Version <> "" Then Rows.Add(New String() {"Property", "Version", Version})
+                    Continue For
+                Case "nd_Services"
+                    ClassName = "Win32_Service"
+                    Query = "SELECT Name, State, StartMode FROM Win32_Service"
+                Case "Win32_NTLogEvent"
+                    If My.Settings.EventLogFilterDays > 0 Then Query &= " WHERE TimeGenerated > '" & _
+                        Date.UtcNow.AddDays(-My.Settings.EventLogFilterDays).ToString("yyyyMMddHHmmss") & ".000000-000'"
+            End Select
+            Dim Shown() As String = Split(CStr(cHashTables.Properties(ClassName)), ",")
+            Try
+                Dim Number As Integer = 0
+                For Each Instance As ManagementObject In New ManagementObjectSearcher(Query).Get()
+                    Number += 1
+                    Rows.Add(New String() {"Instance", ClassName, Number.ToString})
+                    For Each Prop As PropertyData In Instance.Properties
+                        If Not My.Settings.Expert AndAlso Not Shown.Contains(Prop.Name) Then Continue For
+                        Dim Value As String = DecodeValue(Prop.Name, Prop.Value)
+                        If Value <> "" Then Rows.Add(New String() {"Property", Prop.Name, Value})
+                    Next
+                Next
+            Catch ex As Exception
+                ' A class this Windows does not know (e.g. Win32_DriverVXD) leaves its category empty.
+                cMain.WriteLogFile(ex, cMain.LogFileType.AddError, Query)
+            End Try
+        Next
+        e.Result = Rows
     End Sub
 
+    ''' <summary>
+    ''' The value as text, each code (or each element of an array) decoded through the cHashTables
+    ''' table of the property's name where there is one.
+    ''' </summary>
+    Private Shared Function DecodeValue(ByVal PropertyName As String, ByVal Value As Object) As String
+        If Value Is Nothing Then Return ""
+        Dim Field As Reflection.FieldInfo = GetType(cHashTables).GetField(PropertyName)
+        Dim Table As Hashtable = If(Field Is Nothing, Nothing, TryCast(Field.GetValue(Nothing), Hashtable))
+        Dim Items As IEnumerable = If(TypeOf Value Is Array, CType(Value, IEnumerable), New Object() {Value})
+        Dim Texts As New List(Of String)
+        For Each Item As Object In Items
+            Dim Text As String = Item.ToString
+            If Table IsNot Nothing AndAlso Table.ContainsKey(Text) Then Text = CStr(Table(Text))
+            Texts.Add(Text)
+        Next
+        Return String.Join(", ", Texts)
+    End Function
+
+    ''' <summary>Fills lvw_Report with the rows, headers and property names translated.</summary>
     Private Sub Bgw_Report_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_Report.RunWorkerCompleted
+        lvw_Report.BeginUpdate()
+        lvw_Report.Items.Clear()
+        For Each Row As String() In CType(e.Result, List(Of String()))
+            Select Case Row(0)
+                Case "Category"
+                    AddReportHeader(Row(1))
+                Case "Instance"
+                    AddReportHeader(m_Translate.Read_ResX(CStr(cHashTables.TranslateHeader(Row(1)))) & " " & Row(2))
+                Case Else
+                    Dim Name As String = Row(1)
+                    If cHashTables.TranslateProperties.ContainsKey(Name) Then Name = m_Translate.Read_ResX(CStr(cHashTables.TranslateProperties(Name)))
+                    AddReportRow(Name, Row(2))
+            End Select
+        Next
+        lvw_Report.EndUpdate()
+        ts_ReportProgress.Value = ts_ReportProgress.Maximum
+        EnableControls(EnabledType.ReportReady)
     End Sub
 
+    ''' <summary>Checks the region whose node name is the menu item's Tag, with its leaves.</summary>
     Private Sub MenuCheckRegions(ByVal sender As Object, ByVal e As EventArgs)
+        CheckRegion(Trv_Main.Nodes(CStr(sender.Tag)), True)
+    End Sub
+
+    Private Sub CheckRegion(ByVal Region As TreeNode, ByVal Checked As Boolean)
+        Region.Checked = Checked
+        For Each Leaf As TreeNode In Region.Nodes
+            Leaf.Checked = Checked
+        Next
     End Sub
 
     Private Sub mnu_Checkall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Checkall.Click
+        For Each Region As TreeNode In Trv_Main.Nodes
+            CheckRegion(Region, True)
+        Next
     End Sub
 
     Private Sub mnu_Uncheckall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Uncheckall.Click
+        For Each Region As TreeNode In Trv_Main.Nodes
+            CheckRegion(Region, False)
+        Next
     End Sub
 
     Private Sub mnu_Clear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Clear.Click
+        lvw_Report.Items.Clear()
     End Sub
 
+    ''' <summary>With CreateCategorieReport, a selected category (leaf) is reported alone.</summary>
     Private Sub Trv_Main_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles Trv_Main.AfterSelect
+        If My.Settings.CreateCategorieReport AndAlso e.Node.Nodes.Count = 0 Then
+            StartReport(New List(Of String()) From {New String() {CStr(e.Node.Tag), e.Node.Text}})
+        End If
     End Sub
 
 #End Region
