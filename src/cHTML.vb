@@ -26,7 +26,7 @@ Public Class cHTML
         m_FileName = FilePath
 
         'Der genaue Pfad wird in einem Unterverzeichnis "Images" sein, zusammengesetzt aus dem Verzeichnispfad und dem Unterverzeichnis "images"
-        m_ImagePath = Left(m_FileName, InStrRev(m_FileName, "\")) & "images\"
+        m_ImagePath = Path.Combine(Path.GetDirectoryName(m_FileName), "images\")
 
         Try
             'Wenn der Eintrag nicht existiert, das Framework anweisen, ihn zu erstellen
