@@ -710,25 +710,168 @@ Partial Public Class uiMain
 
 #Region "Short report, save and print"
 
+    ''' <summary>The report file saved last, opened by mnu_ShowReport.</summary>
+    Private m_LastSavedReport As String = ""
+
     Private Sub MakeShortReport(ByVal sender As Object, ByVal e As EventArgs)
+        If Bgw_ShortReport.IsBusy Then Exit Sub
+        EnableControls(EnabledType.ReportRunning)
+        Bgw_ShortReport.RunWorkerAsync()
     End Sub
 
+    ''' <summary>
+    ''' Reads the summary from WMI and the framework. e.Result holds rows {key, value}, a row of
+    ''' the key alone being a header. RunWorkerCompleted translates the keys, as m_Translate
+    ''' must not be used from this thread.
+    ''' </summary>
     Private Sub Bgw_ShortReport_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_ShortReport.DoWork
+        Dim Rows As New List(Of String())
+        Rows.Add(New String() {"ShortReport"})
+        Dim OS As ManagementObjectCollection = New ManagementObjectSearcher("SELECT Caption, Version, TotalVisibleMemorySize, FreePhysicalMemory, LastBootUpTime, LocalDateTime FROM Win32_OperatingSystem").Get()
+        For Each Item As ManagementObject In OS
+            Rows.Add(New String() {"DeskOS", Item("Caption") & " " & Item("Version")})
+        Next
+        Rows.Add(New String() {"DeskPCName", Environment.MachineName})
+        Rows.Add(New String() {"DeskUserName", Environment.UserName})
+        For Each Item As ManagementObject In New ManagementObjectSearcher("SELECT Name FROM Win32_Processor").Get()
+            Rows.Add(New String() {"hdr_Win32_Processor", Item("Name")})
+        Next
+        For Each Item As ManagementObject In OS
+            Rows.Add(New String() {"prop_TotalVisibleMemorySize", Item("TotalVisibleMemorySize")})
+            Rows.Add(New String() {"prop_FreePhysicalMemory", Item("FreePhysicalMemory")})
+            ' WMI times begin with yyyyMMddHHmmss, both in the same time zone.
+            Rows.Add(New String() {"DeskUptime", (DateTime.ParseExact(CStr(Item("LocalDateTime")).Substring(0, 14), "yyyyMMddHHmmss", CultureInfo.InvariantCulture) - _
+                                                  DateTime.ParseExact(CStr(Item("LastBootUpTime")).Substring(0, 14), "yyyyMMddHHmmss", CultureInfo.InvariantCulture)).ToString})
+        Next
+        For Each Item As ManagementObject In New ManagementObjectSearcher("SELECT IPAddress FROM Win32_NetworkAdapterConfiguration WHERE IPEnabled = True").Get()
+            For Each Address As String In Item("IPAddress")
+                Rows.Add(New String() {"DeskIP", Address})
+            Next
+        Next
+        If My.Settings.ShowDiskInfosShortReport Then
+            ' The drive's name heads its rows (local disks only).
+            For Each Item As ManagementObject In New ManagementObjectSearcher("SELECT DeviceID, Size, FreeSpace FROM Win32_LogicalDisk WHERE DriveType = 3").Get()
+                Rows.Add(New String() {Item("DeviceID")})
+                Rows.Add(New String() {"prop_Size", Item("Size")})
+                Rows.Add(New String() {"ShortFreeSpace", Item("FreeSpace")})
+            Next
+        End If
+        e.Result = Rows
     End Sub
 
+    ''' <summary>Replaces the rows of lvw_Report with the short report.</summary>
     Private Sub Bgw_ShortReport_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_ShortReport.RunWorkerCompleted
+        EnableControls(EnabledType.ReportReady)
+        If e.Error IsNot Nothing Then
+            cMain.WriteLogFile(e.Error, cMain.LogFileType.AddError, "")
+            Exit Sub
+        End If
+        lvw_Report.Items.Clear()
+        For Each Row As String() In e.Result
+            ' The overlay's keys (Desk*) end in ": ". A text that is no key (a drive) stays.
+            Dim Text As String = m_Translate.Read_ResX(Row(0)).TrimEnd(" "c, ":"c)
+            If Text = "" Then Text = Row(0)
+            If Row.Length = 1 Then AddReportHeader(Text) Else AddReportRow(Text, Row(1))
+        Next
+        My.Settings.ApplicationLastShortReport = DateTime.Now.ToString()
     End Sub
 
+    ''' <summary>Saves lvw_Report as RTF or HTML, or copies a list or the log to the clipboard.</summary>
     Private Sub Save(ByVal sender As Object, ByVal e As EventArgs)
+        Select Case sender.Name
+            Case "mnu_SaveRTF", "mnu_SaveHTML"
+                Dim Dialog As New SaveFileDialog
+                If sender Is mnu_SaveRTF Then
+                    ' FileTyp is "description; .extension".
+                    Dim FileTyp() As String = Split(My.Settings.FileTyp, ";")
+                    Dialog.Filter = FileTyp(0).Trim & " (*" & FileTyp(1).Trim & ")|*" & FileTyp(1).Trim
+                Else
+                    Dialog.Filter = "HTML (*.html)|*.html"
+                End If
+                Dialog.FileName = My.Settings.FileName
+                If Dialog.ShowDialog() = DialogResult.OK Then
+                    If sender Is mnu_SaveRTF Then SaveRTF(Dialog.FileName) Else SaveHTML(Dialog.FileName)
+                    m_LastSavedReport = Dialog.FileName
+                End If
+                Dialog.Dispose()
+            Case "mnu_CopyToClipboard" : CopyToClipboard(ListToText(lvw_Report))
+            Case "mnu_AutostartsCopyClipboard" : CopyToClipboard(ListToText(lvw_AutoStarts))
+            Case "mnu_WindowsDriverCopyClipboard" : CopyToClipboard(ListToText(lvw_LoadedDrivers) & ListToText(lvw_NotLoadedDrivers))
+            Case "mnu_TaskManagerCopyClipboard" : CopyToClipboard(ListToText(lvw_Tasks))
+            Case "mnu_CopyErrorToClipboard" : CopyToClipboard(rtb_Log.Text)
+        End Select
+    End Sub
+
+    ''' <summary>Writes lvw_Report as RTF: header rows bold, property rows "name TAB value".</summary>
+    Private Sub SaveRTF(ByVal FileName As String)
+        Using Rtf As New RichTextBox
+            For Each Item As ListViewItem In lvw_Report.Items
+                Rtf.SelectionStart = Rtf.TextLength
+                If Item.Tag = "Header" Then
+                    Rtf.SelectionFont = New Font(lvw_Report.Font, FontStyle.Bold)
+                    Rtf.SelectedText = Item.Text & vbLf
+                Else
+                    Rtf.SelectionFont = lvw_Report.Font
+                    Rtf.SelectedText = Item.Text & vbTab & Item.SubItems(1).Text & vbLf
+                End If
+            Next
+            Rtf.SaveFile(FileName, RichTextBoxStreamType.RichText)
+        End Using
+    End Sub
+
+    ''' <summary>Writes lvw_Report as HTML: a subtitle per header row, property rows as tables.</summary>
+    Private Sub SaveHTML(ByVal FileName As String)
+        Dim Html As New cHTML(FileName)
+        Html.TitleFont = New Font(lvw_Report.Font.FontFamily, 14, FontStyle.Bold)
+        Html.SubTitleFont = New Font(lvw_Report.Font.FontFamily, 11, FontStyle.Bold)
+        Html.TextFont = lvw_Report.Font
+        Html.AddBody(Path.GetFileNameWithoutExtension(FileName))
+        Dim TableOpen As Boolean = False
+        For Each Item As ListViewItem In lvw_Report.Items
+            If Item.Tag = "Header" Then
+                If TableOpen Then Html.CloseTable()
+                TableOpen = False
+                Html.AddSubTitle(Item.Text)
+            Else
+                If Not TableOpen Then Html.OpenTable()
+                TableOpen = True
+                Html.AddCells(Item.Text, Item.SubItems(1).Text)
+            End If
+        Next
+        If TableOpen Then Html.CloseTable()
+        ' Opens the page with explorer.exe and waits for it.
+        Html.Ready()
+    End Sub
+
+    ''' <summary>The rows of a list, one a line, their columns separated by tabs.</summary>
+    Private Function ListToText(ByVal List As ListView) As String
+        Dim Text As New System.Text.StringBuilder
+        For Each Item As ListViewItem In List.Items
+            Text.AppendLine(String.Join(vbTab, Item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(SubItem) SubItem.Text)))
+        Next
+        Return Text.ToString
+    End Function
+
+    Private Sub CopyToClipboard(ByVal Text As String)
+        ' Clipboard.SetText refuses an empty text.
+        If Text <> "" Then Clipboard.SetText(Text)
     End Sub
 
     Private Sub mnu_ShowReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_ShowReport.Click
+        If m_LastSavedReport = "" Then
+            MsgBox(m_Translate.Read_ResX("MsgNoSavedReport"), MsgBoxStyle.Information)
+        Else
+            Process.Start("explorer.exe", Chr(34) & m_LastSavedReport & Chr(34))
+        End If
     End Sub
 
     Private Sub mnu_Print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Print.Click
+        Dim Printing As New cPrinting(lvw_Report)
+        Printing.Print()
     End Sub
 
     Private Sub mnu_StartupCopyClipboard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_StartupCopyClipboard.Click
+        CopyToClipboard(txt_StartupCommands.Text)
     End Sub
 
 #End Region
