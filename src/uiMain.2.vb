@@ -776,37 +776,127 @@ Partial Public Class uiMain
 
 #Region "Files, watcher, logs and disk chart"
 
+    ''' <summary>The folder that lvw_Files lists.</summary>
+    Private m_FilesFolder As String
+
+    ''' <summary>Lists the cookies, temporary internet files or history, found where the registry records them.</summary>
     Private Sub AddFilesTo(ByVal sender As Object, ByVal e As EventArgs)
+        Dim ValueName As String = "Cookies"
+        Select Case sender.Name
+            Case "mnu_TempInternetFiles" : ValueName = "Cache"
+            Case "mnu_InternetHistory" : ValueName = "History"
+        End Select
+        ' Nothing (no key) becomes "", which DoWork lists as an empty folder.
+        m_FilesFolder = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", ValueName, ""))
+        If Not Bgw_AddFiles.IsBusy Then Bgw_AddFiles.RunWorkerAsync(m_FilesFolder)
     End Sub
 
+    ''' <summary>Runs on a worker thread: the files of the folder in e.Argument and its subfolders.</summary>
     Private Sub Bgw_AddFiles_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Bgw_AddFiles.DoWork
+        If Directory.Exists(e.Argument) Then
+            e.Result = New DirectoryInfo(e.Argument).GetFiles("*", SearchOption.AllDirectories)
+        Else
+            e.Result = New FileInfo() {}
+        End If
     End Sub
 
     Private Sub Bgw_AddFiles_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw_AddFiles.RunWorkerCompleted
+        Dim TotalSize As Long = 0
+        lvw_Files.Items.Clear()
+        For Each Item As FileInfo In e.Result
+            lvw_Files.Items.Add(New ListViewItem(New String() {Item.FullName, Item.CreationTime.ToString, Item.LastWriteTime.ToString}))
+            TotalSize += Item.Length
+        Next
+        lbl_Size.Text = String.Format(m_Translate.Read_ResX("FilesTotalSize"), lvw_Files.Items.Count, TotalSize)
+        lbl_Size.Visible = True
     End Sub
 
     Private Sub mnu_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Delete.Click
+        If lvw_Files.Items.Count = 0 Then Exit Sub
+        If MsgBox(m_Translate.Read_ResX("MsgDeleteFiles"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
+        DeleteListedFiles()
+    End Sub
+
+    ''' <summary>Deletes the files in lvw_Files and lists their folder anew.</summary>
+    Private Sub DeleteListedFiles()
+        For Each Item As ListViewItem In lvw_Files.Items
+            ' A file in use stays and is listed again.
+            Try
+                File.Delete(Item.Text)
+            Catch ex As Exception
+            End Try
+        Next
+        If Not Bgw_AddFiles.IsBusy Then Bgw_AddFiles.RunWorkerAsync(m_FilesFolder)
     End Sub
 
     Private Sub cmd_BrowseWatchFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_BrowseWatchFolder.Click
+        If dlg_BrowserDialog Is Nothing Then dlg_BrowserDialog = New FolderBrowserDialog
+        dlg_BrowserDialog.SelectedPath = txt_WatchPath.Text
+        If dlg_BrowserDialog.ShowDialog(Me) = DialogResult.OK Then
+            txt_WatchPath.Text = dlg_BrowserDialog.SelectedPath
+            My.Settings.WatchPath = dlg_BrowserDialog.SelectedPath
+        End If
     End Sub
 
+    ''' <summary>Watches txt_WatchPath with its subfolders; an empty or missing folder gives a message.</summary>
     Private Sub cmd_StartWatch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_StartWatch.Click
+        If txt_WatchPath.Text = "" OrElse Not Directory.Exists(txt_WatchPath.Text) Then
+            MsgBox(m_Translate.Read_ResX("MsgNoWatchFolder"), MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        My.Settings.WatchPath = txt_WatchPath.Text
+        My.Settings.WriteWatchToFile = chk_WriteWatchToFile.Checked
+        ' The designer turns raising on without a path, so it is turned off before the path is
+        ' set and on again after, which starts the watch.
+        m_FileSystemWatcher.EnableRaisingEvents = False
+        m_FileSystemWatcher.Path = txt_WatchPath.Text
+        m_FileSystemWatcher.IncludeSubdirectories = True
+        m_FileSystemWatcher.EnableRaisingEvents = True
+        cmd_StartWatch.Enabled = False
+        cmd_EndWatch.Enabled = True
+        tsl_WatcherActive.Text = m_Translate.Read_ResX("tsl_WatcherActive") & " " & txt_WatchPath.Text
+        tsl_WatcherActive.Visible = True
     End Sub
 
     Private Sub cmd_EndWatch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_EndWatch.Click
+        m_FileSystemWatcher.EnableRaisingEvents = False
+        cmd_StartWatch.Enabled = True
+        cmd_EndWatch.Enabled = False
+        tsl_WatcherActive.Text = m_Translate.Read_ResX("WatcherInactive")
     End Sub
 
+    ''' <summary>
+    ''' A line (time, kind, path) in LogTextBox and, when chk_WriteWatchToFile is checked, in
+    ''' Watcher.txt. The designer's SynchronizingObject (the form) brings the event to its thread.
+    ''' </summary>
     Private Sub m_FileSystemWatcher_Created(ByVal sender As Object, ByVal e As FileSystemEventArgs) Handles m_FileSystemWatcher.Created
+        Dim Line As String = DateTime.Now.ToString & "  " & m_Translate.Read_ResX("Watch" & e.ChangeType.ToString) & "  " & e.FullPath
+        LogTextBox.AppendText(Line & vbNewLine)
+        If chk_WriteWatchToFile.Checked Then cMain.WriteLogFile(Nothing, cMain.LogFileType.AddWatch, Line)
     End Sub
 
     Private Sub m_FileSystemWatcher_Deleted(ByVal sender As Object, ByVal e As FileSystemEventArgs) Handles m_FileSystemWatcher.Deleted
+        m_FileSystemWatcher_Created(sender, e)
     End Sub
 
     Private Sub DeleteLogFile(ByVal sender As Object, ByVal e As EventArgs)
+        If MsgBox(m_Translate.Read_ResX("MsgDeleteLogFile"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
+        DeleteLog(sender)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes Watcher.txt for mnu_DeleteWatchFile, else UnexpectedError.txt, and shows that
+    ''' log's placeholder (ShowLog keeps a filled box, so it is cleared first).
+    ''' </summary>
+    Private Sub DeleteLog(ByVal sender As Object)
+        Dim IsWatch As Boolean = sender Is mnu_DeleteWatchFile
+        File.Delete(cMain.GetLocalApplicationFolder() & If(IsWatch, "Watcher.txt", "UnexpectedError.txt"))
+        rtb_Log.Clear()
+        ShowLog(If(IsWatch, mnu_Refresh2, mnu_Refresh), EventArgs.Empty)
     End Sub
 
     Private Sub chk_DiskChart_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DiskChart.CheckedChanged
+        My.Settings.DeleteDiskChartFiles = chk_DiskChart.Checked
     End Sub
 
 #End Region
