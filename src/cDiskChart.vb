@@ -522,7 +522,7 @@ Public Class cDiskChart
 
         My.Forms.uiMain.Enabled = False
         ' The progress dialog gets its own thread so its modal loop can run while the scan blocks
-        ' this one; Abort ends that thread once the scan returns.
+        ' this one; it is closed on that thread once the scan returns.
         m_Progress = New System.Threading.Thread(AddressOf Me.ShowProgress)
         m_Progress.Start()
 
@@ -533,7 +533,11 @@ Public Class cDiskChart
         Me.RefreshTreeData()
         'now the job is done
 
-        m_Progress.Abort()
+        ' Waits until the dialog shows; closing it on its own thread ends its modal loop.
+        While m_ProgressForm Is Nothing OrElse Not m_ProgressForm.Visible
+            Threading.Thread.Sleep(10)
+        End While
+        m_ProgressForm.Invoke(New MethodInvoker(AddressOf m_ProgressForm.Close))
         My.Forms.uiMain.Enabled = True
     End Sub
 #End Region
