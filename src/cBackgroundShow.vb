@@ -68,7 +68,7 @@ Public Class cBackgroundShow
     End Get
     Set(ByVal Value As String)
       m_Text = Value
-      Me.Invalidate()
+      Me.Invalidate(True)
     End Set
   End Property
 

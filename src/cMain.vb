@@ -122,36 +122,56 @@ Public Class cMain
 
 #Region "Desktop overlay"
 
+    ''' <summary>One row per ready fixed drive: its name, free and total space in GB.</summary>
     Public Shared Function GetFreeDriveSpace() As String()
-        Return New String() {}
+        Dim Rows As New List(Of String)
+        For Each Drive As DriveInfo In DriveInfo.GetDrives()
+            If Drive.IsReady AndAlso Drive.DriveType = DriveType.Fixed Then
+                Rows.Add(String.Format(m_Translate.Read_ResX("DeskDriveSpace"), Drive.Name, Drive.AvailableFreeSpace / 1024 ^ 3, Drive.TotalSize / 1024 ^ 3))
+            End If
+        Next
+        Return Rows.ToArray
     End Function
 
     Public Shared Function GetWinVerString() As String
-        Return ""
+        Return Environment.OSVersion.VersionString
     End Function
 
     Public Shared Function GetUserName() As String
-        Return ""
+        Return Environment.UserName
     End Function
 
     Public Shared Function GetComputerName() As String
-        Return ""
+        Return Environment.MachineName
     End Function
 
+    ''' <summary>The drives' root folders, separated by blanks.</summary>
     Public Shared Function GetLogicalDrives() As String
-        Return ""
+        Return String.Join(" ", Environment.GetLogicalDrives())
     End Function
 
     Public Shared Function GetProcessCount() As String
-        Return ""
+        Return Process.GetProcesses().Length.ToString
     End Function
 
+    ''' <summary>The time since the system started, in days, hours, minutes and seconds.</summary>
     Public Shared Function GetWindowsUpTime() As String
-        Return ""
+        ' TickCount turns negative after 24.9 days; read as unsigned it counts up to 49.7 days.
+        Dim UpTime As TimeSpan = TimeSpan.FromMilliseconds(Environment.TickCount And &HFFFFFFFFL)
+        Return String.Format(m_Translate.Read_ResX("DeskUptimeValue"), UpTime.Days, UpTime.Hours, UpTime.Minutes, UpTime.Seconds)
     End Function
 
+    ''' <summary>The IPv4 addresses of the network interfaces that are up, loopback left out.</summary>
     Public Shared Function GetIP() As ArrayList
-        Return New ArrayList
+        Dim Addresses As New ArrayList
+        For Each Nic As Net.NetworkInformation.NetworkInterface In Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
+            If Nic.OperationalStatus = Net.NetworkInformation.OperationalStatus.Up AndAlso Nic.NetworkInterfaceType <> Net.NetworkInformation.NetworkInterfaceType.Loopback Then
+                For Each Address As Net.NetworkInformation.UnicastIPAddressInformation In Nic.GetIPProperties().UnicastAddresses
+                    If Address.Address.AddressFamily = Net.Sockets.AddressFamily.InterNetwork Then Addresses.Add(Address.Address.ToString)
+                Next
+            End If
+        Next
+        Return Addresses
     End Function
 
 #End Region

@@ -751,25 +751,129 @@ Partial Public Class uiMain
 
 #Region "CPU and network load, working set"
 
+    ''' <summary>The load graphs of the processors, in the order of m_Counters.m_PerfCPU.</summary>
+    Private m_CPUMatrix() As cMatrix
+    ''' <summary>The total CPU load and the available memory, in the main tool strip.</summary>
+    Private tsl_CPULoad As New ToolStripLabel With {.Name = "tsl_CPULoad", .Alignment = ToolStripItemAlignment.Right}
+
+    Private Declare Function SetWorkingSetSize Lib "kernel32" Alias "SetProcessWorkingSetSize" (ByVal hProcess As IntPtr, ByVal dwMinimumWorkingSetSize As IntPtr, ByVal dwMaximumWorkingSetSize As IntPtr) As Boolean
+
+    ''' <summary>
+    ''' Puts one load graph per processor on Pan_Processors, in a grid, and tsl_CPULoad into the
+    ''' main tool strip.
+    ''' </summary>
     Private Sub AddMatrix(ByVal CPUCount As Integer)
+        Dim Grid As New TableLayoutPanel
+        Grid.Dock = DockStyle.Fill
+        Grid.ColumnCount = CInt(Math.Ceiling(Math.Sqrt(CPUCount)))
+        Grid.RowCount = CInt(Math.Ceiling(CPUCount / Grid.ColumnCount))
+        For i As Integer = 1 To Grid.ColumnCount
+            Grid.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100 / Grid.ColumnCount))
+        Next
+        For i As Integer = 1 To Grid.RowCount
+            Grid.RowStyles.Add(New RowStyle(SizeType.Percent, 100 / Grid.RowCount))
+        Next
+        ReDim m_CPUMatrix(CPUCount - 1)
+        For i As Integer = 0 To CPUCount - 1
+            m_CPUMatrix(i) = New cMatrix
+            m_CPUMatrix(i).Dock = DockStyle.Fill
+            m_CPUMatrix(i).MatrixName = "CPU " & (i + 1)
+            m_CPUMatrix(i).RefreshingTime = cMatrix.Refreshing.Normal
+            Grid.Controls.Add(m_CPUMatrix(i))
+        Next
+        Pan_Processors.Controls.Add(Grid)
+        head_MainMenu.Items.Add(tsl_CPULoad)
     End Sub
 
+    ''' <summary>
+    ''' Each tick of m_TimerCPU: each processor's load into its graph, the total load and the
+    ''' available memory into tsl_CPULoad.
+    ''' </summary>
     Private Sub UpdateProgress()
+        For i As Integer = 0 To m_CPUMatrix.Length - 1
+            m_CPUMatrix(i).Value = CInt(m_Counters.m_PerfCPU(i).NextValue)
+        Next
+        tsl_CPULoad.Text = String.Format(m_Translate.Read_ResX("CPULoad"), CInt(m_Counters.m_PerfCPUTotal.NextValue), CInt(cCounters.m_PerfMemory.NextValue))
     End Sub
 
+    ''' <summary>Lists the network interfaces in cbo_GetNics, the first one selected, and starts m_NetThread.</summary>
     Private Sub UpdateNetworkInformation()
+        cbo_GetNics.DisplayMember = "Description"
+        cbo_GetNics.Items.Clear()
+        cbo_GetNics.Items.AddRange(NetworkInterface.GetAllNetworkInterfaces())
+        If cbo_GetNics.Items.Count > 0 Then cbo_GetNics.SelectedIndex = 0
+        m_NetMatrix2.Maximum = My.Settings.MaxDownSpeed
+        m_NetMatrix3.Maximum = My.Settings.MaxDownSpeed
+        If m_NetThread Is Nothing Then
+            m_NetThread = New Thread(AddressOf ReadNetworkLoad)
+            m_NetThread.IsBackground = True
+            m_NetThread.Start()
+        End If
     End Sub
 
+    ''' <summary>
+    ''' m_NetThread: every second the kBit/s received and sent by the interface of cbo_GetNics into
+    ''' m_NetMatrix2 and m_NetMatrix3, then pan_Network paints its counters anew.
+    ''' </summary>
+    Private Sub ReadNetworkLoad()
+        Dim LastNic As NetworkInterface = Nothing
+        Dim LastReceived, LastSent As Long
+        Do Until IsDisposed
+            Dim Nic As NetworkInterface = cbo_GetNics.SelectedItem
+            If Nic IsNot Nothing Then
+                Dim Statistics As IPv4InterfaceStatistics = Nic.GetIPv4Statistics()
+                ' After another interface is chosen, its first reading has nothing to compare with.
+                If Nic Is LastNic Then
+                    m_NetMatrix2.Value = CInt((Statistics.BytesReceived - LastReceived) * 8 \ 1000)
+                    m_NetMatrix3.Value = CInt((Statistics.BytesSent - LastSent) * 8 \ 1000)
+                End If
+                LastNic = Nic
+                LastReceived = Statistics.BytesReceived
+                LastSent = Statistics.BytesSent
+            End If
+            pan_Network.Invalidate()
+            Thread.Sleep(1000)
+        Loop
+    End Sub
+
+    ''' <summary>Raised on a thread of NetworkChange: the list is filled anew on the form's thread.</summary>
     Private Sub networkChange_NetworkAddressChanged(ByVal sender As Object, ByVal e As EventArgs)
+        BeginInvoke(New MethodInvoker(AddressOf UpdateNetworkInformation))
     End Sub
 
+    ''' <summary>The counters of the interface of cbo_GetNics, under their lbl_*Header rows.</summary>
     Private Sub pan_Network_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles pan_Network.Paint
+        Dim Nic As NetworkInterface = cbo_GetNics.SelectedItem
+        If Nic Is Nothing Then Exit Sub
+        Dim Statistics As IPv4InterfaceStatistics = Nic.GetIPv4Statistics()
+        lbl_BytesReceived.Text = (Statistics.BytesReceived \ 1024).ToString("N0")
+        lbl_BytesSent.Text = (Statistics.BytesSent \ 1024).ToString("N0")
+        lbl_UnicastPacketsReceived.Text = Statistics.UnicastPacketsReceived.ToString("N0")
+        lbl_UnicastPacketsSent.Text = Statistics.UnicastPacketsSent.ToString("N0")
+        lbl_NonUnicastPacketsReceived.Text = Statistics.NonUnicastPacketsReceived.ToString("N0")
+        lbl_NonUnicastPacketsSent.Text = Statistics.NonUnicastPacketsSent.ToString("N0")
+        lbl_IncomingPacketsDiscarded.Text = Statistics.IncomingPacketsDiscarded.ToString("N0")
+        lbl_IncomingPacketsWithErrors.Text = Statistics.IncomingPacketsWithErrors.ToString("N0")
+        lbl_OutgoingPacketsWithErrors.Text = Statistics.OutgoingPacketsWithErrors.ToString("N0")
     End Sub
 
+    ''' <summary>
+    ''' m_WorkingSizeThread: every 30 seconds gives the memory the program does not use back to the
+    ''' system. Ends with the form.
+    ''' </summary>
     Private Sub SetProcessWorkingSetSize()
+        ' So that a main form disposed without closing does not keep the program running.
+        Thread.CurrentThread.IsBackground = True
+        Do
+            Thread.Sleep(30000)
+            If IsDisposed Then Exit Do
+            SetWorkingSetSize(Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
+        Loop
     End Sub
 
+    ''' <summary>The text of the "Testtext:" box becomes the preview text of CBackgroundShow1.</summary>
     Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox1.Leave
+        CBackgroundShow1.SetText = TextBox1.Text
     End Sub
 
 #End Region
