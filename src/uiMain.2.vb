@@ -616,8 +616,6 @@ Partial Public Class uiMain
                 cmd_EndWatch.Enabled = False
                 cmd_ExportTreeXML.Visible = False
                 cmd_ImportXMLTree.Visible = False
-                cmb_Hours1.Enabled = False
-                cmb_Min1.Enabled = False
                 cmb_Hours2.Enabled = False
                 cmb_Min2.Enabled = False
             Case EnabledType.ReportRunning, EnabledType.ReportReady
