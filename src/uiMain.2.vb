@@ -866,16 +866,83 @@ Partial Public Class uiMain
 
 #Region "Shutdown"
 
+    Private Const TOKEN_ADJUST_PRIVILEGES As Integer = &H20
+    Private Const TOKEN_QUERY As Integer = &H8
+    Private Const SE_PRIVILEGE_ENABLED As Integer = &H2
+
+    Private Declare Function OpenProcessToken Lib "advapi32.dll" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Integer
+    Private Declare Function LookupPrivilegeValue Lib "advapi32.dll" Alias "LookupPrivilegeValueA" (ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As LUID) As Integer
+    Private Declare Function AdjustTokenPrivileges Lib "advapi32.dll" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Integer, ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByVal ReturnLength As IntPtr) As Integer
+    Private Declare Function ExitWindowsEx Lib "user32.dll" (ByVal uFlags As Integer, ByVal dwReserved As Integer) As Integer
+    Private Declare Function SetSuspendState Lib "powrprof.dll" (ByVal Hibernate As Boolean, ByVal ForceCritical As Boolean, ByVal DisableWakeEvent As Boolean) As Integer
+
+    ''' <summary>When the running countdown is due; set when chk_Countdown is checked.</summary>
+    Private m_ShutdownTime As Date
+
+    ''' <summary>Starts the countdown (the due time counted from now) or stops it.</summary>
     Private Sub chk_Countdown_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_Countdown.CheckedChanged
+        If chk_Countdown.Checked Then m_ShutdownTime = GetShutdownTime(Now)
+        m_TimerShutdown.Enabled = chk_Countdown.Checked
     End Sub
 
     Private Sub chk_DoActionAt_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DoActionAt.CheckedChanged
+        cmb_Hours1.Enabled = chk_DoActionAt.Checked
+        cmb_Min1.Enabled = chk_DoActionAt.Checked
     End Sub
 
     Private Sub chk_DoActionIn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_DoActionIn.CheckedChanged
+        cmb_Hours2.Enabled = chk_DoActionIn.Checked
+        cmb_Min2.Enabled = chk_DoActionIn.Checked
     End Sub
 
+    ''' <summary>Shows the action, the due time and the time left; when due, stops the countdown and runs the action.</summary>
     Private Sub m_TimerShutdown_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_TimerShutdown.Tick
+        Dim TimeLeft As TimeSpan = m_ShutdownTime - Now
+        If TimeLeft < TimeSpan.Zero Then TimeLeft = TimeSpan.Zero
+        lbl_ShutdownType.Text = cmb_Select.Text
+        lbl_Time.Text = m_ShutdownTime.ToString
+        lbl_TimeTo.Text = TimeLeft.ToString("hh\:mm\:ss")
+        If TimeLeft > TimeSpan.Zero Then Exit Sub
+        chk_Countdown.Checked = False
+        Try
+            DoShutdownAction(GetShutdownAction())
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    ''' <summary>With chk_DoActionAt the time of day cmb_Hours1:cmb_Min1 (tomorrow when already past at Start),
+    ''' with chk_DoActionIn Start plus cmb_Hours2 hours and cmb_Min2 minutes.</summary>
+    Private Function GetShutdownTime(ByVal Start As Date) As Date
+        If chk_DoActionIn.Checked Then Return Start.AddHours(cmb_Hours2.Value).AddMinutes(cmb_Min2.Value)
+        Dim Due As Date = Start.Date.AddHours(cmb_Hours1.Value).AddMinutes(cmb_Min1.Value)
+        If Due < Start Then Due = Due.AddDays(1)
+        Return Due
+    End Function
+
+    ''' <summary>The action chosen in cmb_Select, whose items are in the order of RestartOptions.</summary>
+    Private Function GetShutdownAction() As RestartOptions
+        Return New RestartOptions() {RestartOptions.LogOff, RestartOptions.PowerOff, RestartOptions.Reboot, _
+            RestartOptions.ShutDown, RestartOptions.Suspend, RestartOptions.Hibernate}(cmb_Select.SelectedIndex)
+    End Function
+
+    ''' <summary>Suspend and Hibernate through SetSuspendState; the others through ExitWindowsEx
+    ''' after enabling SeShutdownPrivilege (PrivilegeException when that fails).</summary>
+    Private Sub DoShutdownAction(ByVal Action As RestartOptions)
+        If Action = RestartOptions.Suspend OrElse Action = RestartOptions.Hibernate Then
+            If SetSuspendState(Action = RestartOptions.Hibernate, False, False) = 0 Then Throw New System.ComponentModel.Win32Exception()
+            Exit Sub
+        End If
+        Dim Token As IntPtr
+        Dim Privileges As TOKEN_PRIVILEGES
+        Privileges.PrivilegeCount = 1
+        Privileges.Privileges.Attributes = SE_PRIVILEGE_ENABLED
+        If OpenProcessToken(Process.GetCurrentProcess().Handle, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, Token) = 0 _
+        OrElse LookupPrivilegeValue("", "SeShutdownPrivilege", Privileges.Privileges.pLuid) = 0 _
+        OrElse AdjustTokenPrivileges(Token, 0, Privileges, 0, IntPtr.Zero, IntPtr.Zero) = 0 Then
+            Throw New PrivilegeException(m_Translate.Read_ResX("ErrShutdownPrivilege"))
+        End If
+        If ExitWindowsEx(Action, 0) = 0 Then Throw New System.ComponentModel.Win32Exception()
     End Sub
 
 #End Region
