@@ -5,13 +5,6 @@ Public Class ShutdownTests
     Private Declare Function dup2 Lib "libc" (ByVal oldfd As Integer, ByVal newfd As Integer) As Integer
     Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
 
-    ''' <summary>The build puts the stand-in libggh_winapi.so only beside the program in src/bin; the tests' copy of the program needs it too.</summary>
-    Shared Sub New()
-        Dim Library As String = Path.Combine(Application.StartupPath, "libggh_winapi.so")
-        Dim Built As String = Path.Combine(Application.StartupPath, "..", "..", "..", "src", "bin", Path.GetFileName(Application.StartupPath), "libggh_winapi.so")
-        If Not File.Exists(Library) Then File.Copy(Built, Library)
-    End Sub
-
     ''' <summary>Runs Body with this process's standard error (fd 2) going to a file; returns what was written.</summary>
     Private Function CaptureStdErr(ByVal Body As Action) As String
         Dim FileName As String = Path.GetTempFileName()
