@@ -615,6 +615,7 @@ Public Class cUpdateHelper
             ''' Serverversion lesen
             ''' ##################################
             lServerVersion = CInt(myReader.ReadLine())
+            myResponse.Close()
 
             lSplit = m_Version.Split(CChar("."))
             ' 1.0.27.08

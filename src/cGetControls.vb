@@ -40,9 +40,9 @@ Public Class cGetControls
         If Not Container.HasChildren Then Exit Sub
         For Each c In Container.Controls
 
-            ' This runs in every mode and reads from the file. The stored value is a "|"-separated
+            ' This reads from the file (ReadFormForm has no reader). The stored value is a "|"-separated
             ' list, so "A|B|C" becomes three items.
-            If c.Name = "cmb_Select" Then
+            If c.Name = "cmb_Select" And m_Mode <> FormMode.ReadFormForm Then
                 c.Items.Clear()
                 c.Items.AddRange(CStr(Read_ResX(c.Name & ".Items")).Split("|"))
             End If
@@ -109,7 +109,7 @@ Public Class cGetControls
                     For Each item As ToolStripItem In c.ContextMenustrip.Items
                         Select Case m_Mode
                             Case FormMode.ReadFormForm
-                                m_ResXWriter.AddResource(item.Tag, item.Text)
+                                m_ResXWriter.AddResource(item.Name, item.Text)
                             Case FormMode.WriteToForm
                                 item.Text = Read_ResX(item.Name)
                         End Select
