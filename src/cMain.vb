@@ -115,8 +115,42 @@ Public Class cMain
 
 #Region "Update"
 
+    ''' <summary>
+    ''' Asks the update server (My.Settings.UpdateURL) and tells the user the answer. On a newer
+    ''' version and the user's yes, writes Path.xml for the updater, starts it and ends the program.
+    ''' </summary>
     Public Shared Sub CheckForUpdate()
+        Try
+            If IsUpdateAvailable(My.Settings.UpdateURL) Then
+                If MsgBox(m_Translate.Read_ResX("MsgUpdateAvailable"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+                    Dim UpdateHelper As New cUpdateHelper(My.Settings.UpdateURL)
+                    UpdateHelper.CreateXMLPath(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware"), Application.StartupPath)
+                    Shell("Updater.exe", AppWinStyle.NormalFocus)
+                    Application.Exit()
+                End If
+            Else
+                MsgBox(m_Translate.Read_ResX("MsgNoUpdate"), MsgBoxStyle.Information)
+            End If
+        Catch ex As Exception
+            MsgBox(m_Translate.Read_ResX("MsgUpdateError") & vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
+
+    ''' <summary>
+    ''' True when the number the server at URL names is higher than this version's; throws when
+    ''' the server can't be reached. The proxy comes from the proxy settings.
+    ''' </summary>
+    Public Shared Function IsUpdateAvailable(ByVal URL As String) As Boolean
+        Dim Proxy As New Hashtable
+        Proxy("UseProxy") = My.Settings.UseProxy
+        Proxy("Proxyserver") = My.Settings.ProxyServer
+        Proxy("ProxyPort") = My.Settings.ProxyPort
+        Proxy("UseProxyAuth") = My.Settings.ProxyAuth
+        Proxy("ProxyUserName") = My.Settings.ProxyUser
+        Proxy("ProxyUserPass") = My.Settings.ProxyPass
+        Dim UpdateHelper As New cUpdateHelper(URL)
+        Return UpdateHelper.CheckForUpdate(My.Application.Info.Version.ToString, Proxy)
+    End Function
 
 #End Region
 

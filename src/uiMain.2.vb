@@ -447,6 +447,7 @@ Partial Public Class uiMain
         ' Each press toggles the admin menu and the XML tree buttons.
         If e.KeyCode = Keys.Scroll Then
             If m_AdminMenuVisible = False Then
+                head_Admin.Items.Remove(mnu_Admin) ' Mono's AddRange leaves the item in its former strip, hidden.
                 head_MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {mnu_Admin})
                 cmd_ExportTreeXML.Visible = True
                 cmd_ImportXMLTree.Visible = True
@@ -813,56 +814,136 @@ Partial Public Class uiMain
 
 #Region "Options, help and admin menu"
 
+    ''' <summary>Opens the Control Panel applet that the clicked button's name says.</summary>
     Private Sub OpenWindowsDialog(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Applet As String = ""
+        Select Case sender.Name
+            Case "cmd_Accessibility" : Applet = "/name Microsoft.EaseOfAccessCenter"
+            Case "cmd_Network" : Applet = "ncpa.cpl"
+            Case "cmd_Display" : Applet = "desk.cpl"
+            Case "cmd_Phone" : Applet = "telephon.cpl"
+            Case "cmd_Mouse" : Applet = "main.cpl"
+            Case "cmd_Software" : Applet = "appwiz.cpl"
+            Case "cmd_Sound" : Applet = "mmsys.cpl"
+            Case "cmd_Users" : Applet = "/name Microsoft.UserAccounts"
+            Case "cmd_System" : Applet = "sysdm.cpl"
+            Case "cmd_Power" : Applet = "powercfg.cpl"
+            Case "cmd_Game" : Applet = "joy.cpl"
+            Case "cmd_Region" : Applet = "intl.cpl"
+            Case "lbl_MainInternetConnection" : Applet = "inetcpl.cpl"
+        End Select
+        Process.Start("control.exe", Applet)
     End Sub
 
     Private Sub chk_UseProxy_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_UseProxy.CheckedChanged
+        My.Settings.UseProxy = chk_UseProxy.Checked
     End Sub
 
     Private Sub chk_Categories_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_Categories.CheckedChanged
+        My.Settings.CreateCategorieReport = chk_Categories.Checked
     End Sub
 
+    ''' <summary>Stores the days for the event log filter; an empty box stores 0.</summary>
     Private Sub MaskedTextBox1_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles MaskedTextBox1.LostFocus
+        My.Settings.EventLogFilterDays = CInt(Val(MaskedTextBox1.Text))
     End Sub
 
+    ''' <summary>Asks for the proxy data of the update check; a user name turns the proxy login on.</summary>
     Private Sub lbl_MainProxy_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_MainProxy.LinkClicked
+        My.Settings.ProxyServer = InputBox(m_Translate.Read_ResX("InpProxyServer"), "GoGetHardware", My.Settings.ProxyServer)
+        My.Settings.ProxyPort = InputBox(m_Translate.Read_ResX("InpProxyPort"), "GoGetHardware", My.Settings.ProxyPort)
+        My.Settings.ProxyUser = InputBox(m_Translate.Read_ResX("InpProxyUser"), "GoGetHardware", My.Settings.ProxyUser)
+        My.Settings.ProxyPass = InputBox(m_Translate.Read_ResX("InpProxyPass"), "GoGetHardware", My.Settings.ProxyPass)
+        My.Settings.ProxyAuth = My.Settings.ProxyUser <> ""
     End Sub
 
     Private Sub lbl_MainInternetConnection_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_MainInternetConnection.LinkClicked
+        OpenWindowsDialog(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' Sends UnexpectedError.txt over SMTP with the stored (encoded) settings as they stand, or
+    ''' opens the mail client; a missing file or mail client gives a message.
+    ''' </summary>
     Private Sub lbl_SendReport_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_SendReport.LinkClicked
+        Dim Mail As New cSendMail(m_Translate)
+        Try
+            If My.Settings.SMTPMail Then
+                Mail.SendMail(My.Settings.Server, 25, Net.Mail.SmtpDeliveryMethod.Network, My.Settings.FromAddress, My.Settings.ToAddress, _
+                              "GGH Debug Infos", "", My.Settings.User, My.Settings.UserPass)
+            Else
+                Mail.CreateDebugMail()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub lbl_Click_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_Click.LinkClicked
+        Process.Start("explorer.exe", Chr(34) & IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware") & Chr(34))
     End Sub
 
     Private Sub lbl_ClickInstall_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_ClickInstall.LinkClicked
+        Process.Start("explorer.exe", Chr(34) & Application.StartupPath & Chr(34))
     End Sub
 
     Private Sub mnu_About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_About.Click
+        Dim About As New uiAbout()
+        About.ShowDialog(Me)
+        About.Dispose()
     End Sub
 
+    ''' <summary>Opens the help file beside the program with the help viewer.</summary>
     Private Sub mnu_Help_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Help.Click
+        Process.Start("hh.exe", Chr(34) & IO.Path.Combine(Application.StartupPath, My.Settings.HelpFile) & Chr(34))
     End Sub
 
     Private Sub mnu_Close_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Close.Click
+        Me.Close()
     End Sub
 
     Private Sub mnu_UpdateManual_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_UpdateManual.Click
+        cMain.CheckForUpdate()
     End Sub
 
+    ''' <summary>Writes a new language file from the main form to ressourcen\ under the name the user picks.</summary>
     Private Sub mnu_CreateNewRessourceFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_CreateNewRessourceFile.Click
+        Dim Dialog As New SaveFileDialog()
+        Dialog.InitialDirectory = IO.Path.Combine(Application.StartupPath, "ressourcen")
+        Dialog.Filter = "ResX (*.resx)|*.resx"
+        If Dialog.ShowDialog(Me) = DialogResult.OK Then CreateRessourceFile(IO.Path.GetFileName(Dialog.FileName))
+        Dialog.Dispose()
     End Sub
 
+    ''' <summary>cGetControls writes only to ressourcen\, so FileName is a bare file name.</summary>
+    Private Sub CreateRessourceFile(ByVal FileName As String)
+        Dim Writer As New cGetControls(Me, FileName, cGetControls.FormMode.ReadFormForm, Nothing)
+        Writer.Translate(Me, FileName, cGetControls.FormMode.ReadFormForm)
+        Writer.m_ResXWriter.Generate()
+        Writer.m_ResXWriter.Close()
+    End Sub
+
+    ''' <summary>Saves Trv_Main to Tree.xml in the program's folder of LocalAppData.</summary>
     Private Sub cmd_ExportTreeXML_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_ExportTreeXML.Click
+        Dim XMLTree As New cXMLTree()
+        XMLTree.TreeViewToXml(Trv_Main, cMain.GetLocalApplicationFolder() & "Tree.xml")
     End Sub
 
     Private Sub cmd_ImportXMLTree_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_ImportXMLTree.Click
+        Dim XMLTree As New cXMLTree()
+        XMLTree.XmlToTreeView(cMain.GetLocalApplicationFolder() & "Tree.xml", Trv_Main)
     End Sub
 
     Private Sub mnu_Serial_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_Serial.Click
+        MsgBox(GetProductId(), MsgBoxStyle.Information, mnu_Serial.Text)
     End Sub
+
+    ''' <summary>The Windows product ID, or the message that there is none.</summary>
+    Private Function GetProductId() As String
+        Dim ProductId As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "ProductId", Nothing)
+        If ProductId Is Nothing Then Return m_Translate.Read_ResX("MsgNoProductId")
+        Return ProductId.ToString
+    End Function
 
 #End Region
 
