@@ -20,6 +20,16 @@ Namespace My
             e.BringToForeground = True
         End Sub
 
+        ''' <summary>
+        ''' Mono saves a setting that was only read, never set, as an empty value, so each value is set
+        ''' again before the settings are saved on exit.
+        ''' </summary>
+        Private Sub MyApplication_Shutdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shutdown
+            For Each Value As System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+                Value.PropertyValue = Value.PropertyValue
+            Next
+        End Sub
+
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             ' Logged before the modal message, so the error is recorded even if the box is never
             ' closed.
