@@ -98,23 +98,12 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable, IDisposable
-
-        Private m_Items As List(Of ManagementObject)
+        Inherits ItemList(Of ManagementObject)
+        Implements IDisposable
 
         Friend Sub New(items As List(Of ManagementObject))
-            m_Items = items
+            MyBase.New(items)
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return m_Items.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Items.GetEnumerator()
-        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
@@ -155,11 +144,20 @@ Namespace System.Management
     End Class
 
     Public Class PropertyDataCollection
-        Implements IEnumerable
-
-        Private m_Items As List(Of PropertyData)
+        Inherits ItemList(Of PropertyData)
 
         Friend Sub New(items As List(Of PropertyData))
+            MyBase.New(items)
+        End Sub
+    End Class
+
+    ' The list behind both collections.
+    Public Class ItemList(Of T)
+        Implements IEnumerable
+
+        Private m_Items As List(Of T)
+
+        Friend Sub New(items As List(Of T))
             m_Items = items
         End Sub
 
