@@ -86,29 +86,133 @@ Public Class cMain
 
 #Region "Task manager"
 
+    ''' <summary>Replaces the rows of List with one row per running process: its name, then its id.</summary>
     Public Shared Sub FillTasks(ByVal List As ListView)
+        List.Items.Clear()
+        For Each Proc As Process In Process.GetProcesses()
+            Try
+                List.Items.Add(New ListViewItem(New String() {Proc.ProcessName, Proc.Id.ToString}))
+            Catch ex As InvalidOperationException
+                ' The process ended after the list was taken; it is left out.
+            End Try
+        Next
     End Sub
 
+    ''' <summary>Lists id, path, start time, memory, threads and priority of the processes of that name.</summary>
     Public Shared Sub FillTaskDetails(ByVal List As ListView, ByVal ProcessName As String)
+        List.Items.Clear()
+        For Each Proc As Process In Process.GetProcessesByName(ProcessName)
+            AddTaskDetail(List, "TaskId", Function() Proc.Id)
+            AddTaskDetail(List, "TaskPath", Function() Proc.MainModule.FileName)
+            AddTaskDetail(List, "TaskStartTime", Function() Proc.StartTime)
+            AddTaskDetail(List, "TaskMemory", Function() (Proc.WorkingSet64 \ 1024).ToString("N0") & " KB")
+            AddTaskDetail(List, "TaskThreads", Function() Proc.Threads.Count)
+            AddTaskDetail(List, "TaskPriority", Function() Proc.PriorityClass)
+        Next
+    End Sub
+
+    ''' <summary>A row of the details; a value the system refuses shows the refusal's message.</summary>
+    Private Shared Sub AddTaskDetail(ByVal List As ListView, ByVal Key As String, ByVal Value As Func(Of Object))
+        Dim Text As String
+        Try
+            Text = Value().ToString
+        Catch ex As Exception
+            Text = ex.Message
+        End Try
+        List.Items.Add(New ListViewItem(New String() {m_Translate.Read_ResX(Key), Text}))
     End Sub
 
 #End Region
 
 #Region "Autostarts and drivers"
 
+    ''' <summary>
+    ''' The values of the Run, RunOnce, RunOnceEx and RunServices keys of HKLM, HKCU and HKU\.DEFAULT.
+    ''' </summary>
     Public Shared Sub GetRegistryItems(ByVal List As ListView)
+        Dim Roots() As Microsoft.Win32.RegistryKey = {Microsoft.Win32.Registry.LocalMachine, Microsoft.Win32.Registry.CurrentUser, Microsoft.Win32.Registry.Users}
+        Dim Paths() As String = {My.Settings.RegistrySoftwareCurrentVersion, My.Settings.RegistrySoftwareCurrentVersion, My.Settings.RegistryDefaultCurrentVersion}
+        Dim Locations() As String = {My.Settings.RegistryLocationLocalMachine, My.Settings.RegistryLocationCurrentUser, My.Settings.RegistryLocationDefault}
+        For Index As Integer = 0 To Roots.Length - 1
+            For Each KeyName As String In New String() {My.Settings.RegistryRun, My.Settings.RegistryRunOnce, My.Settings.RegistryRunOnceEx, My.Settings.RegistryRunServices}
+                Using Key As Microsoft.Win32.RegistryKey = Roots(Index).OpenSubKey(Paths(Index) & KeyName)
+                    If Key IsNot Nothing Then
+                        For Each ValueName As String In Key.GetValueNames()
+                            AddAutostart(List, Locations(Index), KeyName, CStr(Key.GetValue(ValueName)), ValueName, Roots(Index).Name & "\" & Paths(Index) & KeyName)
+                        Next
+                    End If
+                End Using
+            Next
+        Next
     End Sub
 
+    ''' <summary>
+    ''' The files of the user's and the common startup folder, as the registry's Explorer\Shell Folders
+    ''' values "Startup" (HKCU) and "Common Startup" (HKLM) name them.
+    ''' </summary>
     Public Shared Sub GetStartup(ByVal List As ListView)
+        Dim ShellFolders As String = My.Settings.RegistrySoftwareCurrentVersion & "Explorer\Shell Folders"
+        Dim Roots() As String = {"HKEY_CURRENT_USER\", "HKEY_LOCAL_MACHINE\"}
+        Dim Types() As String = {"Startup", "Common Startup"}
+        Dim Locations() As String = {My.Settings.RegistryLocationCurrentUser, My.Settings.RegistryLocationLocalMachine}
+        For Index As Integer = 0 To Roots.Length - 1
+            Dim Folder As String = CStr(Microsoft.Win32.Registry.GetValue(Roots(Index) & ShellFolders, Types(Index), ""))
+            If Directory.Exists(Folder) Then
+                For Each FileName As String In Directory.GetFiles(Folder)
+                    AddAutostart(List, Locations(Index), Types(Index), FileName, Path.GetFileName(FileName), FileName)
+                Next
+            End If
+        Next
     End Sub
 
+    ''' <summary>The load= and run= lines of win.ini and the shell= line of system.ini in the Windows folder.</summary>
     Public Shared Sub GetSysFile(ByVal List As ListView)
+        Dim WindowsFolder As String = Environment.GetEnvironmentVariable("windir")
+        If WindowsFolder Is Nothing Then Exit Sub
+        For Each IniFile As String() In New String()() {New String() {"win.ini", "load", "run"}, New String() {"system.ini", "shell"}}
+            Dim FileName As String = Path.Combine(WindowsFolder, IniFile(0))
+            If File.Exists(FileName) Then
+                For Each Line As String In File.ReadAllLines(FileName)
+                    Dim Parts() As String = Line.Split(New Char() {"="c}, 2)
+                    If Parts.Length = 2 AndAlso Array.IndexOf(IniFile, Parts(0).Trim.ToLower, 1) > 0 Then
+                        AddAutostart(List, WindowsFolder, IniFile(0), Parts(1).Trim, Parts(0).Trim, FileName)
+                    End If
+                Next
+            End If
+        Next
     End Sub
 
+    ''' <summary>The services that start automatically (WMI Win32_Service, StartMode Auto).</summary>
     Public Shared Sub GetServices(ByVal List As ListView)
+        Using Searcher As New System.Management.ManagementObjectSearcher("SELECT Name, DisplayName, PathName FROM Win32_Service WHERE StartMode = 'Auto'")
+            For Each Service As System.Management.ManagementObject In Searcher.Get()
+                AddAutostart(List, My.Settings.RegistryLocationLocalMachine, m_Translate.Read_ResX("hdr_Win32_Service"), CStr(Service("PathName")), _
+                             CStr(Service("DisplayName")), "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & CStr(Service("Name")))
+            Next
+        End Using
     End Sub
 
+    ''' <summary>The running drivers (WMI Win32_SystemDriver, State Running) go into LoadedList, the others into NotLoadedList.</summary>
     Public Shared Sub GetLoadedDrivers(ByVal LoadedList As ListView, ByVal NotLoadedList As ListView)
+        Using Searcher As New System.Management.ManagementObjectSearcher("SELECT Name, State FROM Win32_SystemDriver")
+            For Each Driver As System.Management.ManagementObject In Searcher.Get()
+                If CStr(Driver("State")) = "Running" Then
+                    LoadedList.Items.Add(CStr(Driver("Name")))
+                Else
+                    NotLoadedList.Items.Add(CStr(Driver("Name")))
+                End If
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A row of the autostarts: location, type, value (the command) and object (its name). The Tag
+    ''' holds where the entry lives, a registry key or a file, for mnu_AutostartsGoto.
+    ''' </summary>
+    Private Shared Sub AddAutostart(ByVal List As ListView, ByVal Location As String, ByVal Type As String, ByVal Value As String, ByVal Name As String, ByVal Target As String)
+        Dim Item As New ListViewItem(New String() {Location, Type, Value, Name})
+        Item.Tag = Target
+        List.Items.Add(Item)
     End Sub
 
 #End Region

@@ -735,16 +735,41 @@ Partial Public Class uiMain
 
 #Region "Autostarts, tasks and drivers"
 
+    ''' <summary>
+    ''' Opens the selected autostart where it lives: a registry key in regedit.exe (which opens at
+    ''' the key stored as its LastKey), a file's folder in explorer.exe.
+    ''' </summary>
     Private Sub mnu_AutostartsGoto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_AutostartsGoto.Click
+        If lvw_AutoStarts.SelectedItems.Count = 0 Then Exit Sub
+        Dim Target As String = CStr(lvw_AutoStarts.SelectedItems(0).Tag)
+        If Target.StartsWith("HKEY_") Then
+            Registry.SetValue("HKEY_CURRENT_USER\" & My.Settings.RegistrySoftwareCurrentVersion & "Applets\Regedit", "LastKey", "Computer\" & Target)
+            Process.Start("regedit.exe")
+        Else
+            Process.Start("explorer.exe", """" & Path.GetDirectoryName(Target) & """")
+        End If
     End Sub
 
+    ''' <summary>Fills txt_StartupCommands with the startup commands (WMI Win32_StartupCommand).</summary>
     Private Sub mnu_StartupStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_StartupStart.Click
+        Dim Text As New System.Text.StringBuilder
+        Using Searcher As New ManagementObjectSearcher("SELECT Name, Command, Location, User FROM Win32_StartupCommand")
+            For Each Command As ManagementObject In Searcher.Get()
+                For Each PropertyName As String In New String() {"Name", "Command", "Location", "User"}
+                    Text.AppendLine(m_Translate.Read_ResX("prop_" & PropertyName) & ": " & CStr(Command(PropertyName)))
+                Next
+                Text.AppendLine()
+            Next
+        End Using
+        txt_StartupCommands.Text = Text.ToString
     End Sub
 
     Private Sub mnu_RefreshTask_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_RefreshTask.Click
+        cMain.FillTasks(lvw_Tasks)
     End Sub
 
     Private Sub mnu_TaskManagerRefreshTasks_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_TaskManagerRefreshTasks.Click
+        cMain.FillTasks(lvw_Tasks)
     End Sub
 
 #End Region
