@@ -72,4 +72,12 @@ Public Class MainTests
         Assert.EndsWith("\", cMain.GetLocalApplicationFolder())
     End Sub
 
+    <Fact>
+    Public Sub SettingsOnlyReadKeepTheirValueWhenSavedOnExit()
+        Dim Settings = GoGetHardware.My.MySettings.Default
+        Assert.Equal("de-DE", Settings.Language)
+        CallPrivate(New GoGetHardware.My.MyApplication(), "MyApplication_Shutdown", Nothing, EventArgs.Empty)
+        Assert.Equal("de-DE", Settings.PropertyValues("Language").SerializedValue)
+    End Sub
+
 End Class
