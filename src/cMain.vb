@@ -228,7 +228,7 @@ Public Class cMain
             If IsUpdateAvailable(My.Settings.UpdateURL) Then
                 If MsgBox(m_Translate.Read_ResX("MsgUpdateAvailable"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                     Dim UpdateHelper As New cUpdateHelper(My.Settings.UpdateURL)
-                    UpdateHelper.CreateXMLPath(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware"), Application.StartupPath)
+                    UpdateHelper.CreateXMLPath(GetLocalApplicationFolder(), Application.StartupPath)
                     Shell("Updater.exe", AppWinStyle.NormalFocus)
                     Application.Exit()
                 End If
