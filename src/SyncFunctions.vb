@@ -25,9 +25,8 @@ Public Class cColumnSorter
     End Sub
 
     ''' <summary>
-    ''' The direction comes from the column number alone and Order is not read. Column 1 sorts
-    ''' ascending, column 2 descending, and every other column compares equal. Text is compared
-    ''' case-insensitively as strings, so "10" sorts before "9".
+    ''' Order gives the direction: ascending, descending, or with no order every pair compares equal.
+    ''' Text is compared case-insensitively as strings, so "10" sorts before "9".
     ''' </summary>
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
         Dim lResult As Integer
@@ -39,9 +38,9 @@ Public Class cColumnSorter
             lResult = m_CaseInsensitiveComparer.Compare(lListViewItemX.SubItems(m_ColumnToSort).Text, lListViewItemY.SubItems(m_ColumnToSort).Text)
             ' Berechnung des Ergebnis auf Grundlage des Vergleichs.
             ' Rückgabewerte ungleich Null führen zum Vertauschen.
-            If m_ColumnToSort = 1 Then
+            If m_OrderOfSort = SortOrder.Ascending Then
                 Return lResult
-            ElseIf m_ColumnToSort = 2 Then
+            ElseIf m_OrderOfSort = SortOrder.Descending Then
                 Return (-lResult)
             Else
                 Return 0

@@ -127,12 +127,14 @@ Public Class cMain
 #Region "Autostarts and drivers"
 
     ''' <summary>
-    ''' The values of the Run, RunOnce, RunOnceEx and RunServices keys of HKLM, HKCU and HKU\.DEFAULT.
+    ''' The values of the Run, RunOnce, RunOnceEx and RunServices keys of HKLM, HKCU and HKU\.DEFAULT,
+    ''' and the load and run values of their Windows NT\CurrentVersion\Windows keys.
     ''' </summary>
     Public Shared Sub GetRegistryItems(ByVal List As ListView)
         Dim Roots() As Microsoft.Win32.RegistryKey = {Microsoft.Win32.Registry.LocalMachine, Microsoft.Win32.Registry.CurrentUser, Microsoft.Win32.Registry.Users}
         Dim Paths() As String = {My.Settings.RegistrySoftwareCurrentVersion, My.Settings.RegistrySoftwareCurrentVersion, My.Settings.RegistryDefaultCurrentVersion}
         Dim Locations() As String = {My.Settings.RegistryLocationLocalMachine, My.Settings.RegistryLocationCurrentUser, My.Settings.RegistryLocationDefault}
+        Dim WindowsKeys() As String = {My.Settings.RegistrySoftwareWinNTCurrentVersionWindows, My.Settings.RegistrySoftwareWinNTCurrentVersionWindows, My.Settings.RegistryDefaultSoftwareWinNTCurrentVersionWindows}
         For Index As Integer = 0 To Roots.Length - 1
             For Each KeyName As String In New String() {My.Settings.RegistryRun, My.Settings.RegistryRunOnce, My.Settings.RegistryRunOnceEx, My.Settings.RegistryRunServices}
                 Using Key As Microsoft.Win32.RegistryKey = Roots(Index).OpenSubKey(Paths(Index) & KeyName)
@@ -143,6 +145,13 @@ Public Class cMain
                     End If
                 End Using
             Next
+            Using Key As Microsoft.Win32.RegistryKey = Roots(Index).OpenSubKey(WindowsKeys(Index))
+                For Each ValueName As String In New String() {"load", "run"}
+                    If Key IsNot Nothing AndAlso Key.GetValue(ValueName) IsNot Nothing Then
+                        AddAutostart(List, Locations(Index), ValueName, CStr(Key.GetValue(ValueName)), ValueName, Roots(Index).Name & "\" & WindowsKeys(Index))
+                    End If
+                Next
+            End Using
         Next
     End Sub
 

@@ -747,10 +747,16 @@ Partial Public Class uiMain
 
     ''' <summary>
     ''' The value as text, each code (or each element of an array) decoded through the cHashTables
-    ''' table of the property's name where there is one.
+    ''' table of the property's name where there is one; four properties have tables named otherwise.
     ''' </summary>
     Private Shared Function DecodeValue(ByVal PropertyName As String, ByVal Value As Object) As String
         If Value Is Nothing Then Return ""
+        Select Case PropertyName
+            Case "Availability" : PropertyName = "GraphicAvailable"
+            Case "VideoArchitecture" : PropertyName = "VideoArch"
+            Case "CurrentScanMode" : PropertyName = "ScanMode"
+            Case "DetectedErrorState" : PropertyName = "PrinterDetectedErrorState"
+        End Select
         Dim Field As Reflection.FieldInfo = GetType(cHashTables).GetField(PropertyName)
         Dim Table As Hashtable = If(Field Is Nothing, Nothing, TryCast(Field.GetValue(Nothing), Hashtable))
         Dim Items As IEnumerable = If(TypeOf Value Is Array, CType(Value, IEnumerable), New Object() {Value})

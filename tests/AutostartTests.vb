@@ -17,6 +17,8 @@ Public Class AutostartTests
         Dim OldStartup As Object = ShellFolders.GetValue("Startup")
         Dim OldWindir As String = Environment.GetEnvironmentVariable("windir")
         Key.CreateSubKey("Run").SetValue("GGHTest5", "ggh-key.exe /q")
+        Dim NTWindows As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows NT\CurrentVersion\Windows")
+        NTWindows.SetValue("load", "ggh-ntload.exe")
         ShellFolders.SetValue("Startup", Folder)
         Environment.SetEnvironmentVariable("windir", Folder)
         UseRepository("<instance class=""Win32_Service""><property name=""Name"">gghsvc</property><property name=""DisplayName"">GGH Service</property><property name=""PathName"">ggh-svc.exe</property><property name=""StartMode"">Auto</property></instance>" & _
@@ -30,9 +32,10 @@ Public Class AutostartTests
             Dim Listed As List(Of String) = Rows(Form.lvw_AutoStarts)
             For Each Row As String In {"Current User|Run|ggh-key.exe /q|GGHTest5", "Current User|Startup|" & Path.Combine(Folder, "ggh-start.sh") & "|ggh-start.sh", _
                                        Folder & "|win.ini|ggh-load.exe|load", Folder & "|win.ini|ggh-run.exe|run", Folder & "|system.ini|ggh-shell.exe|shell", _
-                                       "Local Machine|Dienst|ggh-svc.exe|GGH Service"}
+                                       "Local Machine|Dienst|ggh-svc.exe|GGH Service", "Current User|load|ggh-ntload.exe|load"}
                 Assert.Contains(Row, Listed)
             Next
+            Assert.Equal("HKEY_CURRENT_USER\Software\Microsoft\Windows NT\CurrentVersion\Windows", Form.lvw_AutoStarts.Items(Listed.IndexOf("Current User|load|ggh-ntload.exe|load")).Tag)
             Assert.DoesNotContain(Listed, Function(r) r.Contains("ggh-device") OrElse r.Contains("ggh-manual"))
 
             Form.lvw_AutoStarts.Items(Listed.IndexOf("Current User|Run|ggh-key.exe /q|GGHTest5")).Selected = True
@@ -42,6 +45,7 @@ Public Class AutostartTests
             Form.Dispose()
             Environment.SetEnvironmentVariable("windir", OldWindir)
             Key.OpenSubKey("Run", True).DeleteValue("GGHTest5")
+            NTWindows.DeleteValue("load")
             Key.CreateSubKey("Applets\Regedit").DeleteValue("LastKey", False)
             If OldStartup Is Nothing Then ShellFolders.DeleteValue("Startup") Else ShellFolders.SetValue("Startup", OldStartup)
             Directory.Delete(Folder, True)
@@ -72,6 +76,22 @@ Public Class AutostartTests
             Answer.Dispose()
             Form.Dispose()
             If Not Sleeper.HasExited Then Sleeper.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TaskHeaderClickSortsByTheColumnAndASecondClickReverses()
+        Dim Form As uiMain = NewMainForm()
+        Try
+            Form.cmd_Task.PerformClick()
+            Dim Names As List(Of String) = Form.lvw_Tasks.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(n) n, StringComparer.CurrentCultureIgnoreCase).ToList
+            CallPrivate(Form, "lvw_Tasks_ColumnClick", Form.lvw_Tasks, New ColumnClickEventArgs(0))
+            Assert.Equal(Names, Form.lvw_Tasks.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            CallPrivate(Form, "lvw_Tasks_ColumnClick", Form.lvw_Tasks, New ColumnClickEventArgs(0))
+            Names.Reverse()
+            Assert.Equal(Names, Form.lvw_Tasks.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        Finally
+            Form.Dispose()
         End Try
     End Sub
 

@@ -17,14 +17,16 @@ Public Class ReportTests
     Public Sub ReportShowsCheckedClassesDecodedAndTranslated()
         UseRepository("<instance class='Win32_Processor'><property name='Name'>CPU A</property><property name='ProcessorType'>3</property><property name='Family'>198</property></instance>" & _
                       "<instance class='Win32_Processor'><property name='Name'>CPU B</property></instance>" & _
-                      "<instance class='Win32_BIOS'><property name='BiosCharacteristics' array='true'><value>7</value><value>11</value></property></instance>")
+                      "<instance class='Win32_BIOS'><property name='BiosCharacteristics' array='true'><value>7</value><value>11</value></property></instance>" & _
+                      "<instance class='Win32_VideoController'><property name='Availability'>3</property></instance>")
         Dim Form As uiMain = NewMainForm()
         Try
             Node(Form, "nd_Processor").Checked = True
             Node(Form, "nd_Bios").Checked = True
+            Node(Form, "nd_Video").Checked = True
             Form.cmd_MakeReport.PerformClick()
             Assert.Equal({"02. Bios Infos", "BIOS 1", "BIOS-Eigenschaften|PCI wird unterstützt, BIOS ist aktualisierbar (Flash)", _
-                          "06. Prozessor Infos", "Prozessor 1", "Name|CPU A", "Prozessortyp|Zentraler Prozessor", "Prozessor 2", "Name|CPU B"}, Rows(Form))
+                          "03. Grafik Infos", "Grafikkarte 1", "Verfügbarkeit|In Betrieb / volle Leistung", "06. Prozessor Infos", "Prozessor 1", "Name|CPU A", "Prozessortyp|Zentraler Prozessor", "Prozessor 2", "Name|CPU B"}, Rows(Form))
             Assert.Equal("Header", Form.lvw_Report.Items(0).Tag)
             Assert.True(Form.cmd_MakeReport.Enabled)
             GoGetHardware.My.MySettings.Default.Expert = True
