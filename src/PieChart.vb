@@ -64,7 +64,7 @@ Public Class PieChart
             If vAngles(vCtr + 1) <> vAngles(vCtr) Then
                 Dim vAngle As Integer = vAngles(vCtr) + (vAngles(vCtr + 1) - vAngles(vCtr)) / 2
                 Dim vRadians As Double = vAngle / 57.29577951308232
-                Dim vSingleArraySlice As Short = vCounter Mod (m_Colors.Length - 1)
+                Dim vSingleArraySlice As Short = vCounter Mod m_Colors.Length
                 Dim vShade As Color = DarkShade(m_Colors(vSingleArraySlice))
                 ' Shifts each slice ten pixels outward along its middle angle, scaled to the
                 ' ellipse, which separates the wedges.
@@ -143,6 +143,9 @@ Public Class PieChart
         Next
 
         vGraphics.Dispose()
+        vGraphicsDark.Dispose()
+        vGraphicsLight.Dispose()
+        vGraphicsLabel.Dispose()
         RedrawChart(PicBox)
     End Sub
 
@@ -206,6 +209,8 @@ Public Class PieChart
             End If
         Next
         Gsection.Dispose()
+        vGraphics.Dispose()
+        bmpTemp.Dispose()
 
         ' Index into m_Names and m_Values, since angles k to k+1 belong to value k. Returns -1
         ' when the point is on no slice.
@@ -219,6 +224,7 @@ Public Class PieChart
         ' DrawChart must have run first, since the dark layer is drawn without a null check.
         Dim vGraphics As Graphics = PicBox.CreateGraphics
         Dim bmp As New Bitmap(PicBox.ClientSize.Width, PicBox.ClientSize.Height, vGraphics)
+        If PicBox.Image IsNot Nothing Then PicBox.Image.Dispose()
         PicBox.Image = bmp
         vGraphics.Dispose()
 
@@ -237,6 +243,7 @@ Public Class PieChart
         vGraphics.DrawImage(m_BitmapLabel, 0, 0)
         vGraphics.Dispose()
         PicBox.Image = vTempImage
+        bmp.Dispose()
 
     End Sub
     ''' <summary>
@@ -253,7 +260,8 @@ Public Class PieChart
         Next
         Dim vTotalAngle As Short
         For Each vValue In ValueList
-            vTotalAngle += Convert.ToInt64(vValue.ToString) / vTotal * 360
+            ' All values zero give no slices, as a zero total would divide to NaN.
+            If vTotal > 0 Then vTotalAngle += Convert.ToInt64(vValue.ToString) / vTotal * 360
             vSlices.Add(vTotalAngle)
         Next
         Return vSlices.ToArray

@@ -119,9 +119,9 @@ Public Class cPrinting
         Dim lColIdx As Integer
         Dim lItemSize As SizeF
 
-        '' Breite und Höhe des Papiers ermitteln.
-        lPageWidth = m_PrintingDocument.DefaultPageSettings.PaperSize.Width
-        lPageHeight = m_PrintingDocument.DefaultPageSettings.PaperSize.Height
+        '' Breite und Höhe des Papiers ermitteln; Bounds tauscht sie im Querformat.
+        lPageWidth = m_PrintingDocument.DefaultPageSettings.Bounds.Width
+        lPageHeight = m_PrintingDocument.DefaultPageSettings.Bounds.Height
         ' Die für den Druck verfügbare Breite ermitteln.
         lPrintAreaWidth = lPageWidth - (m_PrintingDocument.DefaultPageSettings.Margins.Left + m_PrintingDocument.DefaultPageSettings.Margins.Right)
 
@@ -307,7 +307,7 @@ Public Class cSendMail
         End If
         Dim sLink As New Text.StringBuilder
         sLink.Append("mailto:" & My.Settings.ApplicationDeveloperMainEmail)
-        sLink.Append("&subject=GGH Debug Infos")
+        sLink.Append("?subject=GGH%20Debug%20Infos")
 
         If _Datei.Exists Then
             sLink.Append("&attach=""" & """" & _Datei.FullName & """" & """")
@@ -372,8 +372,7 @@ Public Class cSendMail
         ' mail is built.
         attachmentPath = _Datei.FullName
 
-        ' Every exception from here on is swallowed, so the caller gets no sign that sending
-        ' failed. Only the missing report file is reported, by the exception above.
+        ' A failure from here on is kept in strError and thrown at the end.
         Try
             Dim retMsg As New MailMessage
             ''' Den Absender an das MEssage übergeben
@@ -458,13 +457,17 @@ Public Class cSendMail
                             strError = ""
                             Exit For
                         Catch ex As Exception
+                            strError = ex.Message
                         End Try
                     Next
                 End If
             End If
+            retMsg.Dispose()
         Catch ex As Exception
             ''' Es ist ein Fehler aufgetreten
+            strError = ex.Message
         End Try
+        If strError.Length > 0 Then Throw New Exception(strError)
     End Sub
     ''' <summary>
     ''' Ermittels des ServerNamen.
@@ -505,11 +508,11 @@ Public Class cSendMail
             Dim strLink As New StringBuilder
             With strLink
                 .Append("mailto:" & toAddress)
+                .Append("?subject=" & Uri.EscapeDataString(subject))
                 If ccAddress.Length > 0 Then .Append("&cc=" & ccAddress)
                 If bcAddress.Length > 0 Then .Append("&bcc=" & bcAddress)
-                .Append("&subject=" & subject)
 
-                .Append("&body=" & body)
+                .Append("&body=" & Uri.EscapeDataString(body))
                 If attachmentPath.Length > 0 Then .Append("&Attach=""" & attachmentPath & """")
             End With
             Return ExecuteFile(strLink.ToString)
@@ -617,8 +620,8 @@ Public Class cUpdateHelper
             myResponse.Close()
 
             lSplit = m_Version.Split(CChar("."))
-            ' 1.0.27.08
-            If CInt(lSplit(2) & lSplit(3)) < lServerVersion Then
+            ' 1.0.27.08 gives 2708; Version.ToString drops the revision's leading zero, so it is padded back.
+            If CInt(lSplit(2) & lSplit(3).PadLeft(2, "0"c)) < lServerVersion Then
                 ''' Updateinformation vorhanden
                 Return True
             Else
@@ -707,6 +710,7 @@ Public Class cUpdateHelper
             End With
             Return lPath
         Catch ex As Exception
+            me_reader.Close()
             Return Nothing
         End Try
     End Function

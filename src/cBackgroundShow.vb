@@ -46,7 +46,7 @@ Public Class cBackgroundShow
     End Get
     Set(ByVal Value As Font)
       m_Font = Value
-      Me.Invalidate()
+      Me.Invalidate(True)
     End Set
   End Property
 
@@ -57,7 +57,7 @@ Public Class cBackgroundShow
     End Get
     Set(ByVal Value As Color)
       m_Color = Value
-      Me.Invalidate()
+      Me.Invalidate(True)
     End Set
   End Property
 

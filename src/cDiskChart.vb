@@ -484,8 +484,10 @@ Public Class cDiskChart
         ' Jump to the current treeview node.
         'If no selection is made set the selected node to the root
         If Me.tvDirectory.SelectedNode Is Nothing Then
-            ' With nothing selected, start from the first top-level node.
+            ' With nothing selected, start from the first top-level node. The drive's pie always
+            ' starts with its [Files] slice, so without a [Files] node slice n is top-level node n - 1.
             nNode = Me.tvDirectory.Nodes.Item(0)
+            If nNode.Text.IndexOf(" [Files]") = -1 Then Return Me.tvDirectory.Nodes.Item(SliceNumber - 1)
         Else
             nNode = Me.tvDirectory.SelectedNode
         End If
@@ -530,15 +532,18 @@ Public Class cDiskChart
         'now xml node and pie selected node are the same
         Me.m_PieSelectedNode = Nothing
         'Now we do the actual job...
-        Me.RefreshTreeData()
-        'now the job is done
-
-        ' Waits until the dialog shows; closing it on its own thread ends its modal loop.
-        While m_ProgressForm Is Nothing OrElse Not m_ProgressForm.Visible
-            Threading.Thread.Sleep(10)
-        End While
-        m_ProgressForm.Invoke(New MethodInvoker(AddressOf m_ProgressForm.Close))
-        My.Forms.uiMain.Enabled = True
+        Try
+            Me.RefreshTreeData()
+            'now the job is done
+        Finally
+            ' Also when the scan throws: waits until the dialog shows; closing it on its own thread
+            ' ends its modal loop.
+            While m_ProgressForm Is Nothing OrElse Not m_ProgressForm.Visible
+                Threading.Thread.Sleep(10)
+            End While
+            m_ProgressForm.Invoke(New MethodInvoker(AddressOf m_ProgressForm.Close))
+            My.Forms.uiMain.Enabled = True
+        End Try
     End Sub
 #End Region
 
@@ -570,6 +575,7 @@ Public Class cDiskChart
 
 
         ' A clone is kept for PrintPage because the original is disposed when this handler ends.
+        If Me.m_PrintImage IsNot Nothing Then Me.m_PrintImage.Dispose()
         Me.m_PrintImage = CType(i_PrintImage.Clone, Image)
         Me.m_PrintingDocument = New Printing.PrintDocument
 

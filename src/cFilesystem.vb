@@ -101,7 +101,8 @@ Module cFilesystem
     Dim lFileSize As Long = 0
     Dim lSubdirSize As Long = 0
 
-    If oDirectory.Exists AndAlso Not (oDirectory.Attributes And FileAttributes.Hidden) Then
+    ' Hidden folders are skipped, but not a drive root, which Windows marks hidden.
+    If oDirectory.Exists AndAlso ((oDirectory.Attributes And FileAttributes.Hidden) = 0 OrElse oDirectory.Parent Is Nothing) Then
       Dim oDirXMLNode As XmlNode = XMLParentNode.OwnerDocument.CreateElement("directory")
       Dim oXMLAttr As XmlAttribute = XMLParentNode.OwnerDocument.CreateAttribute("pathname")
       oXMLAttr.Value = path

@@ -68,10 +68,10 @@ Public Class cGetControls
                     End If
 
                 Case FormMode.WriteToForm
-                    ' This applies to every control, including the types excluded above. Read_ResX
-                    ' returns "" for a missing key, so a control without a stored entry ends up
-                    ' with empty text.
-                    c.text = Read_ResX(c.Name)
+                    ' Read_ResX returns "" for a missing key, so a control without a stored entry,
+                    ' such as a text box, keeps its text.
+                    Dim Caption As String = Read_ResX(c.Name)
+                    If Caption <> "" Then c.text = Caption
             End Select
 
 

@@ -104,8 +104,7 @@ Public Class cHashTables
             ' flag.
             If blnError Then
                 'Wenn das Einlesen der XML-Datei schief gegangen ist, muss eine MsgBox angezeigt werden.
-                m_Translate.Read_ResX("ErrReadingWMICodesXML")
-                MsgBox("Der Aufbau der XML-Datei enthält einen Fehler, GoGetHardware wird nicht richtig ausgeführt werden könnnen." & vbNewLine, MsgBoxStyle.Critical)
+                MsgBox(m_Translate.Read_ResX("ErrReadingWMICodesXML") & vbNewLine, MsgBoxStyle.Critical)
 
             End If
 

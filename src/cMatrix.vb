@@ -28,7 +28,8 @@ Public Class cMatrix
         ' In the OnPaint() routine the Back- and Foreground is drawn to an extra buffer and then copied to the screen in one pass.
         SetStyle(ControlStyles.DoubleBuffer, True)
         ' Field initializers run after MyBase.New and before this body, so m_Thread already exists
-        ' here.
+        ' here. As a background thread it does not keep the program running if Dispose never comes.
+        m_Thread.IsBackground = True
         m_Thread.Start()
     End Sub
 
@@ -190,19 +191,22 @@ Public Class cMatrix
                 m_Mover = m_Mover + 2
             End If
             ' The buffer fills up to Width / 2 samples. After that the oldest sample is dropped
-            ' and the newest goes at the end. A width of 200 holds 100 samples.
-            If m_Values.Count < Width / 2 Then
-                m_Values.Add(m_Value)
-            Else
-                Dim i As Integer
-                For i = 0 To m_Values.Count - 2
-                    m_Values.Item(i) = m_Values.Item(i + 1)
-                Next
-                Try
-                    m_Values.Item(m_Values.Count - 1) = m_Value
-                Catch e As Exception
-                End Try
-            End If
+            ' and the newest goes at the end. A width of 200 holds 100 samples. The lock keeps
+            ' OnResize from trimming the buffer while it is shifted.
+            SyncLock m_Values
+                If m_Values.Count < Width / 2 Then
+                    m_Values.Add(m_Value)
+                Else
+                    Dim i As Integer
+                    For i = 0 To m_Values.Count - 2
+                        m_Values.Item(i) = m_Values.Item(i + 1)
+                    Next
+                    Try
+                        m_Values.Item(m_Values.Count - 1) = m_Value
+                    Catch e As Exception
+                    End Try
+                End If
+            End SyncLock
             Invalidate()
             Thread.Sleep(CInt(m_Refreshing))
         Loop
@@ -244,12 +248,15 @@ Public Class cMatrix
         ' lower 75, it starts at y 0 and is 25 high.
         Dim m_Rect As Rectangle = New Rectangle(0, CInt((Maximum - UpperRange) / (Maximum - Minimum) * Height), Width, CInt((UpperRange - LowerRange) / (Maximum - Minimum) * Height))
         pevent.Graphics.FillRectangle(m_Brush, m_Rect)
+        m_Brush.Dispose()
         pevent.Graphics.DrawString(m_UpperText.ToString, Me.Font, Brushes.Green, 0, 1)
         pevent.Graphics.DrawString(m_LowerText.ToString, Me.Font, Brushes.Green, 0, Me.Height - Me.Font.Height - 1)
-        Dim m_Size As Single = pevent.Graphics.MeasureString(m_MatrixName.ToString, New Font(Me.Font.Name, 24)).Width
+        Dim m_NameFont As Font = New Font(Me.Font.Name, 24)
+        Dim m_Size As Single = pevent.Graphics.MeasureString(m_MatrixName.ToString, m_NameFont).Width
         ' Centred horizontally using the width measured at 24 points. The vertical offset uses the
         ' control's own font height.
-        pevent.Graphics.DrawString(m_MatrixName.ToString, New Font(Me.Font.Name, 24), Brushes.RoyalBlue, CSng(Me.Width / 2 - m_Size / 2), CSng(Me.Height / 2 - Me.Font.Height))
+        pevent.Graphics.DrawString(m_MatrixName.ToString, m_NameFont, Brushes.RoyalBlue, CSng(Me.Width / 2 - m_Size / 2), CSng(Me.Height / 2 - Me.Font.Height))
+        m_NameFont.Dispose()
     End Sub
 
     Protected Overrides ReadOnly Property DefaultSize() As System.Drawing.Size
@@ -262,9 +269,11 @@ Public Class cMatrix
         MyBase.OnResize(e)
         ' Trims the oldest samples when the control shrinks. When it widens, the thread lets the
         ' buffer grow again.
-        If m_Values.Count > Width / 2 Then
-            m_Values.RemoveRange(0, m_Values.Count - CInt(Width / 2))
-        End If
+        SyncLock m_Values
+            If m_Values.Count > Width / 2 Then
+                m_Values.RemoveRange(0, m_Values.Count - CInt(Width / 2))
+            End If
+        End SyncLock
     End Sub
 
 End Class

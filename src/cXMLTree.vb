@@ -10,6 +10,7 @@ Public Class cXMLTree
 
 
     Sub TreeViewToXml(ByVal TreeView As TreeView, ByVal Path As String)
+        m_XMLDocument.RemoveAll()
         m_XMLDocument.AppendChild(m_XMLDocument.CreateElement("ROOT"))
         RekursivExportXML(m_XMLDocument.DocumentElement, TreeView.Nodes)
         m_XMLDocument.Save(Path)

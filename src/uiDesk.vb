@@ -28,8 +28,9 @@ Public Class uiDesk
     End Sub
 
     Private Sub uiDesk_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Stops the ticks so nothing is drawn on a form that is closing.
+        ' Stops the ticks so nothing is drawn on a form that is closing, then frees its Graphics.
         m_DeskTimer.Enabled = False
+        m_Graphics.Dispose()
     End Sub
 
     Public Property DeskColor() As Color
@@ -78,6 +79,7 @@ Public Class uiDesk
         m_MachineName = cMain.GetComputerName
         m_LogicalDrives = cMain.GetLogicalDrives
         m_NumberProcess = cMain.GetProcessCount
+        m_SystemUpTime = cMain.GetWindowsUpTime()
 
         ' Both measurements must run before the location is computed, because the position is
         ' taken from the final Width and Height. They also read DeskFont and m_Translate, so both
@@ -106,7 +108,7 @@ Public Class uiDesk
             If .Width < m_CurrentWidth Then
                 .Width = m_CurrentWidth
             End If
-            m_CurrentWidth = localGraphic.MeasureString(m_Translate.Read_ResX("DeskAvailableMemory") & m_UserName, Me.DeskFont).ToSize.Width
+            m_CurrentWidth = localGraphic.MeasureString(m_Translate.Read_ResX("DeskUserName") & m_UserName, Me.DeskFont).ToSize.Width
             If .Width < m_CurrentWidth Then
                 .Width = m_CurrentWidth
             End If
@@ -198,7 +200,7 @@ Public Class uiDesk
             End If
 
             If ShowUser = True Then
-                m_Graphics.DrawString(m_Translate.Read_ResX("DeskPCName") & m_MachineName, DeskFont, New SolidBrush(m_DeskColor), 0, Y * RowHeight) : Y += 1
+                m_Graphics.DrawString(m_Translate.Read_ResX("DeskPCName") & m_MachineName, DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1
             End If
 
             m_Graphics.DrawString(m_Translate.Read_ResX("DeskDrives") & m_LogicalDrives, DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1

@@ -68,10 +68,10 @@ Partial Public Class uiMain
         ' Each language entry is a "|"-separated line. Field 0 is the menu text, field 1 the menu
         ' item name, field 2 the value stored in My.Settings.Language, and field 3 the language
         ' folder, used with a leading "\". The loop stops at the first entry whose field 2 matches
-        ' the saved language.
+        ' the saved language, or at the last entry when no installed language matches.
         While Count <= m_AvailableLanguages.Count - 1
             strTemp = Split(CType(m_AvailableLanguages(Count), String), "|")
-            If My.Settings.Language.ToString = strTemp(2).ToString Then
+            If My.Settings.Language.ToString = strTemp(2).ToString OrElse Count = m_AvailableLanguages.Count - 1 Then
                 m_Language = "\" + strTemp(3).ToString
                 m_Translate = New cGetControls(Me, m_Language, cGetControls.FormMode.WriteToForm, Nothing)
                 Try
@@ -92,8 +92,7 @@ Partial Public Class uiMain
             End If
             Count = Count + 1
         End While
-        ' m_Translate is only assigned inside the loop above, so My.Settings.Language must match
-        ' field 2 of one entry before this line runs.
+        ' CheckManifest found at least one language file, so the loop above assigned m_Translate.
         SplashScreen.Splasher.Status = m_Translate.Read_ResX("SplCreateForm")
         ' lvw_Tasks exists only after InitializeComponent, so the sorter must be attached after
         ' it.
@@ -247,10 +246,12 @@ Partial Public Class uiMain
     Private m_ColumnSorter As cColumnSorter
 
     Private Sub cKill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_KillTask.Click
+        ' m_Pid may still hold a row that was deselected, so the selected row is killed.
+        If lvw_Tasks.SelectedItems.Count = 0 Then Exit Sub
         If MsgBox(m_Translate.Read_ResX("KillProcess"), MsgBoxStyle.Question Or MsgBoxStyle.OkCancel) = vbCancel Then Exit Sub
         Try
-            ' m_Pid is a string, converted implicitly to Integer here.
-            Dim objProc As Process = Process.GetProcessById(m_Pid)
+            ' Sub-item 1 holds the process id as a string, converted implicitly to Integer here.
+            Dim objProc As Process = Process.GetProcessById(lvw_Tasks.SelectedItems(0).SubItems(1).Text)
             objProc.Kill()
             ' The row is only removed after Kill succeeds. On an exception the list stays as it
             ' is.
@@ -1343,7 +1344,7 @@ Partial Public Class uiMain
 
     ''' <summary>
     ''' Sends UnexpectedError.txt over SMTP with the stored (encoded) settings as they stand, or
-    ''' opens the mail client; a missing file or mail client gives a message.
+    ''' opens the mail client; a missing file, a failed send or a missing mail client gives a message.
     ''' </summary>
     Private Sub lbl_SendReport_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lbl_SendReport.LinkClicked
         Dim Mail As New cSendMail(m_Translate)

@@ -110,7 +110,7 @@ Partial Public Class uiMain
         Me.lbl_IncomingPacketsWithErrorsHeader.Name = "lbl_IncomingPacketsWithErrorsHeader"
         Me.lbl_IncomingPacketsWithErrorsHeader.Size = New System.Drawing.Size(208, 15)
         Me.lbl_IncomingPacketsWithErrorsHeader.TabIndex = 113
-        Me.lbl_IncomingPacketsWithErrorsHeader.Text = "Gesendete non Unicasts Pakete"
+        Me.lbl_IncomingPacketsWithErrorsHeader.Text = "Eingehende Pakete mit Fehlern"
         '
         'lbl_IncomingPacketsWithErrors
         '

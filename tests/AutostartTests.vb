@@ -67,6 +67,11 @@ Public Class AutostartTests
             Form.mnu_PropertiesTask.PerformClick()
             Assert.Contains("Prozess-ID|" & Sleeper.Id, Rows(Form.lvw_Properties))
             Answer.Start()
+            ' A row deselected before the kill is not killed.
+            Row.Selected = False
+            Form.mnu_KillTask.PerformClick()
+            Assert.False(Sleeper.WaitForExit(1000))
+            Row.Selected = True
             Form.mnu_KillTask.PerformClick()
             Assert.True(Sleeper.WaitForExit(5000))
             Assert.False(Form.lvw_Tasks.Items.Contains(Row))

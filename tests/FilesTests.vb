@@ -89,6 +89,9 @@ Public Class FilesTests
         File.WriteAllText(Path.Combine(Folder, "1.txt"), "1234")
         File.WriteAllText(Path.Combine(Folder, "a", "2.txt"), "12")
         File.WriteAllText(Path.Combine(Folder, "a", "b", "3.txt"), "123")
+        ' A hidden folder is left out of the sizes.
+        Directory.CreateDirectory(Path.Combine(Folder, ".h"))
+        File.WriteAllText(Path.Combine(Folder, ".h", "4.txt"), "12345")
         Try
             Dim Doc As New Xml.XmlDocument
             Dim Root As Xml.XmlNode = Doc.AppendChild(Doc.CreateElement("root"))
@@ -100,6 +103,39 @@ Public Class FilesTests
             Assert.Equal("3", Top.FirstChild.Attributes("subdirsize").Value)
         Finally
             Directory.Delete(Folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DiskChartSlicesSelectTheirFolderAndAFailedScanEndsItsProgress()
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), "ggh-test-slices")
+        Directory.CreateDirectory(Path.Combine(Folder, "a", "e", "f"))
+        Directory.CreateDirectory(Path.Combine(Folder, "b"))
+        File.WriteAllText(Path.Combine(Folder, "a", "2.txt"), "12")
+        File.WriteAllText(Path.Combine(Folder, "b", "3.txt"), "123")
+        Dim Form As uiMain = NewMainForm()
+        Dim Forms As Object = GetPrivate(GetType(uiMain).Assembly.GetType("GoGetHardware.My.MyProject"), "Forms")
+        Try
+            Form.cmd_DiskChart.PerformClick()
+            Dim Chart As cDiskChart = Form.CCharting1
+            ' A scan of the folder, loaded as the drive list loads a drive's scan.
+            Dim Doc As New Xml.XmlDocument
+            cFilesystem.DirectoryToXML(Folder, Doc.AppendChild(Doc.CreateElement("root")))
+            Doc.Save(Folder & ".xml")
+            CallPrivate(Chart, "LoadFromXML", Folder & ".xml")
+            ' The root holds no files: slice 0 is its empty [Files] entry, then a and b.
+            Assert.Equal(Path.Combine(Folder, "b"), CallPrivate(Chart, "SliceToNode", 2).Tag)
+            ' Folder e holds only the empty folder f, so its chart has a single zero value.
+            Chart.tvDirectory.SelectedNode = Chart.tvDirectory.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag.EndsWith("e"))
+            ' With no drive listed, the scan throws, and still closes its progress and frees the window.
+            Assert.ThrowsAny(Of Exception)(Sub() CallPrivate(Chart, "cmd_Scan_Click", Chart.cmd_Scan, EventArgs.Empty))
+            Assert.True(CType(GetPrivate(Chart, "m_Progress"), Threading.Thread).Join(5000))
+            Assert.True(CType(GetPrivate(Forms, "uiMain"), uiMain).Enabled)
+        Finally
+            Form.Dispose()
+            CType(GetPrivate(Forms, "uiMain"), uiMain).Dispose()
+            Directory.Delete(Folder, True)
+            File.Delete(Folder & ".xml")
         End Try
     End Sub
 

@@ -73,6 +73,18 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub SendingTheLogOverSmtpTellsWhenItFails()
+        cMain.WriteLogFile(New InvalidOperationException("fault"), cMain.LogFileType.AddError, "")
+        ' Nothing listens on this port.
+        Dim Probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Probe.Start()
+        Dim Port As Integer = CType(Probe.LocalEndpoint, Net.IPEndPoint).Port
+        Probe.Stop()
+        Dim Mail As New cSendMail(Nothing)
+        Assert.ThrowsAny(Of Exception)(Sub() Mail.SendMail("127.0.0.1", Port, Net.Mail.SmtpDeliveryMethod.Network, "ggh@example.org", "dev@example.org", "GGH Debug Infos", ""))
+    End Sub
+
+    <Fact>
     Public Sub SettingsOnlyReadKeepTheirValueWhenSavedOnExit()
         Dim Settings = GoGetHardware.My.MySettings.Default
         Assert.Equal("de-DE", Settings.Language)

@@ -28,6 +28,11 @@ Public Class OptionsTests
         Try
             Assert.Equal("Exit", Form.mnu_Close.Text)
             Assert.True(Form.mnu_Language.DropDownItems.ContainsKey("mnu_LanguagedeDE"))
+            Form.Dispose()
+            ' A saved language that is no longer installed starts in one that is.
+            Settings.Language = "fr-FR"
+            Form = NewMainForm()
+            Assert.Contains(Form.mnu_Close.Text, {"Exit", "Beenden"})
         Finally
             Form.Dispose()
             Settings.Language = "de-DE"
@@ -62,6 +67,9 @@ Public Class OptionsTests
             Assert.True(cMain.IsUpdateAvailable(Url))
             Answer = "2020" & vbLf
             Assert.False(cMain.IsUpdateAvailable(Url))
+            ' Version 1.0.27.08 is named 2708; its revision reads 8.
+            Answer = "2708" & vbLf
+            Assert.False(New cUpdateHelper(Url).CheckForUpdate("1.0.27.8", New Hashtable))
         Finally
             Listener.Close()
         End Try
@@ -109,9 +117,12 @@ Public Class OptionsTests
         Try
             CallPrivate(Form, "CreateRessourceFile", "ggh-test.resx")
             Form.mnu_Close.Text = ""
+            ' A text box has no entry and keeps its text.
+            Form.txt_FileName.Text = "Bericht"
             Dim Reader As New cGetControls(Form, "ggh-test.resx", cGetControls.FormMode.WriteToForm)
             Reader.Translate(Form, "ggh-test.resx", cGetControls.FormMode.WriteToForm)
             Assert.Equal("Beenden", Form.mnu_Close.Text)
+            Assert.Equal("Bericht", Form.txt_FileName.Text)
         Finally
             Form.Dispose()
             File.Delete(Path.Combine(Application.StartupPath, "ressourcen", "ggh-test.resx"))
@@ -128,6 +139,10 @@ Public Class OptionsTests
             CallPrivate(Form, "cmd_ImportXMLTree_Click", Form.cmd_ImportXMLTree, EventArgs.Empty)
             Assert.Contains("nd_Accounts|Win32_UserAccount|", Before)
             Assert.Equal(Before, TreeText(Form.Trv_Main.Nodes))
+            ' One instance saves again after it has loaded.
+            Dim XMLTree As New cXMLTree()
+            XMLTree.XmlToTreeView(cMain.GetLocalApplicationFolder() & "Tree.xml", Form.Trv_Main)
+            XMLTree.TreeViewToXml(Form.Trv_Main, cMain.GetLocalApplicationFolder() & "Tree.xml")
         Finally
             Form.Dispose()
         End Try
