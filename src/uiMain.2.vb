@@ -241,12 +241,11 @@ Partial Public Class uiMain
 
 #Region "Task manager"
 
-    Dim m_Pid As String
     Dim m_Temp As String
     Private m_ColumnSorter As cColumnSorter
 
     Private Sub cKill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_KillTask.Click
-        ' m_Pid may still hold a row that was deselected, so the selected row is killed.
+        ' The selected row is killed, since a deselected row also raises ItemSelectionChanged.
         If lvw_Tasks.SelectedItems.Count = 0 Then Exit Sub
         If MsgBox(m_Translate.Read_ResX("KillProcess"), MsgBoxStyle.Question Or MsgBoxStyle.OkCancel) = vbCancel Then Exit Sub
         Try
@@ -282,9 +281,8 @@ Partial Public Class uiMain
     End Sub
 
     Private Sub lvw_Tasks_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles lvw_Tasks.ItemSelectionChanged
-        ' ItemSelectionChanged also fires when a row is deselected, so m_Pid and m_Temp hold the
-        ' last row touched, not only the selected one. Sub-item 1 holds the process id.
-        m_Pid = CStr(e.Item.SubItems(1).Text)
+        ' ItemSelectionChanged also fires when a row is deselected, so m_Temp holds the last row
+        ' touched, not only the selected one.
         m_Temp = CStr(e.Item.Text)
     End Sub
 
