@@ -972,10 +972,346 @@ Partial Class uiMain
 		Me.lbl_ClickInstall.Name = "lbl_ClickInstall"
 		Me.lbl_ClickInstall.Size = New System.Drawing.Size(64, 15)
 		Me.lbl_ClickInstall.TabIndex = 36
-		Me.InitializeComponentPart2()
-		Me.InitializeComponentPart3()
-		Me.InitializeComponentPart4()
-		Me.InitializeComponentPart5()
+		Me.InitializeWelcomeReportTasksDrivers()
+		Me.InitializeFilesLogOptions()
+		Me.InitializeNetworkAutostartsMenu()
+		Me.InitializeTabButtons()
 	End Sub
 
+    ''' <summary>
+    ''' Handles clauses on WithEvents fields follow the field. Assigning a new control moves those
+    ''' handlers to it, and setting the field to Nothing detaches them, so replace a control only by
+    ''' assigning this field.
+    ''' </summary>
+    Friend WithEvents tsl_Sep12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsd_ReportMore As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_SaveRTF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_SaveHTML As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_CopyToClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_ShowReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Checkall As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Uncheckall As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Clear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_DoMakeReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_ShortReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_TaskMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Task As System.Windows.Forms.Panel
+    Friend WithEvents pan_TaskHint As System.Windows.Forms.Panel
+    Friend WithEvents lbl_TaskHint As System.Windows.Forms.Label
+    Friend WithEvents lvw_Properties As System.Windows.Forms.ListView
+    Friend WithEvents Col_Property As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_PropertyValue As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvw_Tasks As System.Windows.Forms.ListView
+    Friend WithEvents Col_Application As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Pid As System.Windows.Forms.ColumnHeader
+    Friend WithEvents head_TaskMain As GoGetHardware.cHeaderStrip
+    Friend WithEvents mnu_TaskManagerHead As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_TaskManager As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_TaskManagerCopyClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_DriversMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Drivers As System.Windows.Forms.Panel
+    Friend WithEvents pan_Controls As System.Windows.Forms.Panel
+    Friend WithEvents cmd_Accessibility As System.Windows.Forms.Button
+    Friend WithEvents lbl_DriversNotLoaded As System.Windows.Forms.Label
+    Friend WithEvents lbl_DriversLoaded As System.Windows.Forms.Label
+    Friend WithEvents cmd_Game As System.Windows.Forms.Button
+    Friend WithEvents cmd_Power As System.Windows.Forms.Button
+    Friend WithEvents cmd_System As System.Windows.Forms.Button
+    Friend WithEvents cmd_Users As System.Windows.Forms.Button
+    Friend WithEvents cmd_Phone As System.Windows.Forms.Button
+    Friend WithEvents cmd_Region As System.Windows.Forms.Button
+    Friend WithEvents cmd_Display As System.Windows.Forms.Button
+    Friend WithEvents cmd_Mouse As System.Windows.Forms.Button
+    Friend WithEvents cmd_Software As System.Windows.Forms.Button
+    Friend WithEvents cmd_Sound As System.Windows.Forms.Button
+    Friend WithEvents cmd_Network As System.Windows.Forms.Button
+    Friend WithEvents lvw_LoadedDrivers As System.Windows.Forms.ListView
+    Friend WithEvents head_Drivers As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_HeadDrivers As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_WindowsDriver As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_WindowsDriverCopyClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_ChartingMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Charting As System.Windows.Forms.Panel
+    Friend WithEvents CCharting1 As GoGetHardware.cDiskChart
+    Friend WithEvents lvw_NotLoadedDrivers As System.Windows.Forms.ListView
+    Friend WithEvents CErrorProviderExtended1 As GoGetHardware.cErrorProviderExtended
+    Friend WithEvents tsl_Sep35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chk_Categories As System.Windows.Forms.CheckBox
+    Friend WithEvents mnu_DeleteMainLogFile As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' DoWork runs on a thread-pool thread, so it must not touch the list views, labels or progress
+    ''' bar directly. ProgressChanged and RunWorkerCompleted are raised back on the form's thread,
+    ''' and UI updates belong there. Calling RunWorkerAsync while IsBusy is True throws
+    ''' InvalidOperationException.
+    ''' </summary>
+    Friend WithEvents Bgw_ShortReport As System.ComponentModel.BackgroundWorker
+    ''' <summary>
+    ''' Value must stay between Minimum and Maximum, or setting it throws
+    ''' ArgumentOutOfRangeException. With the default range of 0 to 100, a percentage such as 45 can
+    ''' be assigned directly.
+    ''' </summary>
+    Friend WithEvents ts_ReportProgress As System.Windows.Forms.ToolStripProgressBar
+    ''' <summary>
+    ''' Each worker has its own IsBusy state. Starting one does not block or cancel the others, so
+    ''' guard each start separately.
+    ''' </summary>
+    Friend WithEvents Bgw_Report As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Bgw_AddFiles As System.ComponentModel.BackgroundWorker
+    Friend WithEvents m_PrinterControl As System.Drawing.Printing.PrintDocument
+    Friend WithEvents m_TimerCPU As System.Windows.Forms.Timer
+    Friend WithEvents pan_Buttons As System.Windows.Forms.Panel
+    Friend WithEvents pan_MainMenu As System.Windows.Forms.Panel
+    Friend WithEvents head_MainMenu As GoGetHardware.cHeaderStrip
+    Friend WithEvents mnu_File As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_Choose As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents hs_Choice As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_Print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Close As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Windows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Mainboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Network As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Display As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_DirectX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Drives As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Others As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Log As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents head_Buttons As GoGetHardware.cHeaderStrip
+    Friend WithEvents lbl_Copyright As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cmd_Report As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_Process As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_Log As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_Options As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnu_HelpMain As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsl_Sep8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsl_Sep11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_ContextTask As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnu_KillTask As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_RefreshTask As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_PropertiesTask As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsl_Sep15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_Task As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_Autostart As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsl_Sep16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsl_Sep18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_Drivers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnu_Language As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents tsl_Sep30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_NetProcess As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsl_Sep40 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_DiskChart As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsl_Sep61 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Serial As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmd_Files As System.Windows.Forms.ToolStripButton
+    Friend WithEvents spl_MainContainer As GoGetHardware.cSplitContainer
+    Friend WithEvents pan_Tree As System.Windows.Forms.Panel
+    Friend WithEvents Trv_Main As System.Windows.Forms.TreeView
+    Friend WithEvents head_Tree As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_Choice As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pan_InternetMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_InternetListView As System.Windows.Forms.Panel
+    Friend WithEvents lvw_Files As System.Windows.Forms.ListView
+    Friend WithEvents Col_File As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Create As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Write As System.Windows.Forms.ColumnHeader
+    Friend WithEvents head_Internet As GoGetHardware.cHeaderStrip
+    Friend WithEvents mnu_FilesHead As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_FilesMore As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_Cookies As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_InternetHistory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_TempInternetFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsl_Sep43 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Delete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_LogMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Log As System.Windows.Forms.Panel
+    Friend WithEvents rtb_Log As System.Windows.Forms.RichTextBox
+    Friend WithEvents head_Log As cHeaderStrip
+    Friend WithEvents tsl_Log As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_DisplayMain As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_Refresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_CopyErrorToClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_OptionsMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_ShutDownInfos As System.Windows.Forms.Panel
+    Friend WithEvents pan_ShowInfos As System.Windows.Forms.Panel
+    Friend WithEvents lbl_ShutdownType As System.Windows.Forms.Label
+    Friend WithEvents lbl_Time As System.Windows.Forms.Label
+    Friend WithEvents lbl_TimeTo As System.Windows.Forms.Label
+    Friend WithEvents head_Shutdown As cHeaderStrip
+    Friend WithEvents tsl_HeadShutdown As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cmb_Select As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_Hours2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk_DoActionIn As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Minutes1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hours2 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Min2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmb_Min1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Minutes2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hours1 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Hours1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk_DoActionAt As System.Windows.Forms.RadioButton
+    Friend WithEvents chk_Countdown As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Modus As System.Windows.Forms.Label
+    Friend WithEvents pan_DesktopDisplay As System.Windows.Forms.Panel
+    Friend WithEvents head_DesktopDisplay As cHeaderStrip
+    Friend WithEvents tsl_HeadDesktopDisplay As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents chk_ShowDontShow As System.Windows.Forms.CheckBox
+    Friend WithEvents pan_GeneralOptions As System.Windows.Forms.Panel
+    Friend WithEvents chk_DiskChart As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Language As System.Windows.Forms.Label
+    Friend WithEvents txt_Language As System.Windows.Forms.TextBox
+    Friend WithEvents head_GeneralOptions As cHeaderStrip
+    Friend WithEvents tsl_HeadGeneralOptions As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lbl_FileName As System.Windows.Forms.Label
+    Friend WithEvents txt_FileName As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_DayCount As System.Windows.Forms.Label
+    Friend WithEvents chk_Expert As System.Windows.Forms.CheckBox
+    Friend WithEvents pan_NetworkMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Network As System.Windows.Forms.Panel
+    Friend WithEvents cbo_GetNics As System.Windows.Forms.ComboBox
+    Friend WithEvents head_Network As cHeaderStrip
+    Friend WithEvents tsl_Net As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pan_ProcessesMain As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Processors As System.Windows.Forms.Panel
+    Friend WithEvents pan_AutoMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_ReportMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Report As System.Windows.Forms.Panel
+    Friend WithEvents lvw_Report As System.Windows.Forms.ListView
+    Friend WithEvents Col_ReportPorperty As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_ReportValue As System.Windows.Forms.ColumnHeader
+    Friend WithEvents head_Report As cHeaderStrip
+    Friend WithEvents tsl_Report As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep42 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents m_FileSystemWatcher As System.IO.FileSystemWatcher
+    Friend WithEvents tsl_Sep50 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsl_WatcherActive As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CBackgroundShow1 As GoGetHardware.cBackgroundShow
+    Friend WithEvents lbl_TestText As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pan_WelcomeMain As System.Windows.Forms.Panel
+    Friend WithEvents pan_Welcome As System.Windows.Forms.Panel
+    Friend WithEvents lbl_HeaderWelcome1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Welcome As System.Windows.Forms.Label
+    Friend WithEvents lbl_HeaderWelcome2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LastApplicationHung As System.Windows.Forms.Label
+    Friend WithEvents lbl_FirstApplicationStart As System.Windows.Forms.Label
+    Friend WithEvents lbl_LastShortReportCreationTime As System.Windows.Forms.Label
+    Friend WithEvents lbl_SendApplicationErrorLog As System.Windows.Forms.Label
+    Friend WithEvents pic_Welcome As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Communication As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_LastShortReportCreationTimeDate As System.Windows.Forms.Label
+    Friend WithEvents lbl_LastApplicationHungDate As System.Windows.Forms.Label
+    Friend WithEvents lbl_FirstApplicationStartDate As System.Windows.Forms.Label
+    Friend WithEvents lbl_SendReport As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_ErrorInfos As System.Windows.Forms.Label
+    Friend WithEvents tsl_Sep60 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_StartingPage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_ApplicationCounterValue As System.Windows.Forms.Label
+    Friend WithEvents lbl_ApplicationCounter As System.Windows.Forms.Label
+    Friend WithEvents lbl_Size As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lbl_Version As System.Windows.Forms.Label
+    Friend WithEvents lbl_WatcherValue As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnexpectedErrorValue As System.Windows.Forms.Label
+    Friend WithEvents lbl_FileSizeWatcher As System.Windows.Forms.Label
+    Friend WithEvents lbl_FilesizeUnexpectedError As System.Windows.Forms.Label
+    Friend WithEvents tsl_Sep56 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_DeleteWatchFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Refresh2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents chk_DebugMail As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_FreeDiscSpaceShortReport As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CHeaderStrip1 As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_Startup As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Startup As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_StartupStart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txt_StartupCommands As System.Windows.Forms.TextBox
+    Friend WithEvents mnu_StartupCopyClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pan_Auto As System.Windows.Forms.Panel
+    Friend WithEvents lvw_AutoStarts As System.Windows.Forms.ListView
+    Friend WithEvents Col_Registry As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Type As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Value As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col_Object As System.Windows.Forms.ColumnHeader
+    Friend WithEvents head_AutoStart As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_AutoStart As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Sep10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Autostarts As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_AutostartsCopyClipboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmd_ExportTreeXML As System.Windows.Forms.Button
+    Friend WithEvents cmd_ImportXMLTree As System.Windows.Forms.Button
+    Friend WithEvents m_TreeImages As System.Windows.Forms.ImageList
+    Friend WithEvents lbl_HeaderWelcome3 As System.Windows.Forms.Label
+    Friend WithEvents pic_User As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_ShowOutputDirectory As System.Windows.Forms.Label
+    Friend WithEvents lbl_Click As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_ClickInstall As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_ShowInstall As System.Windows.Forms.Label
+    Friend WithEvents chk_UseProxy As System.Windows.Forms.CheckBox
+    Friend WithEvents mnu_Update As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_UpdateManual As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmd_MakeReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmd_ShortReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chk_FormClosing As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_UpdateCheckEveryStart As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmd_Home As System.Windows.Forms.ToolStripButton
+
+    Friend WithEvents pan_WatcherList As System.Windows.Forms.Panel
+    Friend WithEvents LogTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents head_WatcherList As GoGetHardware.cHeaderStrip
+    Friend WithEvents pan_Watcher As System.Windows.Forms.Panel
+    Friend WithEvents chk_WriteWatchToFile As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_EndWatch As System.Windows.Forms.Button
+    Friend WithEvents cmd_StartWatch As System.Windows.Forms.Button
+    Friend WithEvents txt_WatchPath As System.Windows.Forms.TextBox
+    Friend WithEvents cmd_BrowseWatchFolder As System.Windows.Forms.Button
+    Friend WithEvents head_Watcher As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_HeadWatcher As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents mnu_AutostartsChoice As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mnu_AutostartsRegistry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsAutostart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsServices As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_AutostartsSystemFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_AutostartsGoto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_TaskManagerRefreshTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_IncomingPacketsWithErrorsHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsWithErrors As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsDiscardedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_OutgoingPacketsWithErrorsHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesSentHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesReceivedHeader As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_IncomingPacketsDiscarded As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_UnicastPacketsReceived As System.Windows.Forms.Label
+    Friend WithEvents lbl_OutgoingPacketsWithErrors As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsSent As System.Windows.Forms.Label
+    Friend WithEvents lbl_NonUnicastPacketsReceived As System.Windows.Forms.Label
+    Friend WithEvents lbl_BytesReceived As System.Windows.Forms.Label
+    Friend WithEvents head_NetworkBottom As GoGetHardware.cHeaderStrip
+    Friend WithEvents tsl_Received As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsl_Send As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents m_NetMatrix2 As GoGetHardware.cMatrix
+    Friend WithEvents m_NetMatrix3 As GoGetHardware.cMatrix
+    Friend WithEvents head_Admin As GoGetHardware.cHeaderStrip
 End Class

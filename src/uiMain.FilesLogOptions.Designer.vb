@@ -6,7 +6,7 @@ Partial Public Class uiMain
 	Inherits System.Windows.Forms.Form
 
 	<System.Diagnostics.DebuggerStepThrough()> _
-	Private Sub InitializeComponentPart3()
+	Private Sub InitializeFilesLogOptions()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uiMain))
 		'
 		'chk_WriteWatchToFile

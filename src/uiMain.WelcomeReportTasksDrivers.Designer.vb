@@ -2,7 +2,7 @@ Partial Class uiMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeWelcomeReportTasksDrivers()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uiMain))
         'lbl_ClickInstall
         Me.lbl_ClickInstall.TabStop = true

@@ -4,7 +4,7 @@ Partial Public Class uiMain
 #Region "InitializeComponent"
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeNetworkAutostartsMenu()
 
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uiMain))
         Me.pan_Network.Controls.Add(Me.lbl_UnicastPacketsReceivedHeader)

@@ -5,7 +5,7 @@ Partial Public Class uiMain
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeTabButtons()
         Dim resources As New System.ComponentModel.ComponentResourceManager(GetType(uiMain))
         '
         'mnu_Update
