@@ -151,12 +151,9 @@ Public Class cPrinting
             lWidth = CInt(lColWidths(lColIdx) * lPrintAreaWidth / lTotColWidths)
 
             lSize = e.Graphics.MeasureString(lText, lFont)
-            lSize.Height = lSize.Height
             lItemHeight = CInt(lSize.Height)
 
             lRectangle = New Rectangle(lX, lY, lWidth, lItemHeight)
-            lLayoutRectangle = _
-                New RectangleF(lX, lY, lWidth, lItemHeight)
 
             ' Umrandung für den Kopf zeichnen.
             e.Graphics.DrawRectangle(lPen, lRectangle)
@@ -302,7 +299,7 @@ Public Class cSendMail
         Dim _Datei As New IO.FileInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware\UnexpectedError.txt"))
 
         If Not _Datei.Exists Then
-            MsgBox(CStr(m_Translate.Read_ResX("MsgNoDebugFile")), MsgBoxStyle.Exclamation)
+            MsgBox(m_Translate.Read_ResX("MsgNoDebugFile"), MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         Dim sLink As New Text.StringBuilder
@@ -328,7 +325,7 @@ Public Class cSendMail
 
         Catch ex As Exception
             ' The original exception is not kept as inner exception.
-            Throw New Exception(CStr(m_Translate.Read_ResX("MsgNoDebugFile")))
+            Throw New Exception(m_Translate.Read_ResX("MsgNoDebugFile"))
         End Try
 
     End Sub
@@ -365,7 +362,7 @@ Public Class cSendMail
         Dim _Datei As New IO.FileInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware\UnexpectedError.txt"))
 
         If Not _Datei.Exists Then
-            Throw New Exception(CStr(m_Translate.Read_ResX("MsgNoDebugFile")))
+            Throw New Exception(m_Translate.Read_ResX("MsgNoDebugFile"))
         End If
         ' The attachmentPath argument is always replaced by the error report path, so the caller's
         ' value never reaches the message. If the report is missing, the method throws before any
@@ -389,7 +386,7 @@ Public Class cSendMail
             If Not toAddress Is Nothing Then
                 If toAddress.IndexOf(";") > -1 Then
                     ''' Mehrere Adressen aufteilen; Format = Mail1;Mail2...
-                    Dim ml() As String = toAddress.Split(CChar(";"))
+                    Dim ml() As String = toAddress.Split(";"c)
                     For Each strToAddress In ml
                         retMsg.To.Add(strToAddress)
                     Next
@@ -563,7 +560,7 @@ Public Class cUpdateHelper
     ''' <summary>
     ''' Prüft, ob auf dem Server eine neuere Version vorhanden ist.
     ''' </summary>
-    Public Function CheckForUpdate(ByVal m_Version As String, Optional ByVal m_ProxyHashTable As Hashtable = Nothing, Optional ByVal m_Hint As Object = Nothing) As Boolean
+    Public Function CheckForUpdate(ByVal CurrentVersion As String, Optional ByVal ProxySettings As Hashtable = Nothing, Optional ByVal Hint As Object = Nothing) As Boolean
         Dim lProxy As System.Net.WebProxy = Nothing
         Dim lCredentials As System.Net.NetworkCredential = Nothing
         Dim lUseProxy As Boolean = False
@@ -577,17 +574,17 @@ Public Class cUpdateHelper
             ' A missing table or key, or a value that does not convert to Boolean, lands in the
             ' Catch. If the Catch runs after lUseProxy was set, the proxy is still not bound. The
             ' request then uses the default proxy.
-            If m_ProxyHashTable.Item("UseProxy").ToString Then
-                lProxy = New System.Net.WebProxy(m_ProxyHashTable.Item("Proxyserver").ToString, _
-                                                 CInt(m_ProxyHashTable.Item("ProxyPort")))
+            If ProxySettings.Item("UseProxy").ToString Then
+                lProxy = New System.Net.WebProxy(ProxySettings.Item("Proxyserver").ToString, _
+                                                 CInt(ProxySettings.Item("ProxyPort")))
                 '### Proxy aktieren
                 lUseProxy = True
             End If
 
             ''' Anmeldedaten des Proxys anfügen
-            If m_ProxyHashTable.Item("UseProxyAuth").ToString Then
-                lCredentials = New System.Net.NetworkCredential(m_ProxyHashTable.Item("ProxyUserName").ToString, _
-                                                                m_ProxyHashTable.Item("ProxyUserPass").ToString)
+            If ProxySettings.Item("UseProxyAuth").ToString Then
+                lCredentials = New System.Net.NetworkCredential(ProxySettings.Item("ProxyUserName").ToString, _
+                                                                ProxySettings.Item("ProxyUserPass").ToString)
             End If
             ''' Sind Proxy und Anmeldedaten gesetzt, werden diese an den Request gebunden
             If Not lProxy Is Nothing AndAlso Not lCredentials Is Nothing Then
@@ -602,7 +599,7 @@ Public Class cUpdateHelper
         ''' Proxy nur definieren, wenn kein Fehler aufgetreten ist.
         If lProxyError = False Then
             ''' Proxy nur binden, wenn UseProxy = True ist.
-            If lUseProxy Then request.Proxy = CType(lProxy, System.Net.IWebProxy)
+            If lUseProxy Then request.Proxy = lProxy
         End If
 
         ''' ##################################
@@ -619,7 +616,7 @@ Public Class cUpdateHelper
             lServerVersion = CInt(myReader.ReadLine())
             myResponse.Close()
 
-            lSplit = m_Version.Split(CChar("."))
+            lSplit = CurrentVersion.Split("."c)
             ' 1.0.27.08 gives 2708; Version.ToString drops the revision's leading zero, so it is padded back.
             If CInt(lSplit(2) & lSplit(3).PadLeft(2, "0"c)) < lServerVersion Then
                 ''' Updateinformation vorhanden
@@ -634,18 +631,18 @@ Public Class cUpdateHelper
         End Try
     End Function
 
-    Public Sub CreateXMLPath(ByVal m_Path As String, ByVal m_AppPath As String)
+    Public Sub CreateXMLPath(ByVal Folder As String, ByVal AppPath As String)
         Try
 
-            If Not System.IO.Directory.Exists(m_Path) Then
-                System.IO.Directory.CreateDirectory(m_Path)
+            If Not System.IO.Directory.Exists(Folder) Then
+                System.IO.Directory.CreateDirectory(Folder)
             End If
 
-            Dim me_encoding As New System.Text.UnicodeEncoding
+            Dim lEncoding As New System.Text.UnicodeEncoding
             ' The file is written as UTF-16 and any existing Path.xml is overwritten. Errors are
             ' shown in a message box and not passed to the caller.
-            Dim me_writer As New Xml.XmlTextWriter(m_Path & "\Path.xml", me_encoding)
-            With me_writer
+            Dim lWriter As New Xml.XmlTextWriter(Folder & "\Path.xml", lEncoding)
+            With lWriter
                 .Formatting = Formatting.Indented
                 .Indentation = 4
 
@@ -657,12 +654,12 @@ Public Class cUpdateHelper
 
                 ''' Speicherziel der Dateien.
                 .WriteStartElement("AppPath")
-                .WriteAttributeString("StartPath", m_AppPath)
+                .WriteAttributeString("StartPath", AppPath)
                 .WriteEndElement()
 
                 ''' Pfad zur Applikation
                 .WriteStartElement("UpdatePath")
-                .WriteAttributeString("UpdatePath", IO.Path.Combine(m_AppPath, "Updater.exe"))
+                .WriteAttributeString("UpdatePath", IO.Path.Combine(AppPath, "Updater.exe"))
                 .WriteEndElement()
 
                 ' Close also ends the Settings element, which is still open at this point.
@@ -681,11 +678,11 @@ Public Class cUpdateHelper
     ''' </summary>
     Public Function ReadXMLPath() As ArrayList
         Dim lPath As New ArrayList
-        Dim me_reader As Xml.XmlReader = New System.Xml.XmlTextReader(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware") & "\Path.xml")
+        Dim lReader As New System.Xml.XmlTextReader(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware") & "\Path.xml")
         ' A DOCTYPE in the file is skipped, not processed.
-        DirectCast(me_reader, Xml.XmlTextReader).DtdProcessing = Xml.DtdProcessing.Ignore
+        lReader.DtdProcessing = Xml.DtdProcessing.Ignore
         Try
-            With me_reader
+            With lReader
                 While .Read
 
                     Select Case .NodeType
@@ -710,7 +707,7 @@ Public Class cUpdateHelper
             End With
             Return lPath
         Catch ex As Exception
-            me_reader.Close()
+            lReader.Close()
             Return Nothing
         End Try
     End Function

@@ -38,17 +38,17 @@ Module cFilesystem
     ' e.g. "C" gives GetLocalApplicationFolder() & "C.xml", with no separator added between
     ' them.
     Dim alphabet As String = "B,C,D,E,F,G,H,I,J,K,L,M,N,O,P,Q,R,S,T,U,V,W,X,Y,Z"
-    Dim arrayalphabetheica As Array = alphabet.Split(Char.Parse(","))
-    Dim DriveLetterNoSeperator As String
-    For Each DriveLetter In arrayalphabetheica
-      DriveLetterNoSeperator = DriveLetter
+    Dim DriveLetters As Array = alphabet.Split(","c)
+    Dim DriveLetterNoSeparator As String
+    For Each DriveLetter In DriveLetters
+      DriveLetterNoSeparator = DriveLetter
       DriveLetter = DriveLetter & ":\"
       If IO.Directory.Exists(DriveLetter) Then
         ' Only Drivetypes.Local adds entries to the list.
         If DriveType = Drivetypes.Local Then
 
-          If System.IO.File.Exists(GetLocalApplicationFolder() & DriveLetterNoSeperator & ".xml") Then
-            Dim fiGGHFile As New FileInfo(GetLocalApplicationFolder() & DriveLetterNoSeperator & ".xml")
+          If System.IO.File.Exists(GetLocalApplicationFolder() & DriveLetterNoSeparator & ".xml") Then
+            Dim fiGGHFile As New FileInfo(GetLocalApplicationFolder() & DriveLetterNoSeparator & ".xml")
             ' For C: the value is "C:\" and the text is LocalDiskText & "C:\ (" & the scan
             ' file's last write time & ")".
             alDrives.Add(New NameValue(DriveLetter, LocalDiskText & DriveLetter & " (" & fiGGHFile.LastWriteTime.ToString() & ")", Nothing))
@@ -67,14 +67,14 @@ Module cFilesystem
 
   Public Sub DeleteXMLFiles()
     Dim alphabet As String = "B,C,D,E,F,G,H,I,J,K,L,M,N,O,P,Q,R,S,T,U,V,W,X,Y,Z"
-    Dim arrayalphabetheica As Array = alphabet.Split(Char.Parse(","))
-    Dim DriveLetterNoSeperator As String
-    For Each DriveLetterNoSeperator In arrayalphabetheica
-      DriveLetterNoSeperator = DriveLetterNoSeperator & ".xml"
-      If System.IO.File.Exists(GetLocalApplicationFolder() & DriveLetterNoSeperator) Then
+    Dim DriveLetters As Array = alphabet.Split(","c)
+    Dim DriveLetterNoSeparator As String
+    For Each DriveLetterNoSeparator In DriveLetters
+      DriveLetterNoSeparator = DriveLetterNoSeparator & ".xml"
+      If System.IO.File.Exists(GetLocalApplicationFolder() & DriveLetterNoSeparator) Then
         Try
           ' A file that cannot be deleted is left in place and the loop goes on.
-          Kill(GetLocalApplicationFolder() & DriveLetterNoSeperator)
+          Kill(GetLocalApplicationFolder() & DriveLetterNoSeparator)
         Catch ex As Exception
 
         End Try
@@ -89,9 +89,9 @@ Module cFilesystem
   ''' Pass an element, not the XmlDocument itself, because WriteDirectoryToXML builds nodes
   ''' through its OwnerDocument. If the path does not exist, nothing is appended.
   ''' </summary>
-  Public Sub DirectoryToXML(ByVal m_Path As String, ByRef m_XMLParentNode As System.Xml.XmlNode)
-    If Directory.Exists(m_Path) Then
-      WriteDirectoryToXML(m_Path, m_XMLParentNode)
+  Public Sub DirectoryToXML(ByVal path As String, ByRef XMLParentNode As System.Xml.XmlNode)
+    If Directory.Exists(path) Then
+      WriteDirectoryToXML(path, XMLParentNode)
     End If
   End Sub
 

@@ -5,17 +5,17 @@ Public Class cGetControls
     Public m_ResXWriter As ResXResourceWriter
     Public m_ResXReader As ResXResourceReader
 
-    Public Sub New(ByVal m_Form As Windows.Forms.Form, ByVal m_Language As String, ByVal m_Mode As FormMode, Optional ByVal m_Message As String = Nothing)
-        Select Case m_Mode
+    Public Sub New(ByVal Owner As Windows.Forms.Form, ByVal Language As String, ByVal Mode As FormMode, Optional ByVal Message As String = Nothing)
+        Select Case Mode
             Case FormMode.ReadFormForm
                 ' The file path is the startup folder plus "ressourcen\" plus the language name,
-                ' so m_Language must be a bare file name such as "en.resx". Only one of reader or
+                ' so Language must be a bare file name such as "en.resx". Only one of reader or
                 ' writer is created per instance, matching the mode.
-                m_ResXWriter = New ResXResourceWriter(Path.Combine(Application.StartupPath, "ressourcen\" & m_Language))
+                m_ResXWriter = New ResXResourceWriter(Path.Combine(Application.StartupPath, "ressourcen\" & Language))
             Case FormMode.WriteToForm
-                m_ResXReader = New ResXResourceReader(Path.Combine(Application.StartupPath, "ressourcen\" & m_Language))
+                m_ResXReader = New ResXResourceReader(Path.Combine(Application.StartupPath, "ressourcen\" & Language))
             Case FormMode.ReadMessageString
-                m_ResXReader = New ResXResourceReader(Path.Combine(Application.StartupPath, "ressourcen\" & m_Language))
+                m_ResXReader = New ResXResourceReader(Path.Combine(Application.StartupPath, "ressourcen\" & Language))
         End Select
 
     End Sub
@@ -35,19 +35,19 @@ Public Class cGetControls
     ''' qualifies. Nested containers recurse with the same writer or reader, so one file holds the
     ''' keys of the whole form.
     ''' </summary>
-    Sub Translate(ByVal Container As Object, ByVal m_Language As String, ByVal m_Mode As FormMode)
+    Sub Translate(ByVal Container As Object, ByVal Language As String, ByVal Mode As FormMode)
 
         If Not Container.HasChildren Then Exit Sub
         For Each c In Container.Controls
 
             ' This reads from the file (ReadFormForm has no reader). The stored value is a "|"-separated
             ' list, so "A|B|C" becomes three items.
-            If c.Name = "cmb_Select" And m_Mode <> FormMode.ReadFormForm Then
+            If c.Name = "cmb_Select" And Mode <> FormMode.ReadFormForm Then
                 c.Items.Clear()
-                c.Items.AddRange(CStr(Read_ResX(c.Name & ".Items")).Split("|"))
+                c.Items.AddRange(Read_ResX(c.Name & ".Items").Split("|"))
             End If
 
-            Select Case m_Mode
+            Select Case Mode
                 Case FormMode.ReadFormForm
                     ' Only named controls of types whose Text is a caption are written. Input
                     ' controls and pure containers are left out.
@@ -77,11 +77,11 @@ Public Class cGetControls
 
             ' Only root nodes and their direct children are handled; deeper nodes keep their text.
             If TypeOf c Is System.Windows.Forms.TreeView Then
-                Dim t As New TreeNode
+                Dim t As TreeNode
 
                 For Each t In c.Nodes
                     With t
-                        Select Case m_Mode
+                        Select Case Mode
                             Case FormMode.ReadFormForm
                                 m_ResXWriter.AddResource(t.Name, t.Text)
                             Case FormMode.WriteToForm
@@ -91,7 +91,7 @@ Public Class cGetControls
                         If t.Nodes.Count Then
                             Dim childNode As TreeNode
                             For Each childNode In t.Nodes
-                                Select Case m_Mode
+                                Select Case Mode
                                     Case FormMode.ReadFormForm
                                         m_ResXWriter.AddResource(childNode.Name, childNode.Text)
                                     Case FormMode.WriteToForm
@@ -107,7 +107,7 @@ Public Class cGetControls
             If TypeOf c Is System.Windows.Forms.ListView Then
                 If c.ContextMenustrip IsNot Nothing Then
                     For Each item As ToolStripItem In c.ContextMenustrip.Items
-                        Select Case m_Mode
+                        Select Case Mode
                             Case FormMode.ReadFormForm
                                 m_ResXWriter.AddResource(item.Name, item.Text)
                             Case FormMode.WriteToForm
@@ -119,7 +119,7 @@ Public Class cGetControls
                 ' Columns are keyed by their Tag in both directions, so each column needs a unique
                 ' string Tag.
                 For Each col As ColumnHeader In c.Columns
-                    Select Case m_Mode
+                    Select Case Mode
                         Case FormMode.ReadFormForm
                             m_ResXWriter.AddResource(col.Tag, col.Text)
                         Case FormMode.WriteToForm
@@ -135,7 +135,7 @@ Public Class cGetControls
                 If c.Items.Count <> 0 Then
                     For i As Integer = 0 To c.Items.Count - 1
                         If TypeOf c.Items(i) Is ToolStripLabel Then
-                            Select Case m_Mode
+                            Select Case Mode
                                 Case FormMode.ReadFormForm
                                     m_ResXWriter.AddResource(c.Items(i).name, c.Items(i).text)
 
@@ -147,7 +147,7 @@ Public Class cGetControls
                         End If
 
                         If TypeOf c.Items(i) Is ToolStripButton Then
-                            Select Case m_Mode
+                            Select Case Mode
                                 Case FormMode.ReadFormForm
 
                                     m_ResXWriter.AddResource(c.Items(i).name, c.Items(i).text)
@@ -160,7 +160,7 @@ Public Class cGetControls
                         End If
                         If TypeOf c.Items(i) Is ToolStripDropDownButton Then
 
-                            Select Case m_Mode
+                            Select Case Mode
                                 Case FormMode.ReadFormForm
 
                                     m_ResXWriter.AddResource(c.Items(i).name, c.Items(i).text)
@@ -176,7 +176,7 @@ Public Class cGetControls
                                 Try
                                     For n As Integer = 0 To c.Items(i).dropdownitems.count - 1
                                         If TypeOf c.Items(i).dropdownitems.Item(n) Is ToolStripMenuItem Then
-                                            Select Case m_Mode
+                                            Select Case Mode
                                                 Case FormMode.ReadFormForm
 
                                                     m_ResXWriter.AddResource(c.Items(i).dropdownitems.Item(n).Name, c.Items(i).dropdownitems.Item(n).Text)
@@ -189,7 +189,7 @@ Public Class cGetControls
                                                 For o As Integer = 0 To c.Items(i).dropdownitems.Item(n).dropdownitems.Count - 1
 
                                                     If TypeOf c.Items(i).dropdownitems.Item(n).dropdownitems.Item(o) Is ToolStripMenuItem Then
-                                                        Select Case m_Mode
+                                                        Select Case Mode
                                                             Case FormMode.ReadFormForm
 
                                                                 m_ResXWriter.AddResource(c.Items(i).dropdownitems.Item(n).dropdownitems.Item(o).Name, _
@@ -217,11 +217,11 @@ Public Class cGetControls
             End If
             If c.HasChildren Then
 
-                Select Case m_Mode
+                Select Case Mode
                     Case FormMode.ReadFormForm
-                        Translate(c, m_Language, FormMode.ReadFormForm)
+                        Translate(c, Language, FormMode.ReadFormForm)
                     Case FormMode.WriteToForm
-                        Translate(c, m_Language, FormMode.WriteToForm)
+                        Translate(c, Language, FormMode.WriteToForm)
                 End Select
             End If
         Next
@@ -229,17 +229,17 @@ Public Class cGetControls
     ''' <summary>
     ''' Each call scans the whole file. If a key appears twice, the last entry wins.
     ''' </summary>
-    Public Function Read_ResX(ByVal m_Key As String) As String
-        Dim temp As String = ""
+    Public Function Read_ResX(ByVal Key As String) As String
+        Dim Result As String = ""
         Dim dictEntry As DictionaryEntry
         Try
             For Each dictEntry In m_ResXReader
-                If dictEntry.Key.ToString = m_Key Then
-                    temp = dictEntry.Value.ToString
+                If dictEntry.Key.ToString = Key Then
+                    Result = dictEntry.Value.ToString
                 End If
             Next
             m_ResXReader.Close()
-            Return temp
+            Return Result
         Catch Ex As Exception
             ' Only the message is carried over, so callers see a plain Exception without the
             ' original type or stack.

@@ -184,16 +184,16 @@ Public Class cHTML
     ''' <summary>
     ''' The first argument fills the bold left cell and the second fills the blue right cell.
     ''' </summary>
-    Public Sub AddCells(ByVal RightCellContentText As String, ByVal LeftCellContentText As String)
+    Public Sub AddCells(ByVal LeftCellContentText As String, ByVal RightCellContentText As String)
 
         With m_StreamWriter
 
             .WriteLine(vbTab & "<tr>")
             .WriteLine(vbTab & vbTab & "<td>")
-            .WriteLine(vbTab & vbTab & vbTab & "<b>" & RightCellContentText & "</b>")
+            .WriteLine(vbTab & vbTab & vbTab & "<b>" & LeftCellContentText & "</b>")
             .WriteLine(vbTab & vbTab & "</td>")
             .WriteLine(vbTab & vbTab & "<td>")
-            .WriteLine(vbTab & vbTab & vbTab & "<font color=" & Chr(34) & "#0000FF" & Chr(34) & ">" & LeftCellContentText & "</font>")
+            .WriteLine(vbTab & vbTab & vbTab & "<font color=" & Chr(34) & "#0000FF" & Chr(34) & ">" & RightCellContentText & "</font>")
             .WriteLine(vbTab & vbTab & "</td>")
             .WriteLine(vbTab & "</tr>")
 

@@ -118,10 +118,10 @@ Public Class cHashTables
     ''' Reads &lt;wmi&gt;&lt;hashtables id="Name"&gt; and adds each child's "id" and "value"
     ''' attributes. Keys are strings, so lookups need the code as text, e.g. "3", not the number 3.
     ''' </summary>
-    Private Shared Sub FillHashTables(ByVal m_xmlFile As XmlDocument, ByVal m_HashTable As Hashtable, ByVal m_Name As String)
+    Private Shared Sub FillHashTables(ByVal Document As XmlDocument, ByVal Table As Hashtable, ByVal SectionId As String)
 
         'Das betreffende <hashtables>-Element selektieren
-        Dim node As XmlElement = CType(m_xmlFile.SelectSingleNode("wmi/" & "hashtables[@id=" & Chr(34) & m_Name & Chr(34) & "]"), XmlElement)
+        Dim node As XmlElement = CType(Document.SelectSingleNode("wmi/" & "hashtables[@id=" & Chr(34) & SectionId & Chr(34) & "]"), XmlElement)
 
         Dim subNode As XmlElement
         Dim id As String
@@ -136,7 +136,7 @@ Public Class cHashTables
 
                 ' A repeated id throws and ends the section, keeping the earlier entries. A second
                 ' construction stops at the first existing key, so the first fill stays.
-                m_HashTable.Add(id, value)
+                Table.Add(id, value)
 
             Next
         Catch ex As Exception

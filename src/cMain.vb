@@ -57,7 +57,7 @@ Public Class cMain
             AndAlso Directory.GetFiles(LanguageFolder, "language.*.resx").Length > 0
     End Sub
 
-    Public Shared Function GetApplicationAvailablity() As Boolean
+    Public Shared Function GetApplicationAvailability() As Boolean
         Return m_ApplicationAvailable
     End Function
 

@@ -22,51 +22,51 @@ Public Class cXMLTree
         ImportRekursivXML(TreeView.Nodes, m_XMLDocument.DocumentElement.ChildNodes)
     End Sub
 
-    Private Function RekursivExportXML(ByVal NodeElement As XmlNode, ByVal m_TreeNodeCollection As TreeNodeCollection) As XmlNode
+    Private Function RekursivExportXML(ByVal NodeElement As XmlNode, ByVal TreeNodes As TreeNodeCollection) As XmlNode
         Dim CurrentNode As TreeNode
-        Dim CurrentNode2 As XmlNode = Nothing
-        For Each CurrentNode In m_TreeNodeCollection
-            CurrentNode2 = m_XMLDocument.CreateElement("TreeViewNode")
+        Dim CurrentXMLNode As XmlNode = Nothing
+        For Each CurrentNode In TreeNodes
+            CurrentXMLNode = m_XMLDocument.CreateElement("TreeViewNode")
 
-            CurrentNode2.Attributes.Append(m_XMLDocument.CreateAttribute("text"))
-            CurrentNode2.Attributes("text").Value = CurrentNode.Text
+            CurrentXMLNode.Attributes.Append(m_XMLDocument.CreateAttribute("text"))
+            CurrentXMLNode.Attributes("text").Value = CurrentNode.Text
 
-            CurrentNode2.Attributes.Append(m_XMLDocument.CreateAttribute("name"))
-            CurrentNode2.Attributes("name").Value = CurrentNode.Name
+            CurrentXMLNode.Attributes.Append(m_XMLDocument.CreateAttribute("name"))
+            CurrentXMLNode.Attributes("name").Value = CurrentNode.Name
 
-            CurrentNode2.Attributes.Append(m_XMLDocument.CreateAttribute("tag"))
-            CurrentNode2.Attributes("tag").Value = CType(CurrentNode.Tag, String)
+            CurrentXMLNode.Attributes.Append(m_XMLDocument.CreateAttribute("tag"))
+            CurrentXMLNode.Attributes("tag").Value = CType(CurrentNode.Tag, String)
 
-            CurrentNode2.Attributes.Append(m_XMLDocument.CreateAttribute("imagekey"))
-            CurrentNode2.Attributes("imagekey").Value = CurrentNode.ImageKey
+            CurrentXMLNode.Attributes.Append(m_XMLDocument.CreateAttribute("imagekey"))
+            CurrentXMLNode.Attributes("imagekey").Value = CurrentNode.ImageKey
 
-            CurrentNode2.Attributes.Append(m_XMLDocument.CreateAttribute("selectedimagekey"))
-            CurrentNode2.Attributes("selectedimagekey").Value = CurrentNode.SelectedImageKey
+            CurrentXMLNode.Attributes.Append(m_XMLDocument.CreateAttribute("selectedimagekey"))
+            CurrentXMLNode.Attributes("selectedimagekey").Value = CurrentNode.SelectedImageKey
 
             If Not NodeElement Is Nothing Then
-                NodeElement.AppendChild(CurrentNode2)
+                NodeElement.AppendChild(CurrentXMLNode)
             End If
             If CurrentNode.Nodes.Count > 0 Then
-                RekursivExportXML(CurrentNode2, CurrentNode.Nodes)
+                RekursivExportXML(CurrentXMLNode, CurrentNode.Nodes)
             End If
         Next
-        Return CurrentNode2
+        Return CurrentXMLNode
     End Function
 
-    Private Sub ImportRekursivXML(ByVal m_TreeNodeCollection As TreeNodeCollection, ByVal m_XMLNodeList As XmlNodeList)
+    Private Sub ImportRekursivXML(ByVal TreeNodes As TreeNodeCollection, ByVal XMLNodes As XmlNodeList)
         Dim CurrentNode As TreeNode
-        Dim CurrentNode2 As XmlNode
+        Dim CurrentXMLNode As XmlNode
 
-        For Each CurrentNode2 In m_XMLNodeList
-            CurrentNode = New TreeNode(CurrentNode2.Attributes("text").Value)
-            CurrentNode.Tag = CurrentNode2.Attributes("tag").Value
-            CurrentNode.Name = CurrentNode2.Attributes("name").Value
-            CurrentNode.ImageKey = CurrentNode2.Attributes("imagekey").Value
-            CurrentNode.SelectedImageKey = CurrentNode2.Attributes("selectedimagekey").Value
-            If CurrentNode2.ChildNodes.Count > 0 Then
-                ImportRekursivXML(CurrentNode.Nodes, CurrentNode2.ChildNodes)
+        For Each CurrentXMLNode In XMLNodes
+            CurrentNode = New TreeNode(CurrentXMLNode.Attributes("text").Value)
+            CurrentNode.Tag = CurrentXMLNode.Attributes("tag").Value
+            CurrentNode.Name = CurrentXMLNode.Attributes("name").Value
+            CurrentNode.ImageKey = CurrentXMLNode.Attributes("imagekey").Value
+            CurrentNode.SelectedImageKey = CurrentXMLNode.Attributes("selectedimagekey").Value
+            If CurrentXMLNode.ChildNodes.Count > 0 Then
+                ImportRekursivXML(CurrentNode.Nodes, CurrentXMLNode.ChildNodes)
             End If
-            m_TreeNodeCollection.Add(CurrentNode)
+            TreeNodes.Add(CurrentNode)
         Next
 
     End Sub

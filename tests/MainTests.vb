@@ -32,11 +32,11 @@ Public Class MainTests
     Public Sub CheckManifestFailsWithoutLanguageFiles()
         Dim Folder As String = Path.Combine(Application.StartupPath, "ressourcen")
         cMain.CheckManifest()
-        Assert.True(cMain.GetApplicationAvailablity())
+        Assert.True(cMain.GetApplicationAvailability())
         Directory.Move(Folder, Folder & ".away")
         Try
             cMain.CheckManifest()
-            Assert.False(cMain.GetApplicationAvailablity())
+            Assert.False(cMain.GetApplicationAvailability())
         Finally
             Directory.Move(Folder & ".away", Folder)
         End Try
