@@ -26,7 +26,7 @@ Public Class PieChart
         m_BitmapLight = Nothing
         m_BitmapLabel = Nothing
         Dim vPieRadius As Integer
-        Dim lastselectedslice As Integer = 0
+        Dim vLastLabelY As Integer = 0
         Dim vGraphics As Graphics = PicBox.CreateGraphics
         m_BitmapDark = New Bitmap(PicBox.ClientSize.Width, PicBox.ClientSize.Height, vGraphics)
         m_BitmapLight = New Bitmap(PicBox.ClientSize.Width, PicBox.ClientSize.Height, vGraphics)
@@ -41,18 +41,18 @@ Public Class PieChart
         Dim vWidthFraction As Single = 0.625
         Dim vPieWidth As Integer = Convert.ToInt32(vWidth * vWidthFraction)
         ' For a 400x300 box, this gives a 250x180 pie area at left 75, top 60, and a drawn ellipse
-        ' 230 wide by 140 high. The variable names for width and height are crossed.
+        ' 230 wide by 140 high.
         Dim vTop As Integer = Math.Round((vHeight - vPieHeight) / 2)
         Dim vLeft As Integer = Math.Round((vWidth - vPieWidth) / 2)
         Dim vShadow As Double = 10
         Dim vShadowPad As Integer = vShadow * 2
         Dim vCenterPad As Integer = 20
-        Dim vEllipseWidth As Integer = vPieHeight - vShadowPad - vCenterPad
-        Dim vEllipseHeight As Integer = vPieWidth - vShadowPad
+        Dim vEllipseHeight As Integer = vPieHeight - vShadowPad - vCenterPad
+        Dim vEllipseWidth As Integer = vPieWidth - vShadowPad
         Dim vScaleX As Single = 1
-        Dim vScaleY As Single = (vEllipseWidth / vEllipseHeight)
-        If vEllipseWidth > vEllipseHeight Then
-            vScaleX = vEllipseHeight / vEllipseWidth
+        Dim vScaleY As Single = (vEllipseHeight / vEllipseWidth)
+        If vEllipseHeight > vEllipseWidth Then
+            vScaleX = vEllipseWidth / vEllipseHeight
             vScaleY = 1
         End If
 
@@ -64,23 +64,22 @@ Public Class PieChart
             If vAngles(vCtr + 1) <> vAngles(vCtr) Then
                 Dim vAngle As Integer = vAngles(vCtr) + (vAngles(vCtr + 1) - vAngles(vCtr)) / 2
                 Dim vRadians As Double = vAngle / 57.29577951308232
-                Dim vSingleArraySlice As Short = vCounter Mod m_Colors.Length
-                Dim vShade As Color = DarkShade(m_Colors(vSingleArraySlice))
+                Dim vColorIndex As Short = vCounter Mod m_Colors.Length
+                Dim vShade As Color = DarkShade(m_Colors(vColorIndex))
                 ' Shifts each slice ten pixels outward along its middle angle, scaled to the
                 ' ellipse, which separates the wedges.
                 Dim vEllipseLeft As Integer = Convert.ToInt32(vShadow * (Math.Cos(vRadians) * vScaleX)) + vShadow + vLeft
-                Dim vEllipeTop As Integer = Convert.ToInt32(vShadow * (Math.Sin(vRadians) * vScaleY)) + vShadow + vTop
-                vGraphicsDark.FillPie(New SolidBrush(vShade), vEllipseLeft, vEllipeTop, vEllipseHeight, vEllipseWidth, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
+                Dim vEllipseTop As Integer = Convert.ToInt32(vShadow * (Math.Sin(vRadians) * vScaleY)) + vShadow + vTop
+                vGraphicsDark.FillPie(New SolidBrush(vShade), vEllipseLeft, vEllipseTop, vEllipseWidth, vEllipseHeight, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
                 vCounter += 1
-                vGraphicsLight.FillPie(New SolidBrush(m_Colors(vSingleArraySlice)), vEllipseLeft, vEllipeTop, vEllipseHeight, vEllipseWidth, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
+                vGraphicsLight.FillPie(New SolidBrush(m_Colors(vColorIndex)), vEllipseLeft, vEllipseTop, vEllipseWidth, vEllipseHeight, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
             End If
         Next
-        If vEllipseWidth > vEllipseHeight Then
-            vPieRadius = Math.Round(vEllipseWidth / 2)
-        Else
+        If vEllipseHeight > vEllipseWidth Then
             vPieRadius = Math.Round(vEllipseHeight / 2)
+        Else
+            vPieRadius = Math.Round(vEllipseWidth / 2)
         End If
-        lastselectedslice = 0
         For vCtr = vAngles.GetLowerBound(0) To vAngles.GetUpperBound(0) - 1
             Dim vLabelpad As Integer = vPieRadius + 10
             Dim vLabelWidth As Double = 30
@@ -93,46 +92,46 @@ Public Class PieChart
 
                 Dim vX2 As Integer = Convert.ToInt32(vLabelPieRadius * (Math.Cos(vRadians) * vScaleX)) + vShadow + vLeft
                 Dim vY2 As Integer = Convert.ToInt32(vLabelPieRadius * (Math.Sin(vRadians) * vScaleY)) + vShadow + vTop
-                vX = vX + vEllipseHeight / 2
-                vY = vY + vEllipseWidth / 2
-                vX2 = vX2 + vEllipseHeight / 2
-                vY2 = vY2 + vEllipseWidth / 2
+                vX = vX + vEllipseWidth / 2
+                vY = vY + vEllipseHeight / 2
+                vX2 = vX2 + vEllipseWidth / 2
+                vY2 = vY2 + vEllipseHeight / 2
                 Dim xEnd As Integer = vX2
                 Dim yEnd As Integer = vY2
                 vGraphicsLabel.DrawLine(Pens.DarkGray, vX, vY, vX2, vY2)
-                Dim CampSlope As Integer = 1
+                Dim vSlopeSign As Integer = 1
                 Dim top As Integer
                 Dim bottom As Integer
                 If yEnd > vY Then
-                    CampSlope = 1
+                    vSlopeSign = 1
                     bottom = yEnd
                     top = vY
                 Else
-                    CampSlope = -1
+                    vSlopeSign = -1
                     bottom = vY
                     top = yEnd
                 End If
                 Dim hypotenuse As Short = 5
-                Dim CampTotal As Short = 3
+                Dim vLabelNudge As Short = 3
                 Dim slope As Single = top / bottom
                 Dim horizontalLineSize As Integer = 8
                 Dim horizontalLineOffset As Integer = 20
 
-                Dim horizontalLineAdjustment As Integer = Convert.ToInt32(slope * hypotenuse * CampSlope)
+                Dim horizontalLineAdjustment As Integer = Convert.ToInt32(slope * hypotenuse * vSlopeSign)
                 Dim YOffset As Integer = horizontalLineSize * 0.66
-                CampTotal = CampTotal * CampSlope
+                vLabelNudge = vLabelNudge * vSlopeSign
 
                 ' Pushes this label's end point at least seven pixels from the previous label's
                 ' end point so texts do not overlap. The starting 0 means the first label only
                 ' moves when it is within six pixels of the top.
-                While Math.Abs(yEnd - lastselectedslice) <= horizontalLineSize - 2
-                    yEnd = yEnd + (1 * CampSlope)
+                While Math.Abs(yEnd - vLastLabelY) <= horizontalLineSize - 2
+                    yEnd = yEnd + (1 * vSlopeSign)
                 End While
-                ' Holds the previous label's end point for the next slice, despite its name.
-                lastselectedslice = yEnd
+                ' Holds the previous label's end point for the next slice.
+                vLastLabelY = yEnd
                 yEnd = yEnd + horizontalLineAdjustment
                 Dim xStartLine As Integer = xEnd - horizontalLineOffset
-                Dim yStartLine As Integer = yEnd + horizontalLineAdjustment - YOffset + CampTotal
+                Dim yStartLine As Integer = yEnd + horizontalLineAdjustment - YOffset + vLabelNudge
                 vGraphicsLabel.DrawLine(Pens.DarkGray, vX2, vY2, xEnd, yEnd)
                 Dim textfont As New Font(FontFamily.GenericMonospace, 8, FontStyle.Regular, GraphicsUnit.Point)
                 ' Values are bytes; 1572864 shows as 1.50 MB.
@@ -164,8 +163,8 @@ Public Class PieChart
         Dim vCtr As Integer
 
         Dim bmpTemp As Bitmap
-        Dim Gsection As Graphics = PicBox.CreateGraphics
-        bmpTemp = New Bitmap(PicBox.ClientSize.Width, PicBox.ClientSize.Height, Gsection)
+        Dim vBoxGraphics As Graphics = PicBox.CreateGraphics
+        bmpTemp = New Bitmap(PicBox.ClientSize.Width, PicBox.ClientSize.Height, vBoxGraphics)
         Dim vGraphics As Graphics = Graphics.FromImage(bmpTemp)
 
         Dim vHeight As Integer = PicBox.Height
@@ -179,17 +178,17 @@ Public Class PieChart
         Dim vShadow As Double = 10
         Dim vShadowPad As Integer = vShadow * 2
         Dim vCenterPad As Integer = 20
-        Dim vEllipseWidth As Integer = vPieHeight - vShadowPad - vCenterPad
-        Dim vEllipseHeight As Integer = vPieWidth - vShadowPad
+        Dim vEllipseHeight As Integer = vPieHeight - vShadowPad - vCenterPad
+        Dim vEllipseWidth As Integer = vPieWidth - vShadowPad
         Dim vScaleX As Single = 1
-        Dim vScaleY As Single = (vEllipseWidth / vEllipseHeight)
+        Dim vScaleY As Single = (vEllipseHeight / vEllipseWidth)
 
-        If vEllipseWidth > vEllipseHeight Then
-            vScaleX = vEllipseHeight / vEllipseWidth
+        If vEllipseHeight > vEllipseWidth Then
+            vScaleX = vEllipseWidth / vEllipseHeight
             vScaleY = 1
         End If
 
-        Dim iangle As Integer = -1
+        Dim vSliceIndex As Integer = -1
         For vCtr = vAngles.GetLowerBound(0) To vAngles.GetUpperBound(0) - 1
             ' The hit test paints each slice black in turn and reads the pixel under (X, Y).
             ' Earlier slices were already tested and missed that pixel, so black here means the
@@ -199,22 +198,22 @@ Public Class PieChart
                 Dim vRadians As Double = vAngle / 57.29577951308232
                 Dim vX As Integer = Convert.ToInt32(vShadow * (Math.Cos(vRadians) * vScaleX)) + vShadow + vLeft
                 Dim vY As Integer = Convert.ToInt32(vShadow * (Math.Sin(vRadians) * vScaleY)) + vShadow + vTop
-                vGraphics.FillPie(New SolidBrush(Color.Black), vX, vY, vEllipseHeight, vEllipseWidth, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
+                vGraphics.FillPie(New SolidBrush(Color.Black), vX, vY, vEllipseWidth, vEllipseHeight, vAngles(vCtr), vAngles(vCtr + 1) - vAngles(vCtr))
                 Dim pc As Color = bmpTemp.GetPixel(X, Y)
                 If pc.ToArgb = Color.Black.ToArgb Then
-                    iangle = vCtr
+                    vSliceIndex = vCtr
                     Exit For
                 End If
 
             End If
         Next
-        Gsection.Dispose()
+        vBoxGraphics.Dispose()
         vGraphics.Dispose()
         bmpTemp.Dispose()
 
         ' Index into m_Names and m_Values, since angles k to k+1 belong to value k. Returns -1
         ' when the point is on no slice.
-        Return iangle
+        Return vSliceIndex
     End Function
 
 
@@ -283,8 +282,7 @@ Public Class PieChart
         If G < 0 Then G = 0
         If B < 0 Then B = 0
 
-        Dim vReducedColor As Color = Color.FromArgb(Colr.A, R, G, B)
-        Return vReducedColor
+        Return Color.FromArgb(Colr.A, R, G, B)
     End Function
 
     Sub New()

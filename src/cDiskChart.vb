@@ -61,7 +61,7 @@ Public Class cDiskChart
     Private m_PageSetupDialog As New PageSetupDialog
     Private m_Progress As Threading.Thread
     Private m_ProgressForm As uiProgress
-    Private Sub cCharting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cDiskChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.m_TreeXML = New Xml.XmlDocument
         Me.m_RefreshTarget = RefreshTargets.Drive
         Me.m_SortType = SortTypes.AlphaAsc
@@ -90,7 +90,7 @@ Public Class cDiskChart
         Call Me.RefreshTreeDisplay("")
     End Sub
 
-    Private Sub RefreshTreeDisplay(ByVal m_Path As String)
+    Private Sub RefreshTreeDisplay(ByVal sPath As String)
 
 
         'if we have data to work with..
@@ -98,16 +98,16 @@ Public Class cDiskChart
             ' clear out the treeview
             Me.tvDirectory.Nodes.Clear()
             'process the XMl to create the treeview
-            Call Me.AddTreeViewChildNodes(Me.tvDirectory.Nodes, Me.m_TreeXML.ChildNodes(0), m_Path)
+            Call Me.AddTreeViewChildNodes(Me.tvDirectory.Nodes, Me.m_TreeXML.ChildNodes(0), sPath)
         End If
 
         'draw the piechart to reflect new size data
-        Call Me.DrawPieChart(m_Path)
+        Call Me.DrawPieChart(sPath)
     End Sub
 
     'helper function to process a node
-    Private Sub AddTreeViewChildNodes(ByVal m_ParentNodes As System.Windows.Forms.TreeNodeCollection, _
-                                      ByVal m_XMLNode As Xml.XmlNode, ByVal m_ExpandedPath As String)
+    Private Sub AddTreeViewChildNodes(ByVal ParentNodes As System.Windows.Forms.TreeNodeCollection, _
+                                      ByVal xNode As Xml.XmlNode, ByVal ExpandedPath As String)
         'define MB as size indicator
         Dim sFSUnit As String = "MB"
         Dim lSize As Int64 = 0
@@ -118,33 +118,31 @@ Public Class cDiskChart
         Dim sText As String
 
         'make sure it's not the root node
-        If m_XMLNode.Name <> "root" Then
+        If xNode.Name <> "root" Then
             'calculate size of files contained directly in node
-            lSize = 0
-            dblFolderSize = 0
 
             'Try to make filesize readable.
-            lSize = Convert.ToInt64(m_XMLNode.Attributes("filesize").Value)
+            lSize = Convert.ToInt64(xNode.Attributes("filesize").Value)
             ' Bytes to MB, e.g. 1,572,864 / 1024 / 1024 = 1.50.
             dblFolderSize = lSize / 1024 / 1024
             If dblFolderSize > 0 Then
                 Dim sSize As String = Format(dblFolderSize, "##,###,##0.00")
                 ' Padding to 15 characters right-aligns the sizes down the tree.
-                sText = sSize.ToString.PadLeft(15, " ")
+                sText = sSize.PadLeft(15, " "c)
                 ' SliceToNode finds this entry by the " [Files]" text, so it must stay in the
                 ' label.
                 sText = sText & " " + sFSUnit + " [Files]"
 
-                tn = m_ParentNodes.Add(sText)
+                tn = ParentNodes.Add(sText)
                 tn.ImageIndex = 0
                 tn.SelectedImageIndex = 0
                 ' Tags hold the XML pathname; FindNode and RefreshTreeData look nodes up by it.
-                tn.Tag = m_XMLNode.Attributes("pathname").Value
+                tn.Tag = xNode.Attributes("pathname").Value
             End If
 
             Dim tmpXMLSort As XMLSort
 
-            Dim al As ArrayList = Me.SortChildren(m_XMLNode)
+            Dim al As ArrayList = Me.SortChildren(xNode)
             Dim tmpNextXML As Xml.XmlNode
 
             For Each i As Object In al
@@ -153,15 +151,15 @@ Public Class cDiskChart
 
                 fPathNode = tmpXMLSort.m_TotalSize / 1024 / 1024
                 Dim sSize As String = Format(fPathNode, "##,###,##0.00")
-                sText = sSize.ToString.PadLeft(15, " ") + " " + sFSUnit + " " + tmpXMLSort.m_Text
+                sText = sSize.PadLeft(15, " "c) + " " + sFSUnit + " " + tmpXMLSort.m_Text
 
-                tn = m_ParentNodes.Add(sText)
+                tn = ParentNodes.Add(sText)
                 tn.ImageIndex = 1
                 tn.SelectedImageIndex = 1
                 tn.Tag = tmpNextXML.Attributes("pathname").Value
 
                 'figure out if we should expand this node
-                If CStr(tn.Tag) = m_ExpandedPath Then
+                If CStr(tn.Tag) = ExpandedPath Then
                     'yup we found the expanded node
                     tn.EnsureVisible()
                     tn.Expand()
@@ -169,31 +167,31 @@ Public Class cDiskChart
                 End If
 
                 'recurse down to the next level
-                Call Me.AddTreeViewChildNodes(tn.Nodes, tmpNextXML, m_ExpandedPath)
+                Call Me.AddTreeViewChildNodes(tn.Nodes, tmpNextXML, ExpandedPath)
             Next
         Else
 
             'we have enterted the root node. Skip it by calling ourself with the child node
-            Call Me.AddTreeViewChildNodes(m_ParentNodes, m_XMLNode.ChildNodes(0), m_ExpandedPath)
+            Call Me.AddTreeViewChildNodes(ParentNodes, xNode.ChildNodes(0), ExpandedPath)
         End If
     End Sub
 
-    Private Function SortChildren(ByVal m_XMLNode As Xml.XmlNode) As ArrayList
+    Private Function SortChildren(ByVal xNode As Xml.XmlNode) As ArrayList
         Dim l_AL As New ArrayList
         Dim sTemp() As String
-        Dim lSubDirSize As Long
+        Dim lTotalSize As Long
         Dim lDirSize As Long = 0
         Dim t_XMLSort As XMLSort
-        For Each o_Node As Xml.XmlNode In m_XMLNode.ChildNodes
-            sTemp = o_Node.Attributes("pathname").Value.ToString.Split("\"c)
+        For Each o_Node As Xml.XmlNode In xNode.ChildNodes
+            sTemp = o_Node.Attributes("pathname").Value.Split("\"c)
             lDirSize = Convert.ToInt64(o_Node.Attributes("filesize").Value)
 
             ' A folder's total is its own files plus everything below it, e.g. 1,000 + 4,000 bytes
             ' gives 5,000.
-            lSubDirSize = Convert.ToInt64(o_Node.Attributes("subdirsize").Value) + lDirSize
+            lTotalSize = Convert.ToInt64(o_Node.Attributes("subdirsize").Value) + lDirSize
             With t_XMLSort
                 .m_SortType = Me.m_SortType
-                .m_TotalSize = lSubDirSize
+                .m_TotalSize = lTotalSize
                 ' Only the last path segment is shown, e.g. "Docs" for "C:\Users\Docs".
                 .m_Text = sTemp(sTemp.Length - 1)
                 .m_XML = o_Node
@@ -205,20 +203,20 @@ Public Class cDiskChart
         Return l_AL
     End Function
 
-    Private Function DriveToFilename(ByVal m_Path As String) As String
+    Private Function DriveToFilename(ByVal sPath As String) As String
         Dim sTemp() As String
         'remove the VolumeSeparator from the drive
-        sTemp = m_Path.Replace(System.IO.Path.VolumeSeparatorChar, "").Split(System.IO.Path.DirectorySeparatorChar)
+        sTemp = sPath.Replace(System.IO.Path.VolumeSeparatorChar, "").Split(System.IO.Path.DirectorySeparatorChar)
 
         'sTemp(0) will contain the drive letter or share name
         Return sTemp(0) + ".xml"
     End Function
 
-    Private Sub LoadFromXML(ByVal m_Path As String)
+    Private Sub LoadFromXML(ByVal sPath As String)
         'if the xml file exists...
-        If IO.File.Exists(m_Path) Then
+        If IO.File.Exists(sPath) Then
             'load it into the xml document
-            Me.m_TreeXML.Load(m_Path)
+            Me.m_TreeXML.Load(sPath)
 
             'refresh the display
             Me.RefreshTreeDisplay()
@@ -269,14 +267,12 @@ Public Class cDiskChart
 #End Region
 
 #Region "Piechart"
-    Private Function FindNode(ByVal m_Path As String) As Xml.XmlNode
-        Dim m_strPath As String = m_Path
-
+    Private Function FindNode(ByVal sPath As String) As Xml.XmlNode
         'decompose the path into elements
-        Dim sTemp() As String = m_strPath.Split(System.IO.Path.DirectorySeparatorChar)
+        Dim sTemp() As String = sPath.Split(System.IO.Path.DirectorySeparatorChar)
 
         'track the evolving path
-        Dim sTemp2 As String = ""
+        Dim sCurrentPath As String = ""
 
         'define working variable
         Dim n_Node As Xml.XmlNode
@@ -288,19 +284,19 @@ Public Class cDiskChart
         For iCount As Short = 0 To sTemp.Length - 1
 
             'see if this is root node
-            If sTemp2 = "" Then
+            If sCurrentPath = "" Then
 
                 'if it is, start adding the path together
-                sTemp2 = sTemp(iCount) & System.IO.Path.DirectorySeparatorChar
+                sCurrentPath = sTemp(iCount) & System.IO.Path.DirectorySeparatorChar
 
             Else
                 'we are in a subdir, so add it plus a delimiter
                 If iCount > 1 Then
                     ' Only the second segment is appended without a separator, because the first
                     ' already ends in one.
-                    sTemp2 = sTemp2 & System.IO.Path.DirectorySeparatorChar & sTemp(iCount)
+                    sCurrentPath = sCurrentPath & System.IO.Path.DirectorySeparatorChar & sTemp(iCount)
                 Else
-                    sTemp2 = sTemp2 & sTemp(iCount)
+                    sCurrentPath = sCurrentPath & sTemp(iCount)
                 End If
             End If
 
@@ -309,7 +305,7 @@ Public Class cDiskChart
                 ' When no child matches, n_Node stays put, so the result is the deepest node that
                 ' did match; an empty path returns the root element unless a child's pathname is
                 ' exactly the separator.
-                If o_Sub.Attributes("pathname").Value = sTemp2 Then
+                If o_Sub.Attributes("pathname").Value = sCurrentPath Then
                     n_Node = o_Sub
                     Exit For
                 End If
@@ -320,31 +316,29 @@ Public Class cDiskChart
         Return n_Node
     End Function
 
-    Private Sub SetPiechartValues(ByVal m_sPath As String)
+    Private Sub SetPiechartValues(ByVal sPath As String)
         Dim al_SortedList As ArrayList
         Dim l_Size As Long
 
-        Dim o_RootNode As Xml.XmlNode = Me.FindNode(m_sPath)
+        Dim o_RootNode As Xml.XmlNode = Me.FindNode(sPath)
 
 
         'get a sorted list of the nodes we want
         al_SortedList = Me.SortChildren(o_RootNode)
 
-        l_Size = 0
-
         'special case for root drive
-        If m_sPath = "" Then
+        If sPath = "" Then
             ' The root element has no "filesize" of its own, so the empty path switches to its
             ' first child before sizes are read.
             o_RootNode = o_RootNode.ChildNodes(0)
             al_SortedList = Me.SortChildren(o_RootNode)
         End If
 
-        l_Size = Convert.ToInt64(o_RootNode.Attributes("filesize").Value.ToString)
+        l_Size = Convert.ToInt64(o_RootNode.Attributes("filesize").Value)
 
         ' At drive level the "[Files]" slice is always added, even at zero size; below that it is
         ' added only when the folder holds files directly.
-        If l_Size > 0 Or m_sPath = "" Then
+        If l_Size > 0 Or sPath = "" Then
             'add an entry for files at the current level
             Me.m_PieChart.AddValue(" [Files]", CStr(l_Size))
         End If
@@ -358,12 +352,12 @@ Public Class cDiskChart
 
     End Sub
 
-    Private Sub DrawPieChart(ByVal m_Path As String)
+    Private Sub DrawPieChart(ByVal sPath As String)
         'This function sets the values on the pie chart.
 
         'so now use the data to set up a piechart
         PieChart.ClearValues()
-        Call Me.SetPiechartValues(m_Path)
+        Call Me.SetPiechartValues(sPath)
 
         'now that the pie objects are set, call the drawchart method
         Me.m_PieChart.DrawChart(Me.picChart)
@@ -596,10 +590,10 @@ Public Class cDiskChart
     End Sub
 
     Private Sub cmd_SaveChart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_SaveChart.Click
-        Dim ofImage As New SaveFileDialog
+        Dim sfdImage As New SaveFileDialog
 
         'only accept bmp files..
-        With ofImage
+        With sfdImage
             .Filter = "Bitmap|*.bmp"
             If .ShowDialog = DialogResult.OK Then
                 Dim i_SaveImage As Bitmap

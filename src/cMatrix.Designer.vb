@@ -4,7 +4,7 @@ Partial Class cMatrix
 
     'UserControl overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        m_Flag = True
+        m_StopThread = True
         m_Thread.Abort()
         MyBase.Dispose(disposing)
     End Sub

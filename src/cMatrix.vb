@@ -41,7 +41,7 @@ Public Class cMatrix
     Private m_LowerText As String = "0 %"
     Private m_MatrixName As String = ""
     Private m_Mover As Integer = 0
-    Private m_Flag As Boolean = False
+    Private m_StopThread As Boolean = False
     Private m_Value As Integer = 0
     Private m_Values As ArrayList = New ArrayList
     Private m_Minimum As Integer = 0
@@ -181,20 +181,20 @@ Public Class cMatrix
     End Property
 
     Public Sub RefreshingThread()
-        ' Ends once Dispose sets m_Flag. The flag is checked only once per tick.
-        Do Until m_Flag = True
+        ' Ends once Dispose sets m_StopThread. The flag is checked only once per tick.
+        Do Until m_StopThread = True
             ' With a grid of 10 this runs 0, 2, 4, 6, 8, 0, so the lines shift by one grid step
             ' and then repeat.
-            If m_Mover >= m_GridSize - 2 Then
+            If m_Mover >= m_GridSize - m_Division Then
                 m_Mover = 0
             Else
-                m_Mover = m_Mover + 2
+                m_Mover = m_Mover + m_Division
             End If
             ' The buffer fills up to Width / 2 samples. After that the oldest sample is dropped
             ' and the newest goes at the end. A width of 200 holds 100 samples. The lock keeps
             ' OnResize from trimming the buffer while it is shifted.
             SyncLock m_Values
-                If m_Values.Count < Width / 2 Then
+                If m_Values.Count < Width / m_Division Then
                     m_Values.Add(m_Value)
                 Else
                     Dim i As Integer
@@ -208,7 +208,7 @@ Public Class cMatrix
                 End If
             End SyncLock
             Invalidate()
-            Thread.Sleep(CInt(m_Refreshing))
+            Thread.Sleep(m_Refreshing)
         Loop
     End Sub
 
@@ -232,7 +232,7 @@ Public Class cMatrix
         For k = 1 To (m_Values.Count - 1)
             ' The newest sample sits at the right edge. Maximum maps to the top and Minimum to the
             ' bottom. With height 100 and range 0..100, a value of 75 is drawn at y = 25.
-            e.Graphics.DrawLine(Pens.Yellow, Width - 2 * (m_Values.Count - k), CInt(Height * (Maximum - CInt(m_Values(k))) / (Maximum - Minimum)), Width - 2 * (m_Values.Count - k + 1), CInt(Height * (Maximum - CInt(m_Values(k - 1))) / (Maximum - Minimum)))
+            e.Graphics.DrawLine(Pens.Yellow, Width - m_Division * (m_Values.Count - k), CInt(Height * (Maximum - CInt(m_Values(k))) / (Maximum - Minimum)), Width - m_Division * (m_Values.Count - k + 1), CInt(Height * (Maximum - CInt(m_Values(k - 1))) / (Maximum - Minimum)))
         Next
         ' Drawn last so that grid lines and curve never cover the border.
         ControlPaint.DrawBorder3D(e.Graphics, 0, 0, Width, Height, Border3DStyle.Flat)
@@ -243,20 +243,20 @@ Public Class cMatrix
         '
         ' Zeichnen des Hintergrundes
         '
-        Dim m_Brush As SolidBrush = New SolidBrush(Color.FromArgb(64, Color.White))
+        Dim BandBrush As SolidBrush = New SolidBrush(Color.FromArgb(64, Color.White))
         ' Band from UpperRange down to LowerRange. With height 100, range 0..100, upper 100 and
         ' lower 75, it starts at y 0 and is 25 high.
-        Dim m_Rect As Rectangle = New Rectangle(0, CInt((Maximum - UpperRange) / (Maximum - Minimum) * Height), Width, CInt((UpperRange - LowerRange) / (Maximum - Minimum) * Height))
-        pevent.Graphics.FillRectangle(m_Brush, m_Rect)
-        m_Brush.Dispose()
+        Dim BandRect As Rectangle = New Rectangle(0, CInt((Maximum - UpperRange) / (Maximum - Minimum) * Height), Width, CInt((UpperRange - LowerRange) / (Maximum - Minimum) * Height))
+        pevent.Graphics.FillRectangle(BandBrush, BandRect)
+        BandBrush.Dispose()
         pevent.Graphics.DrawString(m_UpperText.ToString, Me.Font, Brushes.Green, 0, 1)
         pevent.Graphics.DrawString(m_LowerText.ToString, Me.Font, Brushes.Green, 0, Me.Height - Me.Font.Height - 1)
-        Dim m_NameFont As Font = New Font(Me.Font.Name, 24)
-        Dim m_Size As Single = pevent.Graphics.MeasureString(m_MatrixName.ToString, m_NameFont).Width
+        Dim NameFont As Font = New Font(Me.Font.Name, 24)
+        Dim NameWidth As Single = pevent.Graphics.MeasureString(m_MatrixName.ToString, NameFont).Width
         ' Centred horizontally using the width measured at 24 points. The vertical offset uses the
         ' control's own font height.
-        pevent.Graphics.DrawString(m_MatrixName.ToString, m_NameFont, Brushes.RoyalBlue, CSng(Me.Width / 2 - m_Size / 2), CSng(Me.Height / 2 - Me.Font.Height))
-        m_NameFont.Dispose()
+        pevent.Graphics.DrawString(m_MatrixName.ToString, NameFont, Brushes.RoyalBlue, CSng(Me.Width / 2 - NameWidth / 2), CSng(Me.Height / 2 - Me.Font.Height))
+        NameFont.Dispose()
     End Sub
 
     Protected Overrides ReadOnly Property DefaultSize() As System.Drawing.Size
@@ -270,8 +270,8 @@ Public Class cMatrix
         ' Trims the oldest samples when the control shrinks. When it widens, the thread lets the
         ' buffer grow again.
         SyncLock m_Values
-            If m_Values.Count > Width / 2 Then
-                m_Values.RemoveRange(0, m_Values.Count - CInt(Width / 2))
+            If m_Values.Count > Width / m_Division Then
+                m_Values.RemoveRange(0, m_Values.Count - CInt(Width / m_Division))
             End If
         End SyncLock
     End Sub
