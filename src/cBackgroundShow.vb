@@ -16,7 +16,6 @@ Public Class cBackgroundShow
   Private dlg_FontDialog As FontDialog
 
   Private Sub pan_InfoColor_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pan_InfoColor.Paint
-    Dim grfObj As IDeviceContext
     Dim hdcDesktop As IntPtr
     Dim strSize As SizeF
     Dim ptDrawText As Point
@@ -24,14 +23,13 @@ Public Class cBackgroundShow
     ' is held.
     strSize = GetStringSizeF(e, m_Text)
     hdcDesktop = e.Graphics.GetHdc
-    grfObj = e.Graphics
     ' Centres the text, e.g. panel 185 wide, text 61 wide: 92.5 - 30.5 = 62.
     ptDrawText.X = CInt((pan_InfoColor.Width / 2) - (strSize.Width / 2))
     ptDrawText.Y = CInt((pan_InfoColor.Height / 2) - (strSize.Height / 2))
     ' Fills the panel with the desktop wallpaper; the text must be drawn only after ReleaseHdc.
     PaintDesktop(hdcDesktop)
     e.Graphics.ReleaseHdc(hdcDesktop)
-    System.Windows.Forms.TextRenderer.DrawText(grfObj, Me.SetText, Me.SetFont, ptDrawText, Me.SetColor)
+    System.Windows.Forms.TextRenderer.DrawText(e.Graphics, Me.SetText, Me.SetFont, ptDrawText, Me.SetColor)
   End Sub
 
 

@@ -4,7 +4,7 @@ Public Class uiDesk
 
 #Region " ---Private Declarations--- "
     Private m_OsVersion As String = String.Empty
-    Private m_MemoryLoad As String = String.Empty
+    Private m_AvailableMemory As String = String.Empty
     Private m_SystemUpTime As String = String.Empty
     Private m_UserName As String = String.Empty
     Private m_MachineName As String = String.Empty
@@ -88,11 +88,11 @@ Public Class uiDesk
         MeasureFormWidth()
         ' Places the form in the bottom-right corner of the primary working area. For example, a
         ' 1920x1040 area and a 300x185 form give (1620, 855).
-        Dim PrimaryMonitorWidth As Integer = Screen.PrimaryScreen.WorkingArea.Width - Me.Width
-        Dim PrimaryMonitorHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
+        Dim FormLeft As Integer = Screen.PrimaryScreen.WorkingArea.Width - Me.Width
+        Dim FormTop As Integer = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
 
         With Me
-            Me.Location = New Point(PrimaryMonitorWidth, PrimaryMonitorHeight)
+            Me.Location = New Point(FormLeft, FormTop)
             Me.TopMost = True
             ' Text drawn through this Graphics is not redrawn by Paint. The one-second timer
             ' repaints it on every tick.
@@ -171,12 +171,12 @@ Public Class uiDesk
 
         ForeBrush = New SolidBrush(m_DeskColor)
 
-        Dim ArrIP As New ArrayList
+        Dim ArrIP As ArrayList
 
         '-------------------------------------------------------
         '-- Get Available Memory
         '-------------------------------------------------------
-        m_MemoryLoad = cCounters.m_PerfMemory.NextValue
+        m_AvailableMemory = cCounters.m_PerfMemory.NextValue
         m_SystemUpTime = cMain.GetWindowsUpTime()
         m_NumberProcess = cMain.GetProcessCount()
         ArrIP = cMain.GetIP()
@@ -186,13 +186,13 @@ Public Class uiDesk
             '-------------------------------------------------------
             '-- Clear old text
             '-------------------------------------------------------
-            m_Graphics.Clear(Color.FromArgb(255, 128, 0))
+            m_Graphics.Clear(Me.TransparencyKey)
 
             '-------------------------------------------------------
             '-- Add Text
             '-------------------------------------------------------
             m_Graphics.DrawString(m_Translate.Read_ResX("DeskOS") & m_OsVersion, DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1
-            m_Graphics.DrawString(m_Translate.Read_ResX("DeskAvailableMemory") & m_MemoryLoad & " MB", DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1
+            m_Graphics.DrawString(m_Translate.Read_ResX("DeskAvailableMemory") & m_AvailableMemory & " MB", DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1
             m_Graphics.DrawString(m_Translate.Read_ResX("DeskUptime") & m_SystemUpTime, DeskFont, ForeBrush, 0, Y * RowHeight) : Y += 1
 
             If ShowUser = True Then
