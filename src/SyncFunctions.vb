@@ -296,7 +296,7 @@ Public Class cSendMail
     ''' message is shown and nothing is started.
     ''' </summary>
     Public Sub CreateDebugMail()
-        Dim _Datei As New IO.FileInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware\UnexpectedError.txt"))
+        Dim _Datei As New IO.FileInfo(cMain.GetLocalApplicationFolder() & "UnexpectedError.txt")
 
         If Not _Datei.Exists Then
             MsgBox(m_Translate.Read_ResX("MsgNoDebugFile"), MsgBoxStyle.Exclamation)
@@ -359,7 +359,7 @@ Public Class cSendMail
         ''' Zur Nachverfolgung des Ursprungs für Fehlermeldungen
         Dim ipServer As String = ""
 
-        Dim _Datei As New IO.FileInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware\UnexpectedError.txt"))
+        Dim _Datei As New IO.FileInfo(cMain.GetLocalApplicationFolder() & "UnexpectedError.txt")
 
         If Not _Datei.Exists Then
             Throw New Exception(m_Translate.Read_ResX("MsgNoDebugFile"))
@@ -678,7 +678,7 @@ Public Class cUpdateHelper
     ''' </summary>
     Public Function ReadXMLPath() As ArrayList
         Dim lPath As New ArrayList
-        Dim lReader As New System.Xml.XmlTextReader(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "GoGetHardware") & "\Path.xml")
+        Dim lReader As New System.Xml.XmlTextReader(cMain.GetLocalApplicationFolder() & "Path.xml")
         ' A DOCTYPE in the file is skipped, not processed.
         lReader.DtdProcessing = Xml.DtdProcessing.Ignore
         Try
